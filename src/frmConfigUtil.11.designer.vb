@@ -1,0 +1,60 @@
+Partial Class frmConfigUtil
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ddlAdvCommSerialStopBits As System.Windows.Forms.ComboBox
+    Friend WithEvents ddlAdvCommSerialBaudRate As System.Windows.Forms.ComboBox
+    Friend WithEvents nudAdvPageFormatVerticalOffset As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudAdvPageFormatHorizontalOffset As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ddlAdvPageFormatPrintOrientation As System.Windows.Forms.ComboBox
+    Friend WithEvents nudAdvPageFormatPitch As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudAdvPageFormatPointSize As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ddlAdvPageFormatFont As System.Windows.Forms.ComboBox
+    Friend WithEvents ddlAdvPageFormatSymbolSet As System.Windows.Forms.ComboBox
+    Friend WithEvents rbAdvCommEthernetDHCPDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAdvCommEthernetDHCPEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents ddlAdvCommWirelessSecurityType As System.Windows.Forms.ComboBox
+    Friend WithEvents txtAdvCommWirelessSSID As System.Windows.Forms.TextBox
+    Friend WithEvents gbAdvCommWirelessDHCP As System.Windows.Forms.GroupBox
+    Friend WithEvents rbAdvCommWirelessDHCPDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAdvCommWirelessDHCPEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents gbAdvCommWirelessInfrastruture As System.Windows.Forms.GroupBox
+    Friend WithEvents rbAdvCommWirelessWirelessEnableDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAdvCommWirelessWirelessEnableEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelAdvPageFormatRasterMode As System.Windows.Forms.Panel
+    Friend WithEvents rbAdvPageFormatRasterModeOpaque As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAdvPageFormatRasterModeTransparent As System.Windows.Forms.RadioButton
+    Friend WithEvents nudAdvPageFormatPrintLength As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudAdvPageFormatPrintWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnAdvPrinterAlarmsErrorPlay As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterAlarmsWarningPlay As System.Windows.Forms.Button
+    Friend WithEvents lblUnitsOfMeasure4 As System.Windows.Forms.Label
+    Friend WithEvents lblUnitsOfMeasure3 As System.Windows.Forms.Label
+    Friend WithEvents lblUnitsOfMeasure2 As System.Windows.Forms.Label
+    Friend WithEvents lblUnitsOfMeasure1 As System.Windows.Forms.Label
+    Friend WithEvents lblUnitsOfMeasure8 As System.Windows.Forms.Label
+    Friend WithEvents lblUnitsOfMeasure11 As System.Windows.Forms.Label
+    Friend WithEvents lblUnitsOfMeasure10 As System.Windows.Forms.Label
+    Friend WithEvents lblUnitsOfMeasure9 As System.Windows.Forms.Label
+    Friend WithEvents lblLastUpdateResult As System.Windows.Forms.Label
+    Friend WithEvents lblLastUpdated As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents txtAdvCommEthernetIPAddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtAdvCommEthernetSubnetMask As System.Windows.Forms.TextBox
+    Friend WithEvents txtAdvCommEthernetGateway As System.Windows.Forms.TextBox
+    Friend WithEvents btnDashboardUpdateStatus As System.Windows.Forms.Button
+    Friend WithEvents pbBackgroundImg As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTestTitle As System.Windows.Forms.Label
+    Friend WithEvents PanelLanguage As System.Windows.Forms.Panel
+    Friend WithEvents ddlLanguageMenuLanguage As System.Windows.Forms.ComboBox
+    Friend WithEvents rbLanguageMM As System.Windows.Forms.RadioButton
+    Friend WithEvents rbLanguageInches As System.Windows.Forms.RadioButton
+    Friend WithEvents lblLanguageMenuLanguage As System.Windows.Forms.Label
+    Friend WithEvents lblLanguageDisplayUnitsOfMeasure As System.Windows.Forms.Label
+    Friend WithEvents lblLanguageTitle As System.Windows.Forms.Label
+    Friend WithEvents lblAdvPageFormatPitchPoints As System.Windows.Forms.Label
+    Friend WithEvents lblAdvPageFormatPointSizePoints As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ssConfigUtility As System.Windows.Forms.StatusStrip
+    Friend WithEvents sstlDateTime As System.Windows.Forms.ToolStripStatusLabel
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmConfigUtil
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbBasicPrintAdjustSharpness As System.Windows.Forms.TrackBar
+    Friend WithEvents txtAdvCommWirelessSecurityKey As System.Windows.Forms.TextBox
+    Friend WithEvents ddlAdvCommWirelessEncryptionType As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAdvCommWirelessWEPKey As System.Windows.Forms.Label
+    Friend WithEvents lblAdvCommWirelessEncryptionType As System.Windows.Forms.Label
+    Friend WithEvents ckbAdvCommWirelessSecurityKeyShowChar As System.Windows.Forms.CheckBox
+    Friend WithEvents pbAdvCommWirelessSecurityKeysEqual As System.Windows.Forms.PictureBox
+    Friend WithEvents txtAdvCommWirelessSecurityKeyConfirm As System.Windows.Forms.TextBox
+    Friend WithEvents tcAdvPageDefaults As System.Windows.Forms.TabControl
+    Friend WithEvents tpAdvPageDefaultsFontSettings As System.Windows.Forms.TabPage
+    Friend WithEvents tpAdvPageDefaultsMediaSizeSettings As System.Windows.Forms.TabPage
+    Friend WithEvents btnAdvPageDefaultsFontSettingsNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPageDefaultsMediaSizeSettingsPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterAlarmsNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterAutoNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterPresentationNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterSpeedNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterAutoPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterPresentationPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterSpeedPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterOptionsPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommSerialNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommEthernetNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommWirelessPrevious As System.Windows.Forms.Button
+    Friend WithEvents lblAdvancedPrinterOptionsInstructions As System.Windows.Forms.Label
+    Friend WithEvents sstlPrtModel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblAdvancedAdjustments As System.Windows.Forms.Label
+    Friend WithEvents btnAdvancedAdjustments As System.Windows.Forms.Button
+    Friend WithEvents PanelAdvancedAdjustments As System.Windows.Forms.Panel
+    Friend WithEvents btnAdvAdjustmentsHelpLink As System.Windows.Forms.Button
+    Friend WithEvents lblAdvAdjustmentsTitle As System.Windows.Forms.Label
+    Friend WithEvents lblAdvPrintMediaHeat As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrintMediaHeat As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaHeatBalance As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrintMediaHeatBalance As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaHeadPressure As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrintMediaHeadPressure As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaRibbonLowDiameter As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrintMediaRibbonLowDiameter As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaRibbonLowDiameterUnits As System.Windows.Forms.Label
+    Friend WithEvents tcAdvAdjustments As System.Windows.Forms.TabControl
+    Friend WithEvents tpAdvancedAdjustmentsMediaAdjustments As System.Windows.Forms.TabPage
+    Friend WithEvents btnAdvAdjustmentsMediaAdjNext As System.Windows.Forms.Button
+    Friend WithEvents tpAdvancedPrintAdjustments As System.Windows.Forms.TabPage
+    Friend WithEvents btnAdvAdjustmentsPrintAdjPrevious As System.Windows.Forms.Button
+    Friend WithEvents lblAdvAdjustmentsRibbonTensionFrontAdj As System.Windows.Forms.Label
+    Friend WithEvents nudAdvAdjustmentsRibbonTensionFrontAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvAdjustmentsRibbonTensionRearAdj As System.Windows.Forms.Label
+    Friend WithEvents nudAdvAdjustmentsRibbonTensionRearAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvAdjustmentsRewinderTensionAdj As System.Windows.Forms.Label
+End Class

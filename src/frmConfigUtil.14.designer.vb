@@ -1,0 +1,51 @@
+Partial Class frmConfigUtil
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents nudAdvAdjustmentsRewinderTensionAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvAdjustmentsCutDistanceAdj As System.Windows.Forms.Label
+    Friend WithEvents lblAdvAdjustmentsVerticalAdjustment As System.Windows.Forms.Label
+    Friend WithEvents lblAdvAdjustmentsHorizontalAdj As System.Windows.Forms.Label
+    Friend WithEvents lblAdvAdjustmentsHeadPressureAdj As System.Windows.Forms.Label
+    Friend WithEvents nudAdvAdjustmentsCutDistanceAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudAdvAdjustmentsHeadPressureAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudAdvAdjustmentsHorizontalAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudAdvAdjustmentsVerticalAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvAdjustmentsPrintSharpnessDarker As System.Windows.Forms.Label
+    Friend WithEvents lblAdvAdjustmentsPrintSharpnessLighter As System.Windows.Forms.Label
+    Friend WithEvents btnAdvAdjustmentsPrintSharpnessDecrease As System.Windows.Forms.Button
+    Friend WithEvents btnAdvAdjustmentsPrintSharpnessIncrease As System.Windows.Forms.Button
+    Friend WithEvents lblAdvAdjustmentsPrintSharpnessCount As System.Windows.Forms.Label
+    Friend WithEvents tbAdvAdjustmentsPrintSharpness As System.Windows.Forms.TrackBar
+    Friend WithEvents lblAdvAdjustmentsPrintDarknessDarker As System.Windows.Forms.Label
+    Friend WithEvents lblAdvAdjustmentsPrintDarknessLighter As System.Windows.Forms.Label
+    Friend WithEvents btnAdvAdjustmentsPrintDarknessDecrease As System.Windows.Forms.Button
+    Friend WithEvents btnAdvAdjustmentsPrintDarknessIncrease As System.Windows.Forms.Button
+    Friend WithEvents lblAdvAdjustmentsPrintDarknessCount As System.Windows.Forms.Label
+    Friend WithEvents tbAdvAdjustmentsPrintDarkness As System.Windows.Forms.TrackBar
+    Friend WithEvents tpAdvancedCommunicationsGeneral As System.Windows.Forms.TabPage
+    Friend WithEvents lblAdvCommGeneralHostIOTimeout As System.Windows.Forms.Label
+    Friend WithEvents nudAdvCommGeneralHostIOTimeout As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnAdvCommWirelessNext As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommGeneralSettingsPrevious As System.Windows.Forms.Button
+    Friend WithEvents lblAdvAdjustmentsPresentDistanceAdj As System.Windows.Forms.Label
+    Friend WithEvents nudAdvAdjustmentsPresentDistanceAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaRibbonTensionRear As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrintMediaRibbonTensionRear As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaRibbonTensionFront As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrintMediaRibbonTensionFront As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaRewinderTension As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrintMediaRewinderTension As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tcAdvancedPrintMedia As System.Windows.Forms.TabControl
+    Friend WithEvents tpAdvPrintMediaMediaSettings As System.Windows.Forms.TabPage
+    Friend WithEvents btnAdvPrintMediaNext As System.Windows.Forms.Button
+    Friend WithEvents tpAdvPrintMediaMediaSettings2 As System.Windows.Forms.TabPage
+    Friend WithEvents btnAdvPrintMediaPrevious As System.Windows.Forms.Button
+    Friend WithEvents lblBasicPrintMediaPaperSensorSide As System.Windows.Forms.Label
+    Friend WithEvents rbBasicPrintMediaPaperSensorSideInside As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBasicPrintMediaPaperSensorSideOutside As System.Windows.Forms.RadioButton
+    Friend WithEvents lblBasicPrintMediaPaperSensorType As System.Windows.Forms.Label
+    Friend WithEvents ddlBasicPrintMediaPaperSensorType As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAdvPrinterOptionsCutDistanceAdj As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrinterOptionsCutDistanceAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrinterOptionsPresentDistanceAdj As System.Windows.Forms.Label
+End Class

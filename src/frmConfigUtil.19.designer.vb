@@ -1,0 +1,57 @@
+Partial Class frmConfigUtil
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnAdvPageDefaultsMediaSizeSettingsNext As System.Windows.Forms.Button
+    Friend WithEvents tpBasicMediaUserMedia As System.Windows.Forms.TabPage
+    Friend WithEvents lblBasicMediaUserMediaRequired As System.Windows.Forms.Label
+    Friend WithEvents lblBasicMediaUpdateMediaFileonly As System.Windows.Forms.Label
+    Friend WithEvents btnBasicMediaUpdateMediaFileonly As System.Windows.Forms.Button
+    Friend WithEvents ddlBasicMediaUserMediaMediaFile As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBasicMediaUserMediaMediaFile As System.Windows.Forms.Label
+    Friend WithEvents btnBasicMediaUserMediaNext As System.Windows.Forms.Button
+    Friend WithEvents btnBasicMediaUserMediaPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvancedSetDefaults As System.Windows.Forms.Button
+    Friend WithEvents btnDashboardRebootPrinter As System.Windows.Forms.Button
+    Friend WithEvents btnDashboardFormFeed As System.Windows.Forms.Button
+    Friend WithEvents lblTestTestOptions As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestOptions As System.Windows.Forms.Button
+    Friend WithEvents lblTestTestApplicator As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestApplicator As System.Windows.Forms.Button
+    Friend WithEvents PanelTestTestApplicator As System.Windows.Forms.Panel
+    Friend WithEvents btnTestTestApplicatorHelpLink As System.Windows.Forms.Button
+    Friend WithEvents lblTestTestApplicatorTitle As System.Windows.Forms.Label
+    Friend WithEvents PanelTestTestoptions As System.Windows.Forms.Panel
+    Friend WithEvents btnTestTestOptionsHelpLink As System.Windows.Forms.Button
+    Friend WithEvents lblTestTestOptionsTitle As System.Windows.Forms.Label
+    Friend WithEvents tcTestTestOptions As System.Windows.Forms.TabControl
+    Friend WithEvents tpTestTestOptionsCutter As System.Windows.Forms.TabPage
+    Friend WithEvents tpTestTestOptionsPresentSensor As System.Windows.Forms.TabPage
+    Friend WithEvents tpTestTestOptionsRewinder As System.Windows.Forms.TabPage
+    Friend WithEvents tpTestTestOptionsRibbonAssembly As System.Windows.Forms.TabPage
+    Friend WithEvents btnTestTestOptionsCutterNext As System.Windows.Forms.Button
+    Friend WithEvents btnTestTestOptionsPresentSensorPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnTestTestOptionsRewinderPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnTestTestOptionsRibbonAssemblyPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnTestTestOptionsPresentSensorNext As System.Windows.Forms.Button
+    Friend WithEvents btnTestTestOptionsRewinderNext As System.Windows.Forms.Button
+    Friend WithEvents tcTestTestApplicator As System.Windows.Forms.TabControl
+    Friend WithEvents tpTestTestApplicatorTestApplicator As System.Windows.Forms.TabPage
+    Friend WithEvents btnTestTetApplicatorTestApplicatorNext As System.Windows.Forms.Button
+    Friend WithEvents tpTestTestApplicatorIOConfig As System.Windows.Forms.TabPage
+    Friend WithEvents btnTestTetApplicatorIOConfigNext As System.Windows.Forms.Button
+    Friend WithEvents btnTestTetApplicatorIOconfigPrevious As System.Windows.Forms.Button
+    Friend WithEvents tpTestTestApplicatorWriteMode As System.Windows.Forms.TabPage
+    Friend WithEvents btnTestTetApplicatorWriteModePrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterOptions2Next As System.Windows.Forms.Button
+    Friend WithEvents tpAdvancedPrinterSetDefaults As System.Windows.Forms.TabPage
+    Friend WithEvents btnAdvPrinterSetDefaultsPrevious As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterSetDefaultsHelpLink As System.Windows.Forms.Button
+    Friend WithEvents lblAdvancedPrinterSetDefaultsInstructions As System.Windows.Forms.Label
+    Friend WithEvents btnAdvCommSerialPrevious As System.Windows.Forms.Button
+    Friend WithEvents lblAdvCommWirelessConnectivityNoWirelessCard As System.Windows.Forms.Label
+    Friend WithEvents btnDashboardInfo As System.Windows.Forms.Button
+    Friend WithEvents scpInfo As System.Windows.Forms.SplitContainer
+    Friend WithEvents PanelInfoPrinterInfo As System.Windows.Forms.Panel
+    Friend WithEvents tcInfo As System.Windows.Forms.TabControl
+    Friend WithEvents tpInfoSystemInfo As System.Windows.Forms.TabPage
+End Class

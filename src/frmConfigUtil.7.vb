@@ -1,0 +1,292 @@
+Option Strict Off
+Option Explicit On
+
+Imports Microsoft.Win32
+
+Imports Rebex.Net
+
+Imports System.IO
+
+Partial Public Class frmConfigUtil
+    Inherits System.Windows.Forms.Form
+
+#Region " Global Variable Declarations "
+
+#End Region
+
+#Region " Basic Tab Items "
+
+    Private Sub chkBasicPrinterRewinder_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBasicPrinterRewinder.CheckedChanged
+        Try
+            ' Every handler in this region does nothing unless intUnitsOfMeasureEnabled is 1, so
+            ' code can set these controls without writing the defaults or mirroring to the
+            ' advanced options.
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrinter.Visible Then
+                    ' Check if Rewinder checkbox is checked and enable connected items.
+
+                    If chkBasicPrinterRewinder.Checked = True Then
+
+                        ' if the rewinder is turned on then activate method list. If not turned on all others are disabled.
+                        ddlBasicPrinterRewindMethod.Enabled = True
+                        ' If the index changes, this raises
+                        ' ddlBasicPrinterRewindMethod_SelectedIndexChanged, which mirrors the
+                        ' advanced list and sets strDefaultREWINDER. The lines below then set the
+                        ' same value again. An empty method list throws here, and the Catch shows
+                        ' and logs it.
+                        ddlBasicPrinterRewindMethod.SelectedIndex = 0
+                        ddlAdvPrinterOptionsRewindMethod.Enabled = True
+                        ddlAdvPrinterOptionsRewindMethod.SelectedIndex = 0
+
+                        'remove any spaces from method name before adding to place holder.
+                        Dim strMethod As String
+                        ' SelectedItem is an Object and is converted to String because Option
+                        ' Strict is Off. For example, an item "Auto Wind" is stored as "AUTOWIND".
+                        strMethod = ddlBasicPrinterRewindMethod.SelectedItem
+                        strMethod = strMethod.Replace(" ", "")
+                        strMethod = strMethod.ToUpper
+                        strDefaultREWINDER = strMethod
+                        strMethod = Nothing
+
+                        ' set advanced value and check the box.
+                        ckbAdvPrinterOptionsRewinder.Checked = True
+
+                    Else
+
+                        'set rewinder to OFF
+                        strDefaultREWINDER = "OFF"
+
+                        ckbAdvPrinterOptionsRewinder.Checked = False
+                        ddlBasicPrinterRewindMethod.Enabled = False
+                        ddlAdvPrinterOptionsRewindMethod.Enabled = False
+
+                    End If
+                Else
+                    ' Do Nothing
+                End If
+            Else
+                ' Do Nothing
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrinterRewinder: " & ex.Message, Me.Text)
+            ' Write error message and exception to the log file.
+            WriteMessage("Error", "BasicPrinterRewinder: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the advanced rewind list on the same index, so both lists must hold the same items in
+    ''' the same order.
+    ''' </summary>
+    Private Sub ddlBasicPrinterRewindMethod_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlBasicPrinterRewindMethod.SelectedIndexChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrinter.Visible Then
+                    ddlAdvPrinterOptionsRewindMethod.SelectedIndex = ddlBasicPrinterRewindMethod.SelectedIndex
+
+                    ' remove any spaces from method name before adding to place holder.
+                    Dim strMethod As String
+                    strMethod = ddlBasicPrinterRewindMethod.SelectedItem
+                    ' If nothing is selected, strMethod is Nothing and this line throws.
+                    strMethod = strMethod.Replace(" ", "")
+                    strMethod = strMethod.ToUpper
+                    strDefaultREWINDER = strMethod
+                    strMethod = Nothing
+                Else
+                    ' Do Nothing
+                End If
+            Else
+                ' Do Nothing
+            End If
+        Catch ex As Exception
+            ' Unlike the other handlers, this one shows the raw message without a prefix and does
+            ' not log it.
+            MessageBox.Show(ex.Message, Me.Text)
+        End Try
+    End Sub
+
+    Private Sub chkBasicPrinterPromptMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBasicPrinterPromptMode.CheckedChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrinter.Visible Then
+                    ' Check if Keyprompt checkbox is checked and enable connected items.
+                    If chkBasicPrinterPromptMode.Checked = True Then
+
+                        'If the Presenter sensor is turned off then keyprompt is turned off.
+                        'if presenter is turned on then location of keyprompt is specified by the keyprompt checkbox
+                        strDefaultKEYPROMPT = "ON"
+
+                        ' set advanced value and check the box.
+                        ckbAdvPrinterPresentationPromptMode.Checked = True
+
+
+                    Else
+                        strDefaultKEYPROMPT = "OFF"
+                        ckbAdvPrinterPresentationPromptMode.Checked = False
+                    End If
+                Else
+                    ' Do Nothing
+                End If
+            Else
+                ' Do Nothing
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrinterPresentSensor: " & ex.Message, Me.Text)
+            ' Write error message and exception to the log file.
+            WriteMessage("Error", "BasicPrinterPresentSensor: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub chkBasicPrinterApplicatorMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBasicPrinterApplicatorMode.CheckedChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrinter.Visible Then
+                    ' Check if Applicator Mode checkbox is checked and enable connected items.
+                    If chkBasicPrinterApplicatorMode.Checked = True Then
+                        ' Applicator mode on is written as the value "MODE1". Off is written as
+                        ' "OFF".
+                        strDefaultGPIO = "MODE1"
+
+                        ' set advanced value and check the box.
+                        ckbAdvPrinterOptions2Applicator.Checked = True
+
+                    Else
+                        strDefaultGPIO = "OFF"
+
+                        ' set advanced value and check the box.
+                        ckbAdvPrinterOptions2Applicator.Checked = False
+                    End If
+                Else
+                    ' Do Nothing
+                End If
+            Else
+                ' Do nothing
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrinterApplicatorMode: " & ex.Message, Me.Text)
+            ' Write error message and exception to the log file.
+            WriteMessage("Error", "BasicPrinterApplicatorMode: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub btnBasicPrinterSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBasicPrinterSubmit.Click
+        ' Submit reuses whatever the Send To Printer menu item does when clicked.
+        tsmiSendToPrinter.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Index 0 is the placeholder entry. Choosing it clears the paper and ribbon defaults and
+    ''' disables media automation. Any other choice rebuilds the ribbon list from MediaTable.
+    ''' </summary>
+    Private Sub ddlBasicMediaPaperID_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlBasicMediaPaperID.SelectedIndexChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                ' check if the selected item is the first item in the drop down list. if it is then just reset everything and exit sub
+                If ddlBasicMediaPaperID.SelectedIndex = 0 Then
+                    strDefaultPAPERID = ""
+                    strDefaultRIBBONID = ""
+
+                    ' reset the ribbon ID list
+                    ddlBasicMediaRibbonID.SelectedIndex = 0
+                    ddlBasicMediaRibbonID.Enabled = False
+                    btnBasicMediaUpdateMediaRibbonIDonly.Enabled = False
+
+
+                    ' reset the paper ID list to first item in list
+                    ddlBasicMediaPaperID.SelectedIndex = 0
+                    ddlBasicPrintMediaPaperType.Enabled = True
+
+                    ' Set the Media Automation settings to disabled
+                    MediaAutoSettingsDisabled()
+
+                    Exit Sub
+                End If
+
+                ' The button is enabled for any status other than exactly "Disconnected",
+                ' including Nothing.
+                If strConnectionStatus = "Disconnected" Then
+                Else
+                    btnBasicMediaUpdateMediaRibbonIDonly.Enabled = True
+                End If
+
+                ' Int16 limits MediaTable to 32767 rows. More rows overflow at the assignment
+                ' below, and the Catch reports the error.
+                Dim intMediaID As Int16 = 0
+                Dim intMediaTableRowCount As Int16
+
+                intMediaTableRowCount = ds.Tables("MediaTable").Rows.Count
+                ddlBasicMediaRibbonID.Items.Clear()
+                ' The placeholder keeps index 0, so real ribbons start at index 1.
+                ddlBasicMediaRibbonID.Items.Add("Select Ribbon ID")
+
+                Do Until intMediaID = intMediaTableRowCount
+                    If ds.Tables("MediaTable").Rows(intMediaID)("MediaID") = ddlBasicMediaPaperID.SelectedItem Then
+                        ' Rows with a blank ribbon are skipped. Duplicate ribbon IDs for the same
+                        ' paper are all added.
+                        If ds.Tables("MediaTable").Rows(intMediaID)("RibbonID") = "" Or ds.Tables("MediaTable").Rows(intMediaID)("RibbonID") = Nothing Then
+                        Else
+                            ddlBasicMediaRibbonID.Items.Add(ds.Tables("MediaTable").Rows(intMediaID)("RibbonID"))
+                        End If
+                    End If
+
+                    intMediaID += 1
+                    ' DoEvents runs once per row, so other queued events, including another
+                    ' selection change, can run before the list is complete.
+                    System.Windows.Forms.Application.DoEvents()
+
+                Loop
+
+                ' select the first item in the Paper type (which is only one item for Thermal Transfer).
+                ddlBasicPrintMediaPaperType.SelectedIndex = 0
+                ddlBasicPrintMediaPaperType.Enabled = True
+
+                'capture the selected Media PaperID item and save it to the default Paper ID variable
+                strDefaultPAPERID = ddlBasicMediaPaperID.SelectedItem()
+
+                ' A count of more than 1 means at least one real ribbon follows the placeholder.
+                ' For example, 3 items means 2 ribbons.
+                If ddlBasicMediaRibbonID.Items.Count > 1 Then
+                    ' After Items.Clear the index was -1, so this raises the ribbon handler, which
+                    ' ignores index 0.
+                    ddlBasicMediaRibbonID.SelectedIndex = 0
+                    ddlBasicMediaRibbonID.Enabled = True
+                Else
+                    ddlBasicMediaRibbonID.SelectedIndex = 0
+                    ddlBasicMediaRibbonID.Enabled = False
+                    strDefaultRIBBONID = ""
+                End If
+
+                ' Set the Media Automation settings to enabled
+                MediaAutoSettingsEnabled()
+            Else
+                ' Do nothing
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrintMediaMediaIDSelection: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicPrintMediaMediaIDSelection: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Choosing the placeholder at index 0 leaves strDefaultRIBBONID as it was.
+    ''' </summary>
+    Private Sub ddlBasicMediaRibbonID_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlBasicMediaRibbonID.SelectedIndexChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If ddlBasicMediaRibbonID.SelectedIndex = 0 Then
+                Else
+                    'capture the selected Ribbon ID item and save it to the default Ribbon ID variable
+                    strDefaultRIBBONID = ddlBasicMediaRibbonID.SelectedItem()
+                End If
+            Else
+                ' Do nothing
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrintMediaRibbonIDSelection: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicPrintMediaRibbonIDSelection: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+#End Region
+
+End Class

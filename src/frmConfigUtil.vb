@@ -1,0 +1,354 @@
+Imports System.IO
+Imports System.IO.File
+Imports System.Text
+Imports System.Data
+Imports System.Data.OleDb
+Imports System.Threading
+Imports System.Threading.Thread 'Added 20100111 RUID-QESK39
+Imports System.Management
+Imports System.Diagnostics 'Added 20091106 for when the config utility executes the Downloader
+Imports System.Text.RegularExpressions 'Added 20100309 RUID-S5WMDT
+Imports System.Drawing.Imaging
+Imports System.Net.NetworkInformation
+Imports pwSeriesConfigurationUtility.pwSeriesConfigComm
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmConfigUtil
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents nudAdvPrinterOptionsPresentDistanceAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrinterOptionsRewinderTensionAdj As System.Windows.Forms.Label
+    Friend WithEvents nudAdvPrinterOptionsRewinderTensionAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblDashBoardSystemRibbonLevelData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemPaperLevelData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemOdometerData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemErrorData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemWarningData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoDetectedOptions As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoSecurityKey As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoBootVersionData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoRIBVersionData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoFirmwareVersionData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoSoftwareVersionData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemStatusData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemErrorLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemWarningLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemRibbonLevelLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemPaperLevelLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemOdometerLabel As System.Windows.Forms.Label
+    Friend WithEvents gbDashBoardPrtFirmwareInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDashBoardInfoSoftwareVersionLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoRIBVersionLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoBootVersionLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoFirmwareVersionLabel As System.Windows.Forms.Label
+    Friend WithEvents gbDashBoardInstalledOptions As System.Windows.Forms.GroupBox
+    Friend WithEvents gbDashBoardSecurityKey As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDashboardOptionsInstalledOptions As System.Windows.Forms.Label
+    Friend WithEvents sstlConnectivity As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblAdvCommSerialConnectivityRequired As System.Windows.Forms.Label
+    Friend WithEvents lblAdvCommWirelessConnectivityRequired As System.Windows.Forms.Label
+    Friend WithEvents lblAdvCommEthernetConnectivityRequired As System.Windows.Forms.Label
+    Friend WithEvents lblAdvCommGeneralSettingsRequired As System.Windows.Forms.Label
+    Friend WithEvents btnAdvCommGeneralHelpLink As System.Windows.Forms.Button
+    Friend WithEvents gbDashboardPrinterInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDashBoardInfoPrintheadSerialNumberLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoPrintheadModelLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoSerialNumberLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoPrinterModelLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoPrinterModelData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoSerialNumberData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoPrintheadSerialNumberData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoPrintheadModelData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemPrintheadOdometerLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardSystemPrintheadOdometerData As System.Windows.Forms.Label
+    Friend WithEvents lblBasicPrintAdjust As System.Windows.Forms.Label
+    Friend WithEvents btnBasicPrintAdjust As System.Windows.Forms.Button
+    Friend WithEvents PanelBasicPrintAdjust As System.Windows.Forms.Panel
+    Friend WithEvents btnBasicPrintAdjustHelpLink As System.Windows.Forms.Button
+    Friend WithEvents lblBasicPrinterAdjustTitle As System.Windows.Forms.Label
+    Friend WithEvents lblBasicPrintAdjustVerticalAdj As System.Windows.Forms.Label
+    Friend WithEvents lblBasicPrintAdjustHorizontalAdj As System.Windows.Forms.Label
+    Friend WithEvents nudBasicPrintAdjustHorizontalAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudBasicPrintAdjustVerticalAdj As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblBasicPrintMediaRibbonID As System.Windows.Forms.Label
+    Friend WithEvents lblBasicPrintMediaMediaID As System.Windows.Forms.Label
+    Friend WithEvents lblLanguageMenuLanguageInfo As System.Windows.Forms.Label
+    Friend WithEvents pbAdvPrinterPresentationAutoPresentDist As System.Windows.Forms.PictureBox
+    Friend WithEvents pbAdvPrintMediaAutoRibbonMode As System.Windows.Forms.PictureBox
+    Friend WithEvents pbAdvPrintMediaAutoPaperSensorType As System.Windows.Forms.PictureBox
+    Friend WithEvents pbAdvPrintMediaAutoHeat As System.Windows.Forms.PictureBox
+    Friend WithEvents pbAdvPrintMediaAutoRibbonTensionRear As System.Windows.Forms.PictureBox
+    Friend WithEvents pbAdvPrintMediaAutoRibbonTensionFront As System.Windows.Forms.PictureBox
+    Friend WithEvents pbAdvPrintMediaAutoRewinderTension As System.Windows.Forms.PictureBox
+    Friend WithEvents pbAdvPrintMediaAutoHeatBalance As System.Windows.Forms.PictureBox
+    Friend WithEvents btnBasicPrintAdjustSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnBasicPrinterSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnLanguageSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPageDefaultsMediaSizeSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPageDefaultsFontSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvAdjustmentsPrintSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvAdjustmentsMediaSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvMediaMedia1Submit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvMediaMedia2Submit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterPresentationSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterAutoSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterSpeedsSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterAlarmsSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterOptionsSubmit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvPrinterOptions2Submit As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommEthernetSubmitSettings As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommSerialSubmitSettings As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommGeneralSettingsSubmitSettings As System.Windows.Forms.Button
+    Friend WithEvents btnAdvCommWirelessSubmitSettings As System.Windows.Forms.Button
+    Friend WithEvents btnConnectivity As System.Windows.Forms.Button
+    Friend WithEvents btnToolsDateTimeSubmitDateTime As System.Windows.Forms.Button
+    Friend WithEvents btnToolsDateTimeSubmitTimeZone As System.Windows.Forms.Button
+    Friend WithEvents lblAdvCommGeneralHostIOTimeoutSeconds As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblTestTestOptionsCutterCount As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsCutterInstructions As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestOptionsCutterStart As System.Windows.Forms.Button
+    Friend WithEvents btnTestTestOptionsRewinderStart As System.Windows.Forms.Button
+    Friend WithEvents btnTestTestOptionsRibbonAsmStart As System.Windows.Forms.Button
+    Friend WithEvents ddlTestTestOptionsRibbonAsmSpindle As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestOptionsEnableTestOptions As System.Windows.Forms.Button
+    Friend WithEvents gbTestTestOptionsTestResultsCutter As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTestTestOptionsTestResultsCutterTotalCyclesLbl As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestOptionsCutterViewResults As System.Windows.Forms.Button
+    Friend WithEvents lblTestTestOptionsTestResultsCutterErrorCountData As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsCutterErrorCountLbl As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsCutterTotalCyclesData As System.Windows.Forms.Label
+    Friend WithEvents gbTestTestOptionsTestResultsRewinder As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTestTestOptionsTestResultsRewinderErrorCountData As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsRewinderErrorCountLbl As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsRewinderTotalCyclesData As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsRewinderTotalCyclesLbl As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestOptionsRewinderViewResults As System.Windows.Forms.Button
+    Friend WithEvents gbTestTestOptionsTestResultsRibbonAsm As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTestTestOptionsTestResultsRibbonAsmErrorCountData As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsRibbonAsmErrorCountLbl As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsRibbonAsmTotalCyclesData As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsRibbonAsmTotalCyclesLbl As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestOptionsRibbonAsmViewResults As System.Windows.Forms.Button
+    Friend WithEvents gbTestTestOptionsTestResultsPresentSensor As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTestTestOptionsTestResultsPresentSensorErrorCountData As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsPresentSensorErrorCountLbl As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsPresentSensorTotalCyclesData As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsTestResultsPresentSensorTotalCyclesLbl As System.Windows.Forms.Label
+    Friend WithEvents btnTestTestOptionsPresentSensorViewResults As System.Windows.Forms.Button
+    Friend WithEvents lblTestTestOptionsPresentSensorInstructions As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsRewinderInstructions As System.Windows.Forms.Label
+    Friend WithEvents lblTestTestOptionsRibbonAsmInstructions As System.Windows.Forms.Label
+    Friend WithEvents lblUserArea As System.Windows.Forms.Label
+    Friend WithEvents btnUserArea As System.Windows.Forms.Button
+    Friend WithEvents scpUserArea As System.Windows.Forms.SplitContainer
+    Friend WithEvents PanelUserAreaUserLabels As System.Windows.Forms.Panel
+    Friend WithEvents btnUserAreaUserLabelsHelpLink As System.Windows.Forms.Button
+    Friend WithEvents lblUserAreaUserLabels As System.Windows.Forms.Label
+    Friend WithEvents PanelUserAreaUserSetups As System.Windows.Forms.Panel
+    Friend WithEvents btnUserAreaUserSetupsHelpLink As System.Windows.Forms.Button
+    Friend WithEvents lblUserAreaUserSetups As System.Windows.Forms.Label
+    Friend WithEvents ckbAdvCommGeneralEnableWWW As System.Windows.Forms.CheckBox
+    Friend WithEvents tsmiUtilitiesFontDownload As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiUtilitiesPingTest As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblBasicPrinterModeCutterModeCutByCount As System.Windows.Forms.Label
+    Friend WithEvents lblAdvPrinterOptionsCutterModeCutByCount As System.Windows.Forms.Label
+    Friend WithEvents ddlAdvPrinterSpeedPrintSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents ddlAdvPrinterSpeedReverseSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents ddlAdvPrinterSpeedFeedSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents btnToolsMaintenanceSubmit As System.Windows.Forms.Button
+    Friend WithEvents tsmiPrinterModelPrinter6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ckbAdvCommGeneralEnableLPD As System.Windows.Forms.CheckBox
+    Friend WithEvents lblDashBoardInfoRAMSizeLabel As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoRAMSizeData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoFlashSizeData As System.Windows.Forms.Label
+    Friend WithEvents lblDashBoardInfoFlashSizeLabel As System.Windows.Forms.Label
+    Friend WithEvents tsmiPrinterModelPrinter7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents nudAdvPrintMediaGapMarkOffset As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudAdvPrintMediaGapMarkNoise As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAdvPrintMediaGapMarkOffset As System.Windows.Forms.Label
+    Friend WithEvents lblAdvPrintMediaGapMarkNoise As System.Windows.Forms.Label
+    Friend WithEvents lblAdvPrintMediaGapMarkNoiseUnits As System.Windows.Forms.Label
+    Friend WithEvents lblAdvPrintMediaGapMarkOffsetUnits As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' Fields declared Public here are visible to other classes. Fields declared with Dim are
+    ''' Private to frmConfigUtil but shared by all of its Partial parts. Until assigned, Strings
+    ''' hold Nothing, Booleans hold False and numeric fields hold 0.
+    ''' </summary>
+    Public strProductFamily As String 'Added 20100309 RUID-S5WMDT
+    'String for the location of the .pwc file Added 20090825 RUID-LV7NSL
+    Dim dirMyDocAppPath As System.IO.DirectoryInfo
+    ''' <summary>
+    ''' w is declared without WithEvents, so its events can only be attached with AddHandler and
+    ''' detached with RemoveHandler; a Handles clause naming it would not compile.
+    ''' ManagementEventWatcher raises EventArrived on a worker thread rather than the UI thread. Any
+    ''' handler that touches a control above must therefore go through Invoke or BeginInvoke, since
+    ''' Windows Forms controls may only be used from the thread that created them.
+    ''' </summary>
+    Dim w As ManagementEventWatcher 'Added 20090827 for RUID-LDSM8S
+    Dim strUSBHandle As String 'Added 20090828 for RUID-MFVNQN
+
+    Dim strUnitsOfMeasure As String 'Added 20090910 RUID-LTJP7K
+    Dim intUnitsOfMeasureEnabled As Integer 'Added 20090910 RUID-LTJP7K
+
+    Dim strControlModeON As String 'Added 20091029 RUID-LSJRPZ
+    Dim strControlModeOFF As String 'Added 20091029 RUID-LSJRPZ
+    Dim strPrintDataBegin As String 'Added 20091106 RUID-LWRM9F
+    Dim strPrintDataBeginPJL As String 'Added 20100409 RUID-S4WQ4X
+    ''' <summary>
+    ''' strPrintData is Public and starts as Nothing. Concatenating it with &amp; treats Nothing as
+    ''' an empty string, but calling a member such as Length or Trim on it before assignment throws
+    ''' NullReferenceException.
+    ''' </summary>
+    Public strPrintData As String 'Added 20091106 RUID-LXYN24
+    Dim strPrintDataEndPJL As String 'Added 20100409 RUID-S4WQ4X
+    Dim strPrintDataEnd As String 'Added 20091106 RUID-LXYN24
+    Dim strPrintDataReceived As String 'Added 20091113 RUID-M3AQ3E
+    ''' <summary>
+    ''' TCPIPAddress is Public and stays Nothing until something assigns it. The same rule applies:
+    ''' &amp; treats it as empty, but member calls on it throw until it is set.
+    ''' </summary>
+    Public TCPIPAddress As String 'Added 20091111 for RUID-LXVMQZ
+    Dim strSerialPortDataReceived As String
+
+
+    ''' <summary>
+    ''' usbConn is declared WithEvents, so handlers written as Handles usbConn.&lt;event&gt; follow
+    ''' whichever instance is currently assigned. Assigning Nothing disconnects them, and an
+    ''' instance that is no longer held in this field no longer reaches those handlers.
+    ''' </summary>
+    Dim WithEvents usbConn As USBConnection
+    Public USBDataRead As String 'Added 20090919 for RUID-MLL7YG
+    Dim USBReadCall As String 'Added 20090822 RUID-MAJUFX
+    Public strUSBSelectedPrinterName As String 'Added 20090817 for RUID-LV7NSL
+    Public strSelectedPrinterModel As String
+    Dim strGetDateTime As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetStatInfo As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetModelInfo As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetStatSystem As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetStatSensors As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetLanguages As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetMediaFiles As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetNetCommInfo As String 'Added 20100105 RUID-QD3PSG
+    Dim strGetSerCommInfo As String 'Added 20100105 RUID-QD3PSG
+    Dim strGetStatCInfo As String 'Added 20100412 RUID-5GCUZJ
+    Dim strGetFontInfo As String 'Added 20100412 RUID-5GCUZJ
+    Dim strGetSymSetInfo As String 'Added 20100412 RUID-5GCUZJ
+    Dim strGetServiceInfo As String 'Added 20100412 RUID-5GCUZJ
+    Dim strGetPrinterValues As String 'Added 20091222 RUID-Q27ANY
+    ''' <summary>
+    ''' Int16 holds -32768 to 32767. Adding an Integer such as 1 produces an Integer, and storing a
+    ''' result above 32767 back into this field throws OverflowException under default integer
+    ''' checking instead of wrapping.
+    ''' </summary>
+    Dim intGetPrinterValuesRetry As Int16 'Added 20091222 RUID-Q27ANY
+    ''' <summary>
+    ''' This counter is Integer while the retry counter above is Int16. Comparing or combining the
+    ''' two widens the Int16 to Integer, so no narrowing check happens there.
+    ''' </summary>
+    Dim intGetPrinterValuesPass As Integer 'Added 20091222 RUID-Q27ANY
+    Dim strGetPrinterValuesDataReceived As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetGPIOValues As String 'Added 20100405 RUID-5GCUZJ
+    Dim strGetValueType As String 'Added 20091222 RUID-Q27ANY
+    ''' <summary>
+    ''' The same Int16 limit applies here: storing a count above 32767 throws OverflowException
+    ''' under default integer checking.
+    ''' </summary>
+    Dim intRetryUSB As Int16 'Added 20091222 RUID-HDWM7N
+    ''' <summary>
+    ''' Declared Int16, so assigning an Integer outside -32768 to 32767 throws OverflowException
+    ''' under default integer checking.
+    ''' </summary>
+    Dim intPrintOrientation As Int16
+    'Added 20100222 for RUID-QW6VGX
+    Dim temp As DataTable
+    Public ds As dsSTPrinter
+    Public strOSPlatform As String 'Added 20100505 RUID-5X9SKD
+    Public strOSArchitecture As String 'Added 20100216 for RUID-R65Q32
+    Dim CanCancel As Boolean 'Added for cancelling async processes RUID-QG7N8G
+    Dim EndOfComm As Boolean
+    ''' <summary>
+    ''' Despite the str prefix, this field is declared Boolean, so it holds True or False and starts
+    ''' False. Assigning text to it either fails to compile or is converted, and any text other than
+    ''' True or False throws InvalidCastException.
+    ''' </summary>
+    Dim strGetPrintValuesRedo As Boolean 'Added 20100106 RUID-QJBKW7
+    Dim _tzi As clsTimeZoneInfo 'Added 20100112 RUID-QQ8THM
+    Dim strTargetInstance As String 'Added 20090830 for RUID-MDDPP2
+    Dim strPaperLength As String 'Added 20091215 for RUID-Q6WM5W
+    Dim strMediaTypeID As String 'Added 20091215 for RUID-Q6WM5W
+    Dim strPaperSensingTypeID As String 'Added 20091215 for RUID-Q6WM5W
+    Dim strRibbonTypeID As String 'Added 20091215 for RUID-Q6WM5W
+    Dim strRibbonModeID As String 'Added 20091215 for RUID-Q6WM5W
+
+    ''' <summary>
+    ''' This field and the two password fields below start as Nothing. In Visual Basic, comparing
+    ''' Nothing with "" using = gives True, but String.Equals and Is treat the two differently.
+    ''' </summary>
+    Dim strPrinterMenuPassword As String 'Added 20100205 RUID-QW6VGX
+    Dim strPrinterMenuSecurityMode As String 'Added 20100205 RUID-QW6VGX
+    Dim strPJLPassword As String 'Added 20100628 RUID-7EWS85
+
+    ''' <summary>
+    ''' Both flags start False until assigned.
+    ''' </summary>
+    Dim blWirelessEnabled As Boolean 'Added 20100319 RUID-S52LE6
+    Dim blWiredEnabled As Boolean 'Added 20100329 RUID-SA9GRL
+    Dim strHostNameInit As String 'Added 20100403 RUID-5ECMEP
+    Dim strSTPrinterUpgradeUtilPath As String 'Added 20100628 RUID-7FW9W6
+    Dim intGPIOPass As Integer 'Added 20100405 RUID-5GCUZJ
+    Dim strGPIODataReceived As String 'Added 20100405 RUID-5GCUZJ
+    ''' <summary>
+    ''' blConnected, blOKtoDisconnect and the other flags in this group all start False until set.
+    ''' </summary>
+    Dim blConnected As Boolean 'Added 20100507 RUID-5ZTR45
+    Dim strConnectionStatus As String 'Added 20100508 RUID-65HP9A
+    Dim blOKtoDisconnect As Boolean 'Added 20100507 RUID-5ZTR45
+    Dim blExitButtonInvoked As Boolean 'Added 20100518 RUID-658QR5
+    Dim blOnPrinterError As Boolean 'Added 20100527 RUID-6752E2
+    Dim blOnPrinterResumeEvent As Boolean 'Added 20100527 RUID-6752E2
+    Dim blFailMSGReceived As Boolean 'Added 20100709 RUID-83ZQGH
+    Dim blFailMSGReceivedGPIO As Boolean 'Added 20100720 RUID-BFDF8V
+
+    'Added 20100723 RUID-S6JFR9
+    'Option Flags for Configuration Tab Visibility
+    Dim blResetAppDefaults As Boolean
+    ''' <summary>
+    ''' These option flags all start False, so each option counts as off until code assigns True.
+    ''' </summary>
+    Dim blCutter As Boolean
+    Dim blAudioAlarm As Boolean
+    Dim blPresentSensor As Boolean
+    Dim blRewinder As Boolean
+    Dim blRibbonController As Boolean
+    Dim blUSBHost As Boolean
+    Dim blWireless As Boolean
+    Dim blGPIO As Boolean
+    'Added 20100723 RUID-S6JFR9
+    'Model Flags for Hardware Capabilities
+    Dim blModelCutter As Boolean
+    ''' <summary>
+    ''' These model flags also start False until assigned, independent of the option flags above.
+    ''' </summary>
+    Dim blModelAudioAlarm As Boolean
+    Dim blModelPresentSensorADC As Boolean
+    Dim blModelRewinder As Boolean
+    Dim blModelGpio As Boolean
+    Dim blModelRibbonController As Boolean
+    Dim blModelRibbonMode As Boolean
+    Dim blModelTOFSensorDual As Boolean
+    Dim blModelAutoLoadSensor As Boolean
+    Dim blModelPaperLowSensor As Boolean
+    Dim blModelCoverOpenSensor As Boolean
+    Dim blModelHeadPressureSensor As Boolean
+    Dim blModelPaperWidthSensor As Boolean
+    Dim blModelMotorTempSensor As Boolean
+    Dim blModelAutoTension As Boolean
+
+End Class
