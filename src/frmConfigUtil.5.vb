@@ -11,9 +11,11 @@ Partial Public Class frmConfigUtil
     ''' Runs at startup. Any failure here is shown to the user, logged, and ends the application
     ''' rather than leaving a half-prepared form.
     ''' </summary>
-    Private Sub frmConfigUtil_Load(sender As Object, e As System.EventArgs)
+    Private Sub frmConfigUtil_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Text = Application.ProductName
+            ds = New dsSTPrinter
+            dirMyDocAppPath = New IO.DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Resources.Resources.strAppName)
 
             Me.Icon = My.Resources.Resources.Icon_Company
 
@@ -60,6 +62,9 @@ Partial Public Class frmConfigUtil
             intUnitsOfMeasureEnabled = 1
             strUnitsOfMeasure = "inches"
 
+            ' Closing is allowed until a job that must not be interrupted clears this.
+            CanCancel = True
+
             WriteMessage("Informational", My.Resources.Resources.strAppName & " Started", "")
 
         Catch ex As Exception
@@ -90,7 +95,7 @@ Partial Public Class frmConfigUtil
     End Property
 
 
-    Private Sub frmConfigUtil_FormClosing(sender As Object, e As CancelEventArgs)
+    Private Sub frmConfigUtil_FormClosing(sender As Object, e As CancelEventArgs) Handles MyBase.FormClosing
         Try
 
             ' When CanCancel is False, every close attempt is cancelled and the form stays open.
@@ -137,7 +142,7 @@ Partial Public Class frmConfigUtil
     ''' <summary>
     ''' The exit is logged first, then the application is shut down.
     ''' </summary>
-    Private Sub frmConfigUtil_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frmConfigUtil_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 #Enable Warning IDE1006 ' Naming Styles
 
         Try
@@ -173,6 +178,50 @@ Partial Public Class frmConfigUtil
         Catch ex As Exception
             WriteMessage("Error", ex.Message, ex.StackTrace)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Starts the help program named in resources, from a folder under the application's startup
+    ''' path, with "page " and the help page path as its arguments.
+    ''' </summary>
+    Private Sub OpenHelpFile(ByVal strHelpMapIDString As String)
+        Try
+            Dim ProgInfo As New ProcessStartInfo(Application.StartupPath & "\" & My.Resources.Resources.strHelpFileExecutablePath & My.Resources.Resources.strHelpFileExecutableFilename, "page " & strHelpMapIDString)
+            Process.Start(ProgInfo)
+        Catch ex As Exception
+            MessageBox.Show("HelpFile: " & ex.Message, Me.Text)
+
+            WriteMessage("Error", "HelpFile: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Returns the settings to their defaults before a printer's own values are read.
+    ''' </summary>
+    Public Sub ResetDefaults()
+        strDefaultREWINDER = "OFF"
+        strDefaultKEYPROMPT = "OFF"
+        strDefaultGPIO = "OFF"
+        strDefaultPAPERID = ""
+        strDefaultRIBBONID = ""
+    End Sub
+
+    ''' <summary>
+    ''' Empties the data set's tables and seeds each with one blank row, as Load does.
+    ''' </summary>
+    Public Sub LoadDataSetDefaultValues()
+        For Each tbl As DataTable In ds.Tables
+            tbl.Clear()
+            tbl.Rows.Add(tbl.NewRow)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Takes on the printer model that a connection found.
+    ''' </summary>
+    Public Sub SetSTpPrinterModelSettings(ByVal strPrinterModel As String)
+        strSelectedPrinterModel = strPrinterModel
+        sstlPrtModel.Text = "Printer Model = " & strPrinterModel
     End Sub
 
 #End Region

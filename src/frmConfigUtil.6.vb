@@ -886,6 +886,87 @@ Partial Public Class frmConfigUtil
 
     End Sub
 
+    ''' <summary>
+    ''' The USB path of GetLanguages, as GetMediaFilesViaUSB does it for the media files.
+    ''' </summary>
+    Public Sub GetLanguagesViaUSB()
+
+        If strUSBHandle <> Nothing Then
+
+            Dim bData As Byte() = System.Text.Encoding.ASCII.GetBytes(strPrintData)
+
+            usbConn.OpenUSBdevicehandle(strUSBHandle)
+            usbConn.OpenUSBdeviceWrite(bData, bData.Length)
+            usbConn.CloseUSBdevice()
+            Thread.Sleep(250)
+            usbConn.OpenUSBdeviceRead(strUSBHandle, 5000)
+
+            strPrintDataReceived = USBDataRead.Trim().Replace(vbNullChar, "")
+
+            If EndOfComm = True Then
+                'Stop all communications and processing data
+            ElseIf strPrintDataReceived.Contains("@PJL INFO LANGUAGEFILES") Then
+                Call DataParsingLanguage()
+            Else
+                ' Drains leftover output, then sends the request again.
+                Do Until strPrintDataReceived = Nothing
+                    usbConn.OpenUSBdeviceRead(strUSBHandle, 1000)
+                    strPrintDataReceived = USBDataRead.Trim().Replace(vbNullChar, "")
+                Loop
+
+                Call GetLanguagesViaUSB()
+                Exit Sub
+            End If
+
+            strPrintDataReceived = Nothing
+            strPrintData = Nothing
+            USBDataRead = Nothing
+
+        Else
+            MessageBox.Show("There is no USB Device Handle available.", Me.Text)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills the menu language list from the reply "@PJL INFO LANGUAGEFILES" CR LF followed by
+    ''' "file=language;" pieces, or by plain language names one a piece.
+    ''' </summary>
+    Public Sub DataParsingLanguage()
+
+        Try
+
+            If strPrintDataReceived.Contains("@PJL INFO LANGUAGEFILES") Then
+                strPrintDataReceived = strPrintDataReceived.Replace("@PJL INFO LANGUAGEFILES", "").Replace(vbCr, "").Replace(vbLf, ";").Replace(vbNullChar, "")
+            Else
+                WriteMessage("Error", "LanguageValuesFail: " & "(" & strPrintDataReceived & ")", "")
+                Throw New System.Exception("Failed to retrieve Language values.")
+            End If
+
+            ddlLanguageMenuLanguage.Items.Clear()
+
+            For Each strLanguage As String In strPrintDataReceived.Split(";"c)
+                If strLanguage.Trim <> "" Then
+                    ddlLanguageMenuLanguage.Items.Add(strLanguage.Substring(strLanguage.IndexOf("=") + 1).Trim)
+                End If
+            Next
+
+            If ddlLanguageMenuLanguage.Items.Count > 0 Then ddlLanguageMenuLanguage.SelectedIndex = 0
+
+            strPrintDataReceived = Nothing
+
+            WriteMessage("Informational", "Get Languages was Successful", "")
+
+        Catch ex As Exception
+
+            WriteMessage("Error", "DataParsingLanguageFunction: " & ex.Message & vbCrLf & "(" & strPrintDataReceived & ")", ex.StackTrace)
+
+            Throw ex
+
+        End Try
+
+    End Sub
+
 #End Region
 
 End Class

@@ -12,6 +12,14 @@ Partial Public Class frmConfigUtil
 
 #Region " Global Variable Declarations "
 
+    ' The values of the printer's settings, each named after its PJL variable; the controls
+    ' set them and the submits send them.
+    Dim strDefaultREWINDER As String
+    Dim strDefaultKEYPROMPT As String
+    Dim strDefaultGPIO As String
+    Dim strDefaultPAPERID As String
+    Dim strDefaultRIBBONID As String
+
 #End Region
 
 #Region " Basic Tab Items "
@@ -285,6 +293,24 @@ Partial Public Class frmConfigUtil
             MessageBox.Show("BasicPrintMediaRibbonIDSelection: " & ex.Message, Me.Text)
             WriteMessage("Error", "BasicPrintMediaRibbonIDSelection: " & ex.Message, ex.StackTrace)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A chosen media ID brings its own print media settings, so the auto pictures are offered
+    ''' for them; without one they are hidden.
+    ''' </summary>
+    Private Sub MediaAutoSettingsEnabled()
+        pbBasicPrintMediaAutoMediaType.Show()
+        pbBasicPrintMediaAutoPaperSensorType.Show()
+        pbBasicPrintMediaAutoRibbonType.Show()
+        pbBasicPrintMediaAutoRibbonMode.Show()
+    End Sub
+
+    Private Sub MediaAutoSettingsDisabled()
+        pbBasicPrintMediaAutoMediaType.Hide()
+        pbBasicPrintMediaAutoPaperSensorType.Hide()
+        pbBasicPrintMediaAutoRibbonType.Hide()
+        pbBasicPrintMediaAutoRibbonMode.Hide()
     End Sub
 
 #End Region

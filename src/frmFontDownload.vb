@@ -190,8 +190,7 @@ Public Class frmFontDownload
                 'Get font name from particular selected Font file
                 Dim myType As Type
                 Dim myObject As Object
-                myType = Type.GetTypeFromProgID("Shell.application")
-                myObject = Activator.CreateInstance(myType)
+                myObject = CreateObject("Shell.Application")
                 Dim f As Shell32.Folder = myObject.NameSpace(System.IO.Path.GetDirectoryName(txtSelectedFontFile.Text))
                 Dim f2 As Shell32.FolderItem = f.ParseName(System.IO.Path.GetFileName(txtSelectedFontFile.Text))
 

@@ -10,7 +10,7 @@ Public Class frmProductSelector
     ''' </summary>
     Dim blExitApp As Boolean = True
 
-    Private Sub frmProductFamily_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmProductFamily_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Application.ProductName
         Me.Icon = My.Resources.Icon_Company
 
@@ -33,7 +33,7 @@ Public Class frmProductSelector
     ''' Application.Exit would also close the configuration window just opened, so submit clears
     ''' blExitApp before closing.
     ''' </summary>
-    Private Sub frmProductFamily_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmProductFamily_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If blExitApp Then
             Application.Exit()
         Else
@@ -41,11 +41,11 @@ Public Class frmProductSelector
         End If
     End Sub
 
-    Private Sub frmProductFamily_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmProductFamily_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
     End Sub
 
@@ -54,7 +54,9 @@ Public Class frmProductSelector
     ''' dropped from the name, so "A.1" becomes "A1". Submit starts disabled and is never disabled
     ''' again here.
     ''' </summary>
-    Private Sub ProductModelSelection_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPerformanceH8308p.CheckedChanged
+    Private Sub ProductModelSelection_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPerformanceSTp1115.CheckedChanged, _
+            rbPerformanceSTp1115s.CheckedChanged, rbPerformanceSTp1120n.CheckedChanged, rbPerformanceSTp1125.CheckedChanged, _
+            rbPerformanceSTp1725.CheckedChanged, rbWorkstationSTw1110.CheckedChanged, rbPerformanceH8308p.CheckedChanged
         If Me.rbPerformanceSTp1115.Checked = True Then
             strProductModel = My.Resources.strPrt1ProductNameShort.Replace(".", "")
             Me.btnSubmitSelection.Enabled = True

@@ -1,0 +1,80 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms on one message-loop thread, as the program does, and lets a test wait
+''' for what that thread shows. An action that does not end in time (a message box, say) fails.
+''' </summary>
+Public Module Ui
+
+    Private ctlInvoker As Control
+    Private thdLoop As Thread
+
+    ''' <summary>
+    ''' Starts the thread's message loop, again when the program ended the last one.
+    ''' </summary>
+    Private Sub StartLoop()
+        If thdLoop IsNot Nothing AndAlso thdLoop.IsAlive Then Exit Sub
+        Dim ctl As Control = Nothing
+        Dim ready As New ManualResetEvent(False)
+        thdLoop = New Thread(Sub()
+                                ctl = New Control
+                                ctl.CreateControl()
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        thdLoop.IsBackground = True
+        thdLoop.SetApartmentState(ApartmentState.STA)
+        thdLoop.Start()
+        ready.WaitOne()
+        ctlInvoker = ctl
+    End Sub
+
+    ''' <summary>
+    ''' True once the program has ended the message loop, as Application.Exit does.
+    ''' </summary>
+    Public Function LoopEnded() As Boolean
+        Return thdLoop.Join(10000)
+    End Function
+
+    Public Function Run(Of T)(ByVal fn As Func(Of T), Optional ByVal intTimeOut As Integer = 30000) As T
+        StartLoop()
+        Dim ar As IAsyncResult = ctlInvoker.BeginInvoke(fn)
+        Assert.True(ar.AsyncWaitHandle.WaitOne(intTimeOut), "The program did not finish in time; is a message box open?")
+        Return CType(ctlInvoker.EndInvoke(ar), T)
+    End Function
+
+    Public Sub Run(ByVal action As Action)
+        Run(Function()
+                action()
+                Return True
+            End Function)
+    End Sub
+
+    ''' <summary>
+    ''' Waits until the condition holds on the program's thread.
+    ''' </summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal intTimeOut As Integer = 20000)
+        Dim dtEnd As Date = Now.AddMilliseconds(intTimeOut)
+        Do Until Run(condition)
+            Assert.True(Now < dtEnd, "Timed out waiting for the program.")
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Waits for an open, visible form of the given type and returns it.
+    ''' </summary>
+    Public Function WaitForForm(Of TForm As Form)() As TForm
+        Dim frm As TForm = Nothing
+        WaitFor(Function()
+                    frm = Application.OpenForms.OfType(Of TForm)().FirstOrDefault(Function(f) f.Visible)
+                    Return frm IsNot Nothing
+                End Function)
+        Return frm
+    End Function
+
+    Public Function Find(Of TControl As Control)(ByVal frm As Form, ByVal strName As String) As TControl
+        Return CType(frm.Controls.Find(strName, True)(0), TControl)
+    End Function
+
+End Module
