@@ -65,6 +65,8 @@ Partial Public Class frmConfigUtil
             ' Closing is allowed until a job that must not be interrupted clears this.
             CanCancel = True
 
+            ShowPage(PanelDashBoard)
+
             WriteMessage("Informational", My.Resources.Resources.strAppName & " Started", "")
 
         Catch ex As Exception

@@ -5,14 +5,8 @@ Public Class StartTests
 
     <Fact>
     Public Sub ChoosingAModelAndSubmittingOpensTheMainWindow()
-        Ui.Run(Sub() Call New splscrSTsplash().Show())
-        Dim frmSelector As frmProductSelector = Ui.WaitForForm(Of frmProductSelector)()
-
-        Ui.Run(Sub()
-                   Ui.Find(Of RadioButton)(frmSelector, "rbPerformanceSTp1120n").Checked = True
-                   Ui.Find(Of Button)(frmSelector, "btnSubmitSelection").PerformClick()
-               End Sub)
-        Dim frmMain As frmConfigUtil = Ui.WaitForForm(Of frmConfigUtil)()
+        Dim frmMain As frmConfigUtil = Ui.OpenMainWindow()
+        Dim frmSelector As frmProductSelector = Ui.Run(Function() Application.OpenForms.OfType(Of frmProductSelector)().FirstOrDefault())
 
         Ui.Run(Sub()
                    Assert.Equal(Application.ProductName, frmMain.Text)
@@ -20,7 +14,7 @@ Public Class StartTests
                    Assert.Equal(1, frmMain.ds.WirelessCells.Rows.Count)
                    Assert.Equal(1, frmMain.ds.USBPrinters.Rows.Count)
                    Assert.Equal("p1120n", frmMain.strSelectedPrinterModel)
-                   Assert.False(frmSelector.Visible)
+                   Assert.Null(frmSelector)
                    frmMain.Close()
                End Sub)
 

@@ -1,5 +1,8 @@
 Imports System.Threading
 
+' The program's forms live on one thread, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs the program's forms on one message-loop thread, as the program does, and lets a test wait
 ''' for what that thread shows. An action that does not end in time (a message box, say) fails.
@@ -71,6 +74,21 @@ Public Module Ui
                     Return frm IsNot Nothing
                 End Function)
         Return frm
+    End Function
+
+    ''' <summary>
+    ''' The main window, opened as a user opens it: splash, product selector, a model, Submit.
+    ''' </summary>
+    Public Function OpenMainWindow() As frmConfigUtil
+        Dim frmMain As frmConfigUtil = Run(Function() Application.OpenForms.OfType(Of frmConfigUtil)().FirstOrDefault(Function(f) f.Visible))
+        If frmMain IsNot Nothing Then Return frmMain
+        Run(Sub() Call New splscrSTsplash().Show())
+        Dim frmSelector As frmProductSelector = WaitForForm(Of frmProductSelector)()
+        Run(Sub()
+                Find(Of RadioButton)(frmSelector, "rbPerformanceSTp1120n").Checked = True
+                Find(Of Button)(frmSelector, "btnSubmitSelection").PerformClick()
+            End Sub)
+        Return WaitForForm(Of frmConfigUtil)()
     End Function
 
     Public Function Find(Of TControl As Control)(ByVal frm As Form, ByVal strName As String) As TControl
