@@ -2,12 +2,343 @@ Imports System.ComponentModel
 Imports System.Net.Sockets
 Imports System.IO.Ports
 Imports System.Security.Cryptography
+Imports System.Threading
 
 
 Partial Public Class frmConfigUtil
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
+
+#End Region
+
+#Region " Printer Communication "
+
+    ''' <summary>
+    ''' Frames the commands; each query is a job that asks for one category of values.
+    ''' </summary>
+    Private Sub SetPrinterCommands()
+        strPrintDataBegin = strUEL & "@PJL JOB" & vbCrLf
+        strPrintDataEnd = "@PJL EOJ" & vbCrLf & strUEL
+        strPrintDataBeginPJL = strUEL & "@PJL" & vbCrLf
+        strPrintDataEndPJL = strUEL
+        strControlModeON = strPrintDataBeginPJL & "@PJL SET CONTROLMODE=ON" & vbCrLf & strPrintDataEndPJL
+        strControlModeOFF = strPrintDataBeginPJL & "@PJL SET CONTROLMODE=OFF" & vbCrLf & strPrintDataEndPJL
+
+        strGetDateTime = PJLInfoQuery("DATETIME")
+        strGetStatInfo = PJLInfoQuery("SYSTEMINFO")
+        strGetModelInfo = PJLInfoQuery("MODELINFO")
+        strGetStatSystem = PJLInfoQuery("STATUS")
+        strGetStatSensors = PJLInfoQuery("SENSORS")
+        strGetLanguages = PJLInfoQuery("LANGUAGEFILES")
+        strGetMediaFiles = PJLInfoQuery("MEDIAFILES")
+        strGetNetCommInfo = PJLInfoQuery("NETWORK")
+        strGetSerCommInfo = PJLInfoQuery("SERIAL")
+        strGetStatCInfo = PJLInfoQuery("CONFIG")
+        strGetFontInfo = PJLInfoQuery("FONTS")
+        strGetSymSetInfo = PJLInfoQuery("SYMSETS")
+        strGetServiceInfo = PJLInfoQuery("SERVICE")
+        strGetPrinterValues = PJLInfoQuery("VARIABLES")
+        strGetGPIOValues = PJLInfoQuery("GPIO")
+    End Sub
+
+    ''' <summary>
+    ''' Sends strData over the connection in use and, when blReply is True, returns what the
+    ''' printer answers.
+    ''' </summary>
+    Private Function PrinterExchange(ByVal strData As String, Optional ByVal blReply As Boolean = True) As String
+        Dim bData As Byte() = System.Text.Encoding.ASCII.GetBytes(strData)
+
+        Select Case lblConnectivityResult.Text
+            Case "TCP/IP"
+                Using tcpPrinter As New TcpClient
+                    tcpPrinter.SendTimeout = 2000
+                    tcpPrinter.ReceiveTimeout = 5000
+                    tcpPrinter.Connect(System.Net.IPAddress.Parse(TCPIPAddress), 9100)
+
+                    Dim netStream As NetworkStream = tcpPrinter.GetStream()
+                    netStream.Write(bData, 0, bData.Length)
+                    If Not blReply Then Return ""
+
+                    Thread.Sleep(250)
+                    Dim bytesToReceive(tcpPrinter.ReceiveBufferSize) As Byte
+                    Dim intReceived As Integer = netStream.Read(bytesToReceive, 0, tcpPrinter.ReceiveBufferSize)
+                    Return System.Text.Encoding.ASCII.GetString(bytesToReceive, 0, intReceived)
+                End Using
+
+            Case "USB"
+                usbConn.OpenUSBdevicehandle(strUSBHandle)
+                usbConn.OpenUSBdeviceWrite(bData, bData.Length)
+                usbConn.CloseUSBdevice()
+                If Not blReply Then Return ""
+
+                Thread.Sleep(250)
+                USBDataRead = Nothing
+                usbConn.OpenUSBdeviceRead(strUSBHandle, 5000)
+                Return USBDataRead & ""
+
+            Case Else
+                Throw New System.Exception("We are sorry, but there is no Connectivity Option Selected.")
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Sends each query in turn (intGetPrinterValuesPass) and places the values of its answer. A
+    ''' query whose answer lacks its "@PJL INFO" heading is sent again, three times at the most
+    ''' (intGetPrinterValuesRetry).
+    ''' </summary>
+    Private Sub ReadPrinterValues(ByVal ParamArray strQueries() As String)
+        intGetPrinterValuesPass = 0
+        Do While intGetPrinterValuesPass < strQueries.Length
+            strGetValueType = strQueries(intGetPrinterValuesPass).Split(New String() {"@PJL INFO "}, StringSplitOptions.None)(1).Split(CChar(vbCr))(0)
+            intGetPrinterValuesRetry = 0
+            Do
+                strGetPrinterValuesDataReceived = PrinterExchange(strQueries(intGetPrinterValuesPass))
+                strGetPrintValuesRedo = Not strGetPrinterValuesDataReceived.Contains("@PJL INFO " & strGetValueType)
+                intGetPrinterValuesRetry += 1
+            Loop While strGetPrintValuesRedo And intGetPrinterValuesRetry < 3
+
+            If strGetPrintValuesRedo Then
+                WriteMessage("Error", "PrinterValuesFail: " & "(" & strGetPrinterValuesDataReceived & ")", "")
+                Throw New System.Exception("Failed to retrieve " & strGetValueType & " values.")
+            End If
+
+            DataParsingPrinterValues(strGetPrinterValuesDataReceived)
+            intGetPrinterValuesPass += 1
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Reads every value of the printer into the window: its model, settings and status, its
+    ''' media files and its languages.
+    ''' </summary>
+    Private Sub GetPrinterValues()
+        ReadPrinterValues(strGetModelInfo, strGetStatInfo, strGetStatSystem, strGetDateTime, strGetStatSensors, strGetStatCInfo, _
+                          strGetNetCommInfo, strGetSerCommInfo, strGetFontInfo, strGetSymSetInfo, strGetServiceInfo, strGetGPIOValues, strGetPrinterValues)
+        GetMediaFiles()
+        GetLanguages()
+        WriteMessage("Informational", "Get Printer Values was Successful", "")
+    End Sub
+
+    ''' <summary>
+    ''' Parses an answer of NAME=value; pairs as frmConnectNetwork.DataParsing does, and places each
+    ''' value. The handlers stay quiet meanwhile, so placing a value writes nothing back.
+    ''' </summary>
+    Private Sub DataParsingPrinterValues(ByVal strData As String)
+        Dim intUnitsOfMeasureEnabledWas As Integer = intUnitsOfMeasureEnabled
+        intUnitsOfMeasureEnabled = 0
+
+        Try
+            strData = strData.Replace("@PJL INFO " & strGetValueType, "")
+            strData = strData.Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "")
+
+            Do Until strData = ""
+                Dim strPiece As String = strData.Substring(0, strData.IndexOf(";"))
+                If strPiece.Contains("=") Then
+                    Dim strName As String = strPiece.Substring(0, strPiece.IndexOf("=")).Trim
+                    Dim strValue As String = strPiece.Substring(strPiece.IndexOf("=") + 1).Trim
+                    If strGetValueType = "MODELINFO" Then
+                        ModelInfoValuePlacement(strName, strValue)
+                    Else
+                        PrinterValuePlacement(strName, strValue)
+                    End If
+                End If
+                strData = strData.Remove(0, strData.IndexOf(";") + 1)
+            Loop
+        Finally
+            intUnitsOfMeasureEnabled = intUnitsOfMeasureEnabledWas
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Puts one value of the printer where the window shows it, and into its strDefault value.
+    ''' </summary>
+    Private Sub PrinterValuePlacement(ByVal strDataVariable As String, ByVal strDataValue As String)
+        Select Case strDataVariable
+            ' Dashboard
+            Case "PRINTERMODEL" : lblDashBoardInfoPrinterModelData.Text = strDataValue
+            Case "PRINTERSERIALNUM" : lblDashBoardInfoSerialNumberData.Text = strDataValue
+            Case "PRINTHEADMODEL" : lblDashBoardInfoPrintheadModelData.Text = strDataValue
+            Case "PRINTHEADSERIALNUM" : lblDashBoardInfoPrintheadSerialNumberData.Text = strDataValue
+            Case "FIRMWAREVERSION" : lblDashBoardInfoFirmwareVersionData.Text = strDataValue
+            Case "SOFTWAREVERSION" : lblDashBoardInfoSoftwareVersionData.Text = strDataValue
+            Case "BOOTVERSION" : lblDashBoardInfoBootVersionData.Text = strDataValue
+            Case "RIBVERSION" : lblDashBoardInfoRIBVersionData.Text = strDataValue
+            Case "RAMSIZE" : lblDashBoardInfoRAMSizeData.Text = strDataValue
+            Case "FLASHSIZE" : lblDashBoardInfoFlashSizeData.Text = strDataValue
+            Case "SECURITYKEY" : lblDashBoardInfoSecurityKey.Text = strDataValue
+            Case "OPTIONS" : lblDashBoardInfoDetectedOptions.Text = strDataValue
+            Case "DATETIME" : lblDashBoardInfoPrintersDateTimeData.Text = strDataValue
+            Case "STATUS" : lblDashBoardSystemStatusData.Text = strDataValue
+            Case "ERROR" : lblDashBoardSystemErrorData.Text = strDataValue
+            Case "WARNING" : lblDashBoardSystemWarningData.Text = strDataValue
+            Case "PAPERLEVEL" : lblDashBoardSystemPaperLevelData.Text = strDataValue
+            Case "RIBBONLEVEL" : lblDashBoardSystemRibbonLevelData.Text = strDataValue
+            Case "ODOMETER" : lblDashBoardSystemOdometerData.Text = strDataValue
+            Case "PRINTHEADODOMETER" : lblDashBoardSystemPrintheadOdometerData.Text = strDataValue
+
+            ' Settings
+            Case "REWINDER"
+                strDefaultREWINDER = strDataValue
+                chkBasicPrinterRewinder.Checked = strDataValue <> "OFF"
+                ckbAdvPrinterOptionsRewinder.Checked = strDataValue <> "OFF"
+                For i As Integer = 0 To ddlBasicPrinterRewindMethod.Items.Count - 1
+                    If ddlBasicPrinterRewindMethod.Items(i).ToString.Replace(" ", "").ToUpper = strDataValue Then
+                        ddlBasicPrinterRewindMethod.SelectedIndex = i
+                        ddlAdvPrinterOptionsRewindMethod.SelectedIndex = i
+                    End If
+                Next
+            Case "KEYPROMPT"
+                strDefaultKEYPROMPT = strDataValue
+                chkBasicPrinterPromptMode.Checked = strDataValue = "ON"
+                ckbAdvPrinterPresentationPromptMode.Checked = strDataValue = "ON"
+            Case "GPIO"
+                strDefaultGPIO = strDataValue
+                chkBasicPrinterApplicatorMode.Checked = strDataValue <> "OFF"
+                ckbAdvPrinterOptions2Applicator.Checked = strDataValue <> "OFF"
+            Case "PAPERID"
+                strDefaultPAPERID = strDataValue
+                If ddlBasicMediaPaperID.Items.Contains(strDataValue) Then ddlBasicMediaPaperID.SelectedItem = strDataValue
+            Case "RIBBONID"
+                strDefaultRIBBONID = strDataValue
+                If ddlBasicMediaRibbonID.Items.Contains(strDataValue) Then ddlBasicMediaRibbonID.SelectedItem = strDataValue
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' The settings that Send To Printer sends, by their PJL names.
+    ''' </summary>
+    Private Function PrinterSettings() As Dictionary(Of String, String)
+        Return New Dictionary(Of String, String) From {
+            {"REWINDER", strDefaultREWINDER},
+            {"KEYPROMPT", strDefaultKEYPROMPT},
+            {"GPIO", strDefaultGPIO},
+            {"PAPERID", strDefaultPAPERID},
+            {"RIBBONID", strDefaultRIBBONID}}
+    End Function
+
+    ''' <summary>
+    ''' Connects to the printer that the Connectivity menu chose and reads its values, or
+    ''' disconnects from it.
+    ''' </summary>
+    Private Sub btnConnectivity_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConnectivity.Click
+        Try
+            CanCancel = False
+
+            If strConnectionStatus = "Connected" Then
+                strConnectionStatus = "Disconnected"
+                blConnected = False
+                WriteMessage("Informational", lblConnectivityResult.Text & " Connectivity Ended" & If(blExitButtonInvoked, " on Exit", ""), "")
+            Else
+                ' A printer that does not answer with its system information is not connected.
+                If Not PrinterExchange(strGetStatInfo).Contains("@PJL INFO SYSTEMINFO") Then
+                    Throw New System.Exception("The printer did not answer.")
+                End If
+
+                strConnectionStatus = "Connected"
+                blConnected = True
+                GetPrinterValues()
+                lblLastUpdateResult.Text = Now.ToString
+                WriteMessage("Informational", lblConnectivityResult.Text & " Connectivity Started", "")
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("Connectivity: We are sorry, but we were unable to connect to the printer. " & ex.Message, Me.Text)
+            WriteMessage("Error", "Connectivity: " & ex.Message, ex.StackTrace)
+        Finally
+            CanCancel = True
+        End Try
+
+        lblConnectionStatus.Text = strConnectionStatus
+        btnConnectivity.Text = If(blConnected, "Disconnect", "Connect")
+        btnConnectivity.BackColor = If(blConnected, Color.Red, Color.LimeGreen)
+        blExitButtonInvoked = False
+    End Sub
+
+    Private Sub tsmiConnectivityTCPIP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiConnectivityTCPIP.Click
+        Try
+            If strConnectionStatus = "Connected" Then btnConnectivity.PerformClick()
+            ' Not modal: the dialog disposes itself as it closes, which ends no modal loop under Mono.
+            Dim frmNetwork As New frmConnectNetwork
+            frmNetwork.Show(Me)
+        Catch ex As Exception
+            MessageBox.Show("ConnectivityTCPIP: " & ex.Message, Me.Text)
+            WriteMessage("Error", "ConnectivityTCPIP: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub tsmiFileGetPrinterValues_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileGetPrinterValues.Click
+        Try
+            CanCancel = False
+            GetPrinterValues()
+            lblLastUpdateResult.Text = Now.ToString
+        Catch ex As Exception
+            MessageBox.Show("GetPrinterValues: " & ex.Message, Me.Text)
+            WriteMessage("Error", "GetPrinterValues: " & ex.Message, ex.StackTrace)
+        Finally
+            CanCancel = True
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sends the settings as @PJL SET lines in one job.
+    ''' </summary>
+    Private Sub tsmiSendToPrinter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiSendToPrinter.Click
+        Try
+            strPrintData = strPrintDataBegin
+            For Each kvSetting As KeyValuePair(Of String, String) In PrinterSettings()
+                If kvSetting.Value IsNot Nothing Then strPrintData &= "@PJL SET " & kvSetting.Key & "=" & kvSetting.Value & vbCrLf
+            Next
+            strPrintData &= strPrintDataEnd
+
+            PrinterExchange(strPrintData, False)
+            strPrintData = Nothing
+
+            WriteMessage("Informational", "Send To Printer was Successful", "")
+        Catch ex As Exception
+            MessageBox.Show("SendToPrinter: " & ex.Message, Me.Text)
+            WriteMessage("Error", "SendToPrinter: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Dashboard "
+
+    Private Sub btnDashboardUpdateStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDashboardUpdateStatus.Click
+        Try
+            ReadPrinterValues(strGetStatInfo, strGetStatSystem, strGetDateTime)
+            lblLastUpdateResult.Text = Now.ToString
+        Catch ex As Exception
+            MessageBox.Show("DashboardUpdateStatus: " & ex.Message, Me.Text)
+            WriteMessage("Error", "DashboardUpdateStatus: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub btnDashboardFormFeed_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDashboardFormFeed.Click
+        SendPrinterCommand("FormFeed", "@PJL FORMFEED")
+    End Sub
+
+    Private Sub btnDashboardRebootPrinter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDashboardRebootPrinter.Click
+        SendPrinterCommand("RebootPrinter", "@PJL REBOOT")
+    End Sub
+
+    Private Sub btnDashboardInfo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDashboardInfo.Click
+        ShowPage(scpInfo, PanelInfoPrinterInfo)
+    End Sub
+
+    ''' <summary>
+    ''' Sends one command line as a job of its own.
+    ''' </summary>
+    Private Sub SendPrinterCommand(ByVal strName As String, ByVal strCommand As String)
+        Try
+            PrinterExchange(strPrintDataBegin & strCommand & vbCrLf & strPrintDataEnd, False)
+            WriteMessage("Informational", strName & " was Sent", "")
+        Catch ex As Exception
+            MessageBox.Show(strName & ": " & ex.Message, Me.Text)
+            WriteMessage("Error", strName & ": " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
 
 #End Region
 

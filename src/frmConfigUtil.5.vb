@@ -15,6 +15,7 @@ Partial Public Class frmConfigUtil
         Try
             Me.Text = Application.ProductName
             ds = New dsSTPrinter
+            SetPrinterCommands()
             dirMyDocAppPath = New IO.DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Resources.Resources.strAppName)
 
             Me.Icon = My.Resources.Resources.Icon_Company

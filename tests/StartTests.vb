@@ -5,7 +5,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub ChoosingAModelAndSubmittingOpensTheMainWindow()
-        Dim frmMain As frmConfigUtil = Ui.OpenMainWindow()
+        Dim frmMain As frmConfigUtil = Ui.OpenMainWindow(True)
         Dim frmSelector As frmProductSelector = Ui.Run(Function() Application.OpenForms.OfType(Of frmProductSelector)().FirstOrDefault())
 
         Ui.Run(Sub()

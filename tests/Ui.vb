@@ -46,6 +46,14 @@ Public Module Ui
         Return CType(ctlInvoker.EndInvoke(ar), T)
     End Function
 
+    ''' <summary>
+    ''' Starts an action that opens a modal dialog, without waiting for it.
+    ''' </summary>
+    Public Sub Post(ByVal action As Action)
+        StartLoop()
+        ctlInvoker.BeginInvoke(action)
+    End Sub
+
     Public Sub Run(ByVal action As Action)
         Run(Function()
                 action()
@@ -79,9 +87,13 @@ Public Module Ui
     ''' <summary>
     ''' The main window, opened as a user opens it: splash, product selector, a model, Submit.
     ''' </summary>
-    Public Function OpenMainWindow() As frmConfigUtil
+    Public Function OpenMainWindow(Optional ByVal blNewStart As Boolean = False) As frmConfigUtil
         Dim frmMain As frmConfigUtil = Run(Function() Application.OpenForms.OfType(Of frmConfigUtil)().FirstOrDefault(Function(f) f.Visible))
-        If frmMain IsNot Nothing Then Return frmMain
+        If frmMain IsNot Nothing AndAlso Not blNewStart Then Return frmMain
+        If frmMain IsNot Nothing Then
+            Run(Sub() frmMain.Close())
+            Assert.True(LoopEnded())
+        End If
         Run(Sub() Call New splscrSTsplash().Show())
         Dim frmSelector As frmProductSelector = WaitForForm(Of frmProductSelector)()
         Run(Sub()
@@ -89,6 +101,20 @@ Public Module Ui
                 Find(Of Button)(frmSelector, "btnSubmitSelection").PerformClick()
             End Sub)
         Return WaitForForm(Of frmConfigUtil)()
+    End Function
+
+    Public Function MenuItem(ByVal frm As Form, ByVal strName As String) As ToolStripItem
+        Return MenuItem(frm.MainMenuStrip.Items, strName)
+    End Function
+
+    Private Function MenuItem(ByVal items As ToolStripItemCollection, ByVal strName As String) As ToolStripItem
+        For Each item As ToolStripItem In items
+            If item.Name = strName Then Return item
+            Dim menu As ToolStripMenuItem = TryCast(item, ToolStripMenuItem)
+            Dim found As ToolStripItem = If(menu Is Nothing, Nothing, MenuItem(menu.DropDownItems, strName))
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
     End Function
 
     Public Function Find(Of TControl As Control)(ByVal frm As Form, ByVal strName As String) As TControl

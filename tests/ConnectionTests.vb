@@ -1,0 +1,129 @@
+Imports System.IO
+
+''' <summary>
+''' TCP/IP connection, reading and sending the printer's values, and the dashboard, against the
+''' stand-in printer.
+''' </summary>
+Public Class ConnectionTests
+    Implements IClassFixture(Of PrinterStandIn)
+
+    Private ReadOnly printer As PrinterStandIn
+
+    Public Sub New(ByVal printer As PrinterStandIn)
+        Me.printer = printer
+    End Sub
+
+    ''' <summary>
+    ''' Connectivity > TCP/IP: opens the network dialog and returns it.
+    ''' </summary>
+    Private Shared Function OpenNetworkDialog(ByVal frm As frmConfigUtil) As frmConnectNetwork
+        Ui.Post(Sub() Ui.MenuItem(frm, "tsmiConnectivityTCPIP").PerformClick())
+        Return Ui.WaitForForm(Of frmConnectNetwork)()
+    End Function
+
+    ''' <summary>
+    ''' Tests the address in the dialog as its Test button does; returns the dialog's answer.
+    ''' </summary>
+    Private Shared Function TestAddress(ByVal dlg As frmConnectNetwork, ByVal strIP As String) As String
+        Return Ui.Run(Function()
+                          Ui.Find(Of TextBox)(dlg, "txtIPAddress").Text = strIP
+                          Ui.Find(Of Button)(dlg, "btnSendData").PerformClick()
+                          Return Ui.Find(Of Label)(dlg, "lblTCPIPReturnedData").Text
+                      End Function)
+    End Function
+
+    ''' <summary>
+    ''' The main window, connected over TCP/IP to the stand-in.
+    ''' </summary>
+    Private Shared Function Connected() As frmConfigUtil
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        If Ui.Run(Function() Ui.Find(Of Label)(frm, "lblConnectionStatus").Text = "Connected") Then Return frm
+        Dim dlg As frmConnectNetwork = OpenNetworkDialog(frm)
+        TestAddress(dlg, "127.0.0.1")
+        Ui.Run(Sub() Ui.Find(Of Button)(dlg, "btnUpdate").PerformClick())
+        Ui.Run(Sub() Ui.Find(Of Button)(frm, "btnConnectivity").PerformClick())
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub ScanTestConnectAndDisconnect()
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Dim dlg As frmConnectNetwork = OpenNetworkDialog(frm)
+        Dim lbScanned As ListBox = Nothing
+        Ui.Run(Sub()
+                   Ui.Find(Of TextBox)(dlg, "txtStartScanIP").Text = "127.0.0.1"
+                   Ui.Find(Of TextBox)(dlg, "txtEndScanIP").Text = "127.0.0.5"
+                   Ui.Find(Of Button)(dlg, "btnStartIPScan").PerformClick()
+                   lbScanned = Ui.Find(Of ListBox)(dlg, "lbScannedIPs")
+               End Sub)
+        Ui.WaitFor(Function() lbScanned.Items.Contains("Scan completed"))
+        Assert.Equal(New Object() {"Scan started", "127.0.0.1", "Scan completed"}, Ui.Run(Function() lbScanned.Items.Cast(Of Object).ToArray()))
+
+        Assert.Contains("Printer Model = p1115", TestAddress(dlg, "127.0.0.1"))
+        Ui.Run(Sub() Ui.Find(Of Button)(dlg, "btnUpdate").PerformClick())
+        Ui.Run(Sub()
+                   Assert.Equal("TCP/IP", Ui.Find(Of Label)(frm, "lblConnectivityResult").Text)
+                   Assert.Equal("127.0.0.1", frm.TCPIPAddress)
+                   Ui.Find(Of Button)(frm, "btnConnectivity").PerformClick()
+                   Assert.Equal("Connected", Ui.Find(Of Label)(frm, "lblConnectionStatus").Text)
+                   Assert.Equal("p1115", Ui.Find(Of Label)(frm, "lblDashBoardInfoPrinterModelData").Text)
+                   Assert.Equal("PW0000115", Ui.Find(Of Label)(frm, "lblDashBoardInfoSerialNumberData").Text)
+                   Assert.Equal("Ready", Ui.Find(Of Label)(frm, "lblDashBoardSystemStatusData").Text)
+
+                   Ui.Find(Of Button)(frm, "btnConnectivity").PerformClick()
+                   Assert.Equal("Disconnected", Ui.Find(Of Label)(frm, "lblConnectionStatus").Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TestingAnAddressWithoutAPrinterGivesTheError()
+        Dim dlg As frmConnectNetwork = OpenNetworkDialog(Ui.OpenMainWindow())
+        Assert.Contains("refused", TestAddress(dlg, "127.0.0.2"))
+        Ui.Run(Sub()
+                   Assert.False(Ui.Find(Of Button)(dlg, "btnUpdate").Enabled)
+                   Ui.Find(Of Button)(dlg, "btnCancel").PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GetPrinterValuesShowsAValueChangedOnThePrinter()
+        Dim frm As frmConfigUtil = Connected()
+        printer.SetValue("KEYPROMPT", "ON")
+        Ui.Run(Sub()
+                   Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
+                   Assert.True(Ui.Find(Of CheckBox)(frm, "chkBasicPrinterPromptMode").Checked)
+                   Assert.True(Ui.Find(Of CheckBox)(frm, "ckbAdvPrinterPresentationPromptMode").Checked)
+               End Sub)
+        printer.SetValue("KEYPROMPT", "OFF")
+    End Sub
+
+    <Fact>
+    Public Sub SendToPrinterSetsTheWindowsValueOnThePrinter()
+        Dim frm As frmConfigUtil = Connected()
+        Ui.Run(Sub()
+                   Ui.Find(Of Button)(frm, "btnBasic").PerformClick()
+                   Dim chkRewinder As CheckBox = Ui.Find(Of CheckBox)(frm, "chkBasicPrinterRewinder")
+                   chkRewinder.Checked = False
+                   chkRewinder.Checked = True
+                   Ui.Find(Of Button)(frm, "btnBasicPrinterSubmit").PerformClick()
+               End Sub)
+        Assert.Contains("REWINDER=AUTOWIND;", printer.Query("VARIABLES"))
+    End Sub
+
+    <Fact>
+    Public Sub DashboardUpdatesStatusFeedsAndOpensInfo()
+        Dim frm As frmConfigUtil = Connected()
+        printer.SetValue("STATUS", "Paper Out")
+        Ui.Run(Sub()
+                   Ui.Find(Of Button)(frm, "btnHome").PerformClick()
+                   Ui.Find(Of Button)(frm, "btnDashboardUpdateStatus").PerformClick()
+                   Assert.Equal("Paper Out", Ui.Find(Of Label)(frm, "lblDashBoardSystemStatusData").Text)
+                   Ui.Find(Of Button)(frm, "btnDashboardFormFeed").PerformClick()
+                   Ui.Find(Of Button)(frm, "btnDashboardInfo").PerformClick()
+                   Assert.True(Ui.Find(Of Control)(frm, "scpInfo").Visible)
+               End Sub)
+        printer.SetValue("STATUS", "Ready")
+        Ui.WaitFor(Function() Directory.GetFiles(printer.strJobs).Any(Function(f) File.ReadAllText(f).Contains("@PJL FORMFEED")))
+    End Sub
+
+End Class
