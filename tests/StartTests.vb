@@ -19,7 +19,7 @@ Public Class StartTests
                End Sub)
 
         ' Closing the main window ends the program.
-        Assert.True(Ui.LoopEnded())
+        Assert.True(Ui.ProgramEnded())
     End Sub
 
 End Class

@@ -33,10 +33,18 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' True once the program has ended the message loop, as Application.Exit does.
+    ''' True once the program has ended: its forms are closed and, where Mono lets the loop end,
+    ''' the message loop has ended too.
     ''' </summary>
-    Public Function LoopEnded() As Boolean
-        Return thdLoop.Join(10000)
+    Public Function ProgramEnded() As Boolean
+        Dim dtEnd As Date = Now.AddSeconds(10)
+        Do
+            If Not thdLoop.IsAlive Then Return True
+            Dim ar As IAsyncResult = ctlInvoker.BeginInvoke(New Func(Of Boolean)(Function() Application.OpenForms.Count = 0))
+            If ar.AsyncWaitHandle.WaitOne(1000) AndAlso CBool(ctlInvoker.EndInvoke(ar)) Then Return True
+            Thread.Sleep(200)
+        Loop While Now < dtEnd
+        Return False
     End Function
 
     Public Function Run(Of T)(ByVal fn As Func(Of T), Optional ByVal intTimeOut As Integer = 30000) As T
@@ -92,7 +100,7 @@ Public Module Ui
         If frmMain IsNot Nothing AndAlso Not blNewStart Then Return frmMain
         If frmMain IsNot Nothing Then
             Run(Sub() frmMain.Close())
-            Assert.True(LoopEnded())
+            Assert.True(ProgramEnded())
         End If
         Run(Sub() Call New splscrSTsplash().Show())
         Dim frmSelector As frmProductSelector = WaitForForm(Of frmProductSelector)()
