@@ -3,6 +3,7 @@ Imports System.Net.Sockets
 Imports System.IO.Ports
 Imports System.Security.Cryptography
 Imports System.Threading
+Imports System.Management
 
 
 Partial Public Class frmConfigUtil
@@ -265,6 +266,88 @@ Partial Public Class frmConfigUtil
             MessageBox.Show("ConnectivityTCPIP: " & ex.Message, Me.Text)
             WriteMessage("Error", "ConnectivityTCPIP: " & ex.Message, ex.StackTrace)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the USB printers of this program's models into ds.USBPrinters and connects to the
+    ''' one found, or to the one the user picks when there are several.
+    ''' </summary>
+    Private Sub tsmiConnectivityUSB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiConnectivityUSB.Click
+        Try
+            If strConnectionStatus = "Connected" Then btnConnectivity.PerformClick()
+
+            usbConn = New USBConnection
+            Dim strVIDPIDs() As String = {My.Resources.strPrt1VIDPID, My.Resources.strPrt2VIDPID, My.Resources.strPrt3VIDPID, My.Resources.strPrt4VIDPID, _
+                                          My.Resources.strPrt5VIDPID, My.Resources.strPrt6VIDPID, My.Resources.strPrt7VIDPID}
+            Dim DevInfoSet As IntPtr = USBConnection.SetupDiGetClassDevs(New Guid(USBConnection.GUID_DEVINTERFACE_USB_DEVICE_STRING), IntPtr.Zero, IntPtr.Zero, USBConnection.DIGCF_PRESENT Or USBConnection.DIGCF_DEVICEINTERFACE)
+            Dim arrDevicePaths As ArrayList = usbConn.GetConnectedUSBDevices()
+
+            ds.USBPrinters.Clear()
+            For i As Integer = 0 To arrDevicePaths.Count - 1
+                Dim strDevicePath As String = arrDevicePaths(i)
+                If strVIDPIDs.Any(Function(v) strDevicePath.ToLower.Contains(v.ToLower)) Then
+                    Dim rowPrinter As DataRow = ds.USBPrinters.NewRow
+                    rowPrinter("PrinterName") = usbConn.GetDeviceNames(DevInfoSet, i)
+                    rowPrinter("PrtUSBHandle") = strDevicePath
+                    ds.USBPrinters.Rows.Add(rowPrinter)
+                End If
+            Next
+            USBConnection.SetupDiDestroyDeviceInfoList(DevInfoSet)
+
+            Select Case ds.USBPrinters.Rows.Count
+                Case 0
+                    MessageBox.Show("We are sorry, but no " & My.Resources.strProductModelSeries & " printer is connected by USB.", Me.Text)
+                    Exit Sub
+                Case 1
+                    strUSBSelectedPrinterName = ds.USBPrinters.Rows(0)("PrtUSBHandle")
+                Case Else
+                    Dim frmSelect As New frmUSBSelectPrt
+                    frmSelect.ShowDialog(Me)
+                    If strUSBSelectedPrinterName = "" Then Exit Sub
+            End Select
+
+            strUSBHandle = strUSBSelectedPrinterName
+            lblConnectivityResult.Text = "USB"
+            tsmiConnectivityUSB.Checked = True
+            tsmiConnectivityTCPIP.Checked = False
+            sstlConnectivity.Text = "Connectivity = USB"
+            WriteMessage("Informational", "USB Connectivity Selected", "")
+
+            WatchUSBPrinterRemoval()
+        Catch ex As Exception
+            MessageBox.Show("ConnectivityUSB: " & ex.Message, Me.Text)
+            WriteMessage("Error", "ConnectivityUSB: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub usbConn_USBDataReceived(ByVal DataString As String) Handles usbConn.USBDataReceived
+        ' Stores each reply; the USB read routines read it after OpenUSBdeviceRead returns.
+        USBDataRead = DataString
+    End Sub
+
+    ''' <summary>
+    ''' Watches for a USB device being removed, so that a printer that is unplugged is
+    ''' disconnected. Where WMI is missing (under Mono), the failure is logged and the
+    ''' connection goes on without the watch.
+    ''' </summary>
+    Private Sub WatchUSBPrinterRemoval()
+        Try
+            If w Is Nothing Then
+                w = New ManagementEventWatcher(New WqlEventQuery("SELECT * FROM __InstanceDeletionEvent WITHIN 2 WHERE TargetInstance ISA 'Win32_USBHub'"))
+                AddHandler w.EventArrived, AddressOf USBPrinterRemoved
+                w.Start()
+            End If
+        Catch ex As Exception
+            w = Nothing
+            WriteMessage("Warning", "USBRemovalWatch: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub USBPrinterRemoved(ByVal sender As Object, ByVal e As EventArrivedEventArgs)
+        ' The watcher raises this on its own thread.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                             If lblConnectivityResult.Text = "USB" AndAlso strConnectionStatus = "Connected" Then btnConnectivity.PerformClick()
+                                         End Sub))
     End Sub
 
     Private Sub tsmiFileGetPrinterValues_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileGetPrinterValues.Click
