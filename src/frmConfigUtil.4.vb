@@ -183,12 +183,10 @@ Partial Public Class frmConfigUtil
                 strDefaultREWINDER = strDataValue
                 chkBasicPrinterRewinder.Checked = strDataValue <> "OFF"
                 ckbAdvPrinterOptionsRewinder.Checked = strDataValue <> "OFF"
-                For i As Integer = 0 To ddlBasicPrinterRewindMethod.Items.Count - 1
-                    If ddlBasicPrinterRewindMethod.Items(i).ToString.Replace(" ", "").ToUpper = strDataValue Then
-                        ddlBasicPrinterRewindMethod.SelectedIndex = i
-                        ddlAdvPrinterOptionsRewindMethod.SelectedIndex = i
-                    End If
-                Next
+                If strDataValue <> "OFF" Then
+                    SelectItemValue(ddlBasicPrinterRewindMethod, strDataValue)
+                    SelectItemValue(ddlAdvPrinterOptionsRewindMethod, strDataValue)
+                End If
             Case "KEYPROMPT"
                 strDefaultKEYPROMPT = strDataValue
                 chkBasicPrinterPromptMode.Checked = strDataValue = "ON"
@@ -203,6 +201,60 @@ Partial Public Class frmConfigUtil
             Case "RIBBONID"
                 strDefaultRIBBONID = strDataValue
                 If ddlBasicMediaRibbonID.Items.Contains(strDataValue) Then ddlBasicMediaRibbonID.SelectedItem = strDataValue
+            Case "CUTTER"
+                strDefaultCUTTER = strDataValue
+                chkBasicPrinterCutter.Checked = strDataValue <> "OFF"
+                ckbAdvPrinterOptionsCutter.Checked = strDataValue <> "OFF"
+                If strDataValue <> "OFF" Then
+                    SelectItemValue(ddlBasicPrinterCutMethod, strDataValue)
+                    SelectItemValue(ddlAdvPrinterOptionsCutMethod, strDataValue)
+                End If
+                PrinterOptionsDependents()
+            Case "PRESENTSENSOR"
+                strDefaultPRESENTSENSOR = strDataValue
+                chkBasicPrinterPresentSensor.Checked = strDataValue = "ON"
+                ckbAdvPrinterOptionsPresentSensor.Checked = strDataValue = "ON"
+                PrinterOptionsDependents()
+            Case "MEDIATYPE"
+                strDefaultMEDIATYPE = strDataValue
+                SelectItemValue(ddlBasicPrintMediaPaperType, strDataValue)
+            Case "PAPERSENSOR"
+                strDefaultPAPERSENSOR = strDataValue
+                SelectItemValue(ddlBasicPrintMediaPaperSensorType, strDataValue)
+                SelectItemValue(ddlAdvPrintMediaPaperSensorType, strDataValue)
+            Case "SENSORSIDE"
+                strDefaultSENSORSIDE = strDataValue
+                rbBasicPrintMediaPaperSensorSideInside.Checked = strDataValue = "INSIDE"
+                rbBasicPrintMediaPaperSensorSideOutside.Checked = strDataValue = "OUTSIDE"
+                rbAdvPrintMediaPaperSensorSideInside.Checked = strDataValue = "INSIDE"
+                rbAdvPrintMediaPaperSensorSideOutside.Checked = strDataValue = "OUTSIDE"
+            Case "RIBBONTYPE"
+                strDefaultRIBBONTYPE = strDataValue
+                SelectItemValue(ddlBasicPrintMediaRibbonType, strDataValue)
+            Case "RIBBONMODE"
+                strDefaultRIBBONMODE = strDataValue
+                SelectItemValue(ddlBasicPrintMediaRibbonMode, strDataValue)
+                SelectItemValue(ddlAdvPrintMediaRibbonMode, strDataValue)
+            Case "MEDIAFILE"
+                strDefaultMEDIAFILE = strDataValue
+            Case "DARKNESS"
+                strDefaultDARKNESS = strDataValue
+                tbBasicPrintAdjustDarkness.Value = CInt(strDataValue)
+                tbAdvAdjustmentsPrintDarkness.Value = CInt(strDataValue)
+                lblBasicPrintAdjustDarknessCount.Text = strDataValue
+            Case "SHARPNESS"
+                strDefaultSHARPNESS = strDataValue
+                tbBasicPrintAdjustSharpness.Value = CInt(strDataValue)
+                tbAdvAdjustmentsPrintSharpness.Value = CInt(strDataValue)
+                lblBasicPrintAdjustSharpnessCount.Text = strDataValue
+            Case "HORIZONTALADJ"
+                strDefaultHORIZONTALADJ = strDataValue
+                nudBasicPrintAdjustHorizontalAdj.Value = CDec(strDataValue)
+                nudAdvAdjustmentsHorizontalAdj.Value = CDec(strDataValue)
+            Case "VERTICALADJ"
+                strDefaultVERTICALADJ = strDataValue
+                nudBasicPrintAdjustVerticalAdj.Value = CDec(strDataValue)
+                nudAdvAdjustmentsVerticalAdj.Value = CDec(strDataValue)
         End Select
     End Sub
 
@@ -215,7 +267,19 @@ Partial Public Class frmConfigUtil
             {"KEYPROMPT", strDefaultKEYPROMPT},
             {"GPIO", strDefaultGPIO},
             {"PAPERID", strDefaultPAPERID},
-            {"RIBBONID", strDefaultRIBBONID}}
+            {"RIBBONID", strDefaultRIBBONID},
+            {"CUTTER", strDefaultCUTTER},
+            {"PRESENTSENSOR", strDefaultPRESENTSENSOR},
+            {"MEDIATYPE", strDefaultMEDIATYPE},
+            {"PAPERSENSOR", strDefaultPAPERSENSOR},
+            {"SENSORSIDE", strDefaultSENSORSIDE},
+            {"RIBBONTYPE", strDefaultRIBBONTYPE},
+            {"RIBBONMODE", strDefaultRIBBONMODE},
+            {"MEDIAFILE", strDefaultMEDIAFILE},
+            {"DARKNESS", strDefaultDARKNESS},
+            {"SHARPNESS", strDefaultSHARPNESS},
+            {"HORIZONTALADJ", strDefaultHORIZONTALADJ},
+            {"VERTICALADJ", strDefaultVERTICALADJ}}
     End Function
 
     ''' <summary>
@@ -367,10 +431,20 @@ Partial Public Class frmConfigUtil
     ''' Sends the settings as @PJL SET lines in one job.
     ''' </summary>
     Private Sub tsmiSendToPrinter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiSendToPrinter.Click
+        SendSettings()
+    End Sub
+
+    ''' <summary>
+    ''' Sends the named settings, or all of them when none is named, as @PJL SET lines in one job.
+    ''' A setting that has no value yet is left out.
+    ''' </summary>
+    Private Sub SendSettings(ByVal ParamArray strNames() As String)
         Try
             strPrintData = strPrintDataBegin
             For Each kvSetting As KeyValuePair(Of String, String) In PrinterSettings()
-                If kvSetting.Value IsNot Nothing Then strPrintData &= "@PJL SET " & kvSetting.Key & "=" & kvSetting.Value & vbCrLf
+                If kvSetting.Value IsNot Nothing And (strNames.Length = 0 Or strNames.Contains(kvSetting.Key)) Then
+                    strPrintData &= "@PJL SET " & kvSetting.Key & "=" & kvSetting.Value & vbCrLf
+                End If
             Next
             strPrintData &= strPrintDataEnd
 

@@ -207,6 +207,18 @@ Partial Public Class frmConfigUtil
         strDefaultGPIO = "OFF"
         strDefaultPAPERID = ""
         strDefaultRIBBONID = ""
+        strDefaultCUTTER = "OFF"
+        strDefaultPRESENTSENSOR = "OFF"
+        strDefaultMEDIATYPE = Nothing
+        strDefaultPAPERSENSOR = "GAP"
+        strDefaultSENSORSIDE = Nothing
+        strDefaultRIBBONTYPE = Nothing
+        strDefaultRIBBONMODE = Nothing
+        strDefaultMEDIAFILE = ""
+        strDefaultDARKNESS = "0"
+        strDefaultSHARPNESS = "0"
+        strDefaultHORIZONTALADJ = "0"
+        strDefaultVERTICALADJ = "0"
     End Sub
 
     ''' <summary>

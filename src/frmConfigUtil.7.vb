@@ -19,6 +19,18 @@ Partial Public Class frmConfigUtil
     Dim strDefaultGPIO As String
     Dim strDefaultPAPERID As String
     Dim strDefaultRIBBONID As String
+    Dim strDefaultCUTTER As String
+    Dim strDefaultPRESENTSENSOR As String
+    Dim strDefaultMEDIATYPE As String
+    Dim strDefaultPAPERSENSOR As String
+    Dim strDefaultSENSORSIDE As String
+    Dim strDefaultRIBBONTYPE As String
+    Dim strDefaultRIBBONMODE As String
+    Dim strDefaultMEDIAFILE As String
+    Dim strDefaultDARKNESS As String
+    Dim strDefaultSHARPNESS As String
+    Dim strDefaultHORIZONTALADJ As String
+    Dim strDefaultVERTICALADJ As String
 
 #End Region
 
@@ -293,6 +305,215 @@ Partial Public Class frmConfigUtil
             MessageBox.Show("BasicPrintMediaRibbonIDSelection: " & ex.Message, Me.Text)
             WriteMessage("Error", "BasicPrintMediaRibbonIDSelection: " & ex.Message, ex.StackTrace)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The value a list item stands for: its text without spaces, in capitals ("Auto Wind" is
+    ''' AUTOWIND), as the rewinder handlers above convert it.
+    ''' </summary>
+    Private Function ItemValue(ByVal ddl As ComboBox) As String
+        Return CStr(ddl.SelectedItem).Replace(" ", "").ToUpper
+    End Function
+
+    ''' <summary>
+    ''' Selects the item that stands for strValue; with none, nothing is selected (as after an
+    ''' auto picture).
+    ''' </summary>
+    Private Sub SelectItemValue(ByVal ddl As ComboBox, ByVal strValue As String)
+        ddl.SelectedIndex = -1
+        For i As Integer = 0 To ddl.Items.Count - 1
+            If ddl.Items(i).ToString.Replace(" ", "").ToUpper = strValue Then ddl.SelectedIndex = i
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A cut method, and a count to cut by, only with the cutter on; prompt mode only with the
+    ''' present sensor on.
+    ''' </summary>
+    Private Sub PrinterOptionsDependents()
+        ddlBasicPrinterCutMethod.Enabled = blModelCutter And chkBasicPrinterCutter.Checked
+        ddlAdvPrinterOptionsCutMethod.Enabled = ddlBasicPrinterCutMethod.Enabled
+        nudBasicPrinterCutByCount.Enabled = ddlBasicPrinterCutMethod.Enabled
+        nudAdvPrinterOptionsCutByCount.Enabled = ddlBasicPrinterCutMethod.Enabled
+        chkBasicPrinterPromptMode.Enabled = chkBasicPrinterPresentSensor.Checked
+        ckbAdvPrinterPresentationPromptMode.Enabled = chkBasicPrinterPresentSensor.Checked
+    End Sub
+
+    Private Sub chkBasicPrinterCutter_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBasicPrinterCutter.CheckedChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrinter.Visible Then
+                    If chkBasicPrinterCutter.Checked = True Then
+                        If ddlBasicPrinterCutMethod.SelectedIndex < 0 Then ddlBasicPrinterCutMethod.SelectedIndex = 0
+                        strDefaultCUTTER = ItemValue(ddlBasicPrinterCutMethod)
+                        ddlAdvPrinterOptionsCutMethod.SelectedIndex = ddlBasicPrinterCutMethod.SelectedIndex
+                    Else
+                        strDefaultCUTTER = "OFF"
+                    End If
+                    ckbAdvPrinterOptionsCutter.Checked = chkBasicPrinterCutter.Checked
+                    PrinterOptionsDependents()
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrinterCutter: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicPrinterCutter: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub ddlBasicPrinterCutMethod_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlBasicPrinterCutMethod.SelectedIndexChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrinter.Visible And chkBasicPrinterCutter.Checked Then
+                    ddlAdvPrinterOptionsCutMethod.SelectedIndex = ddlBasicPrinterCutMethod.SelectedIndex
+                    strDefaultCUTTER = ItemValue(ddlBasicPrinterCutMethod)
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrinterCutMethod: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicPrinterCutMethod: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub chkBasicPrinterPresentSensor_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBasicPrinterPresentSensor.CheckedChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrinter.Visible Then
+                    strDefaultPRESENTSENSOR = If(chkBasicPrinterPresentSensor.Checked, "ON", "OFF")
+                    ckbAdvPrinterOptionsPresentSensor.Checked = chkBasicPrinterPresentSensor.Checked
+
+                    ' Without the present sensor there is no key prompt.
+                    If Not chkBasicPrinterPresentSensor.Checked Then chkBasicPrinterPromptMode.Checked = False
+                    PrinterOptionsDependents()
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrinterPresentSensor: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicPrinterPresentSensor: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The print media lists: each sets its strDefault value and, where the Advanced page has the
+    ''' same list, selects the same item there.
+    ''' </summary>
+    Private Sub ddlBasicPrintMedia_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlBasicPrintMediaPaperType.SelectedIndexChanged, _
+            ddlBasicPrintMediaPaperSensorType.SelectedIndexChanged, ddlBasicPrintMediaRibbonType.SelectedIndexChanged, ddlBasicPrintMediaRibbonMode.SelectedIndexChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrintMedia.Visible And CType(sender, ComboBox).SelectedIndex >= 0 Then
+                    If sender Is ddlBasicPrintMediaPaperType Then
+                        strDefaultMEDIATYPE = ItemValue(ddlBasicPrintMediaPaperType)
+                        strMediaTypeID = ddlBasicPrintMediaPaperType.SelectedIndex
+                    ElseIf sender Is ddlBasicPrintMediaPaperSensorType Then
+                        strDefaultPAPERSENSOR = ItemValue(ddlBasicPrintMediaPaperSensorType)
+                        strPaperSensingTypeID = ddlBasicPrintMediaPaperSensorType.SelectedIndex
+                        ddlAdvPrintMediaPaperSensorType.SelectedIndex = ddlBasicPrintMediaPaperSensorType.SelectedIndex
+                    ElseIf sender Is ddlBasicPrintMediaRibbonType Then
+                        strDefaultRIBBONTYPE = ItemValue(ddlBasicPrintMediaRibbonType)
+                        strRibbonTypeID = ddlBasicPrintMediaRibbonType.SelectedIndex
+                    Else
+                        strDefaultRIBBONMODE = ItemValue(ddlBasicPrintMediaRibbonMode)
+                        strRibbonModeID = ddlBasicPrintMediaRibbonMode.SelectedIndex
+                        ddlAdvPrintMediaRibbonMode.SelectedIndex = ddlBasicPrintMediaRibbonMode.SelectedIndex
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrintMedia: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicPrintMedia: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The sensor side counts only where the model has a dual paper sensor.
+    ''' </summary>
+    Private Sub rbBasicPrintMediaPaperSensorSide_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbBasicPrintMediaPaperSensorSideInside.CheckedChanged, _
+            rbBasicPrintMediaPaperSensorSideOutside.CheckedChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelBasicPrintMedia.Visible And blModelTOFSensorDual And CType(sender, RadioButton).Checked Then
+                    strDefaultSENSORSIDE = If(rbBasicPrintMediaPaperSensorSideInside.Checked, "INSIDE", "OUTSIDE")
+                    rbAdvPrintMediaPaperSensorSideInside.Checked = rbBasicPrintMediaPaperSensorSideInside.Checked
+                    rbAdvPrintMediaPaperSensorSideOutside.Checked = rbBasicPrintMediaPaperSensorSideOutside.Checked
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicPrintMediaPaperSensorSide: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicPrintMediaPaperSensorSide: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' An auto picture leaves its setting to the printer: its list then shows no fixed choice.
+    ''' </summary>
+    Private Sub pbBasicPrintMediaAutoPaperSensorType_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbBasicPrintMediaAutoPaperSensorType.Click
+        strDefaultPAPERSENSOR = "AUTO"
+        ddlBasicPrintMediaPaperSensorType.SelectedIndex = -1
+        ddlAdvPrintMediaPaperSensorType.SelectedIndex = -1
+    End Sub
+
+    Private Sub pbBasicPrintMediaAutoRibbonMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbBasicPrintMediaAutoRibbonMode.Click
+        strDefaultRIBBONMODE = "AUTO"
+        ddlBasicPrintMediaRibbonMode.SelectedIndex = -1
+        ddlAdvPrintMediaRibbonMode.SelectedIndex = -1
+    End Sub
+
+    Private Sub ddlBasicMediaUserMediaMediaFile_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlBasicMediaUserMediaMediaFile.SelectedIndexChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                ' Index 0 is the "Select Media file" placeholder.
+                If ddlBasicMediaUserMediaMediaFile.SelectedIndex > 0 Then
+                    strDefaultMEDIAFILE = ddlBasicMediaUserMediaMediaFile.SelectedItem
+                Else
+                    strDefaultMEDIAFILE = ""
+                End If
+                btnBasicMediaUpdateMediaFileonly.Enabled = strDefaultMEDIAFILE <> "" And strConnectionStatus = "Connected"
+            End If
+        Catch ex As Exception
+            MessageBox.Show("BasicMediaUserMediaFile: " & ex.Message, Me.Text)
+            WriteMessage("Error", "BasicMediaUserMediaFile: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub btnBasicMediaMediaIDNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicMediaMediaIDNext.Click
+        ' The chosen media and ribbon IDs stay in strDefaultPAPERID and strDefaultRIBBONID.
+        tcBasicMedia.SelectedTab = tpBasicMediaSelectType
+    End Sub
+
+    Private Sub btnBasicMediaSelectTypeSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicMediaSelectTypeSubmit.Click
+        SendSettings("PAPERID", "RIBBONID", "MEDIATYPE", "PAPERSENSOR", "SENSORSIDE", "RIBBONTYPE", "RIBBONMODE")
+    End Sub
+
+    Private Sub btnBasicMediaUpdateMediaFileonly_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicMediaUpdateMediaFileonly.Click
+        SendSettings("MEDIAFILE")
+    End Sub
+
+    Private Sub btnBasicMediaUpdateMediaRibbonIDonly_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicMediaUpdateMediaRibbonIDonly.Click
+        SendSettings("PAPERID", "RIBBONID")
+    End Sub
+
+    ''' <summary>
+    ''' Moves its track bar one step, within the bar's range, and shows the value.
+    ''' </summary>
+    Private Sub btnBasicPrintAdjustStep_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicPrintAdjustDarknessIncrease.Click, _
+            btnBasicPrintAdjustDarknessDecrease.Click, btnBasicPrintAdjustSharpnessIncrease.Click, btnBasicPrintAdjustSharpnessDecrease.Click
+        Dim tb As TrackBar = If(sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustDarknessDecrease, tbBasicPrintAdjustDarkness, tbBasicPrintAdjustSharpness)
+        Dim intStep As Integer = If(sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustSharpnessIncrease, tb.SmallChange, -tb.SmallChange)
+        tb.Value = Math.Max(tb.Minimum, Math.Min(tb.Maximum, tb.Value + intStep))
+        lblBasicPrintAdjustDarknessCount.Text = tbBasicPrintAdjustDarkness.Value
+        lblBasicPrintAdjustSharpnessCount.Text = tbBasicPrintAdjustSharpness.Value
+    End Sub
+
+    Private Sub btnBasicPrintAdjustSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicPrintAdjustSubmit.Click
+        strDefaultDARKNESS = tbBasicPrintAdjustDarkness.Value
+        strDefaultSHARPNESS = tbBasicPrintAdjustSharpness.Value
+        strDefaultHORIZONTALADJ = nudBasicPrintAdjustHorizontalAdj.Value
+        strDefaultVERTICALADJ = nudBasicPrintAdjustVerticalAdj.Value
+        tbAdvAdjustmentsPrintDarkness.Value = tbBasicPrintAdjustDarkness.Value
+        tbAdvAdjustmentsPrintSharpness.Value = tbBasicPrintAdjustSharpness.Value
+        nudAdvAdjustmentsHorizontalAdj.Value = nudBasicPrintAdjustHorizontalAdj.Value
+        nudAdvAdjustmentsVerticalAdj.Value = nudBasicPrintAdjustVerticalAdj.Value
+        SendSettings("DARKNESS", "SHARPNESS", "HORIZONTALADJ", "VERTICALADJ")
     End Sub
 
     ''' <summary>

@@ -13,42 +13,10 @@ Public Class ConnectionTests
         Me.printer = printer
     End Sub
 
-    ''' <summary>
-    ''' Connectivity > TCP/IP: opens the network dialog and returns it.
-    ''' </summary>
-    Private Shared Function OpenNetworkDialog(ByVal frm As frmConfigUtil) As frmConnectNetwork
-        Ui.Post(Sub() Ui.MenuItem(frm, "tsmiConnectivityTCPIP").PerformClick())
-        Return Ui.WaitForForm(Of frmConnectNetwork)()
-    End Function
-
-    ''' <summary>
-    ''' Tests the address in the dialog as its Test button does; returns the dialog's answer.
-    ''' </summary>
-    Private Shared Function TestAddress(ByVal dlg As frmConnectNetwork, ByVal strIP As String) As String
-        Return Ui.Run(Function()
-                          Ui.Find(Of TextBox)(dlg, "txtIPAddress").Text = strIP
-                          Ui.Find(Of Button)(dlg, "btnSendData").PerformClick()
-                          Return Ui.Find(Of Label)(dlg, "lblTCPIPReturnedData").Text
-                      End Function)
-    End Function
-
-    ''' <summary>
-    ''' The main window, connected over TCP/IP to the stand-in.
-    ''' </summary>
-    Private Shared Function Connected() As frmConfigUtil
-        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
-        If Ui.Run(Function() Ui.Find(Of Label)(frm, "lblConnectionStatus").Text = "Connected") Then Return frm
-        Dim dlg As frmConnectNetwork = OpenNetworkDialog(frm)
-        TestAddress(dlg, "127.0.0.1")
-        Ui.Run(Sub() Ui.Find(Of Button)(dlg, "btnUpdate").PerformClick())
-        Ui.Run(Sub() Ui.Find(Of Button)(frm, "btnConnectivity").PerformClick())
-        Return frm
-    End Function
-
     <Fact>
     Public Sub ScanTestConnectAndDisconnect()
         Dim frm As frmConfigUtil = Ui.OpenMainWindow()
-        Dim dlg As frmConnectNetwork = OpenNetworkDialog(frm)
+        Dim dlg As frmConnectNetwork = Ui.OpenNetworkDialog(frm)
         Dim lbScanned As ListBox = Nothing
         Ui.Run(Sub()
                    Ui.Find(Of TextBox)(dlg, "txtStartScanIP").Text = "127.0.0.1"
@@ -59,7 +27,7 @@ Public Class ConnectionTests
         Ui.WaitFor(Function() lbScanned.Items.Contains("Scan completed"))
         Assert.Equal(New Object() {"Scan started", "127.0.0.1", "Scan completed"}, Ui.Run(Function() lbScanned.Items.Cast(Of Object).ToArray()))
 
-        Assert.Contains("Printer Model = p1115", TestAddress(dlg, "127.0.0.1"))
+        Assert.Contains("Printer Model = p1115", Ui.TestAddress(dlg, "127.0.0.1"))
         Ui.Run(Sub() Ui.Find(Of Button)(dlg, "btnUpdate").PerformClick())
         Ui.Run(Sub()
                    Assert.Equal("TCP/IP", Ui.Find(Of Label)(frm, "lblConnectivityResult").Text)
@@ -77,8 +45,8 @@ Public Class ConnectionTests
 
     <Fact>
     Public Sub TestingAnAddressWithoutAPrinterGivesTheError()
-        Dim dlg As frmConnectNetwork = OpenNetworkDialog(Ui.OpenMainWindow())
-        Assert.Contains("refused", TestAddress(dlg, "127.0.0.2"))
+        Dim dlg As frmConnectNetwork = Ui.OpenNetworkDialog(Ui.OpenMainWindow())
+        Assert.Contains("refused", Ui.TestAddress(dlg, "127.0.0.2"))
         Ui.Run(Sub()
                    Assert.False(Ui.Find(Of Button)(dlg, "btnUpdate").Enabled)
                    Ui.Find(Of Button)(dlg, "btnCancel").PerformClick()
@@ -87,7 +55,7 @@ Public Class ConnectionTests
 
     <Fact>
     Public Sub GetPrinterValuesShowsAValueChangedOnThePrinter()
-        Dim frm As frmConfigUtil = Connected()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         printer.SetValue("KEYPROMPT", "ON")
         Ui.Run(Sub()
                    Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
@@ -99,7 +67,7 @@ Public Class ConnectionTests
 
     <Fact>
     Public Sub SendToPrinterSetsTheWindowsValueOnThePrinter()
-        Dim frm As frmConfigUtil = Connected()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         Ui.Run(Sub()
                    Ui.Find(Of Button)(frm, "btnBasic").PerformClick()
                    Dim chkRewinder As CheckBox = Ui.Find(Of CheckBox)(frm, "chkBasicPrinterRewinder")
@@ -112,7 +80,7 @@ Public Class ConnectionTests
 
     <Fact>
     Public Sub DashboardUpdatesStatusFeedsAndOpensInfo()
-        Dim frm As frmConfigUtil = Connected()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         printer.SetValue("STATUS", "Paper Out")
         Ui.Run(Sub()
                    Ui.Find(Of Button)(frm, "btnHome").PerformClick()

@@ -111,6 +111,38 @@ Public Module Ui
         Return WaitForForm(Of frmConfigUtil)()
     End Function
 
+    ''' <summary>
+    ''' Connectivity > TCP/IP: opens the network dialog and returns it.
+    ''' </summary>
+    Public Function OpenNetworkDialog(ByVal frm As frmConfigUtil) As frmConnectNetwork
+        Post(Sub() MenuItem(frm, "tsmiConnectivityTCPIP").PerformClick())
+        Return WaitForForm(Of frmConnectNetwork)()
+    End Function
+
+    ''' <summary>
+    ''' Tests the address in the dialog as its Test button does; returns the dialog's answer.
+    ''' </summary>
+    Public Function TestAddress(ByVal dlg As frmConnectNetwork, ByVal strIP As String) As String
+        Return Run(Function()
+                          Find(Of TextBox)(dlg, "txtIPAddress").Text = strIP
+                          Find(Of Button)(dlg, "btnSendData").PerformClick()
+                          Return Find(Of Label)(dlg, "lblTCPIPReturnedData").Text
+                      End Function)
+    End Function
+
+    ''' <summary>
+    ''' The main window, connected over TCP/IP to the stand-in printer.
+    ''' </summary>
+    Public Function ConnectedMainWindow() As frmConfigUtil
+        Dim frm As frmConfigUtil = OpenMainWindow()
+        If Run(Function() Find(Of Label)(frm, "lblConnectionStatus").Text = "Connected") Then Return frm
+        Dim dlg As frmConnectNetwork = OpenNetworkDialog(frm)
+        TestAddress(dlg, "127.0.0.1")
+        Run(Sub() Find(Of Button)(dlg, "btnUpdate").PerformClick())
+        Run(Sub() Find(Of Button)(frm, "btnConnectivity").PerformClick())
+        Return frm
+    End Function
+
     Public Function MenuItem(ByVal frm As Form, ByVal strName As String) As ToolStripItem
         Return MenuItem(frm.MainMenuStrip.Items, strName)
     End Function
@@ -124,6 +156,13 @@ Public Module Ui
         Next
         Return Nothing
     End Function
+
+    ''' <summary>
+    ''' Clicks a control that has no PerformClick, such as a picture.
+    ''' </summary>
+    Public Sub Click(ByVal ctl As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+    End Sub
 
     Public Function Find(Of TControl As Control)(ByVal frm As Form, ByVal strName As String) As TControl
         Return CType(frm.Controls.Find(strName, True)(0), TControl)
