@@ -133,9 +133,15 @@ Partial Public Class frmConfigUtil
             strData = strData.Replace("@PJL INFO " & strGetValueType, "")
             strData = strData.Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "")
 
+            ' The fonts and symbol sets are answered as a list of names.
+            Dim ddlNames As ComboBox = If(strGetValueType = "FONTS", ddlAdvPageFormatFont, If(strGetValueType = "SYMSETS", ddlAdvPageFormatSymbolSet, Nothing))
+            If ddlNames IsNot Nothing AndAlso strData <> "" Then ddlNames.Items.Clear()
+
             Do Until strData = ""
                 Dim strPiece As String = strData.Substring(0, strData.IndexOf(";"))
-                If strPiece.Contains("=") Then
+                If ddlNames IsNot Nothing Then
+                    ddlNames.Items.Add(strPiece.Trim)
+                ElseIf strPiece.Contains("=") Then
                     Dim strName As String = strPiece.Substring(0, strPiece.IndexOf("=")).Trim
                     Dim strValue As String = strPiece.Substring(strPiece.IndexOf("=") + 1).Trim
                     If strGetValueType = "MODELINFO" Then
@@ -222,6 +228,8 @@ Partial Public Class frmConfigUtil
                 strDefaultPAPERSENSOR = strDataValue
                 SelectItemValue(ddlBasicPrintMediaPaperSensorType, strDataValue)
                 SelectItemValue(ddlAdvPrintMediaPaperSensorType, strDataValue)
+                ddlBasicPrintMediaPaperSensorType.Enabled = strDataValue <> "AUTO"
+                ddlAdvPrintMediaPaperSensorType.Enabled = strDataValue <> "AUTO"
             Case "SENSORSIDE"
                 strDefaultSENSORSIDE = strDataValue
                 rbBasicPrintMediaPaperSensorSideInside.Checked = strDataValue = "INSIDE"
@@ -235,6 +243,8 @@ Partial Public Class frmConfigUtil
                 strDefaultRIBBONMODE = strDataValue
                 SelectItemValue(ddlBasicPrintMediaRibbonMode, strDataValue)
                 SelectItemValue(ddlAdvPrintMediaRibbonMode, strDataValue)
+                ddlBasicPrintMediaRibbonMode.Enabled = strDataValue <> "AUTO"
+                ddlAdvPrintMediaRibbonMode.Enabled = strDataValue <> "AUTO"
             Case "MEDIAFILE"
                 strDefaultMEDIAFILE = strDataValue
             Case "DARKNESS"
@@ -255,6 +265,37 @@ Partial Public Class frmConfigUtil
                 strDefaultVERTICALADJ = strDataValue
                 nudBasicPrintAdjustVerticalAdj.Value = CDec(strDataValue)
                 nudAdvAdjustmentsVerticalAdj.Value = CDec(strDataValue)
+            ' Advanced page
+            Case "PAPERWIDTH" : strDefaultPAPERWIDTH = strDataValue : ShowLength(nudAdvPageFormatPrintWidth, strDataValue)
+            Case "PAPERLENGTH" : strDefaultPAPERLENGTH = strDataValue : ShowLength(nudAdvPageFormatPrintLength, strDataValue)
+            Case "HORIZONTALOFFSET" : strDefaultHORIZONTALOFFSET = strDataValue : ShowLength(nudAdvPageFormatHorizontalOffset, strDataValue)
+            Case "VERTICALOFFSET" : strDefaultVERTICALOFFSET = strDataValue : ShowLength(nudAdvPageFormatVerticalOffset, strDataValue)
+            Case "ORIENTATION" : strDefaultORIENTATION = strDataValue : SelectItemValue(ddlAdvPageFormatPrintOrientation, strDataValue)
+            Case "RASTERMODE"
+                strDefaultRASTERMODE = strDataValue
+                rbAdvPageFormatRasterModeOpaque.Checked = strDataValue = "OPAQUE"
+                rbAdvPageFormatRasterModeTransparent.Checked = strDataValue = "TRANSPARENT"
+            Case "FONT" : strDefaultFONT = strDataValue : SelectItemValue(ddlAdvPageFormatFont, strDataValue)
+            Case "SYMSET" : strDefaultSYMSET = strDataValue : SelectItemValue(ddlAdvPageFormatSymbolSet, strDataValue)
+            Case "POINTSIZE" : strDefaultPOINTSIZE = strDataValue : ShowNumber(nudAdvPageFormatPointSize, strDataValue)
+            Case "PITCH" : strDefaultPITCH = strDataValue : ShowNumber(nudAdvPageFormatPitch, strDataValue)
+            Case "PRINTONGAP" : strDefaultPRINTONGAP = strDataValue : ckbAdvPageFormatPrintOnGap.Checked = strDataValue = "ON"
+            Case "TRUNCATION" : strDefaultTRUNCATION = strDataValue : ckbAdvPageFormatPrintTruncation.Checked = strDataValue = "ON"
+            Case "HEAT" : strDefaultHEAT = strDataValue : ShowNumber(nudAdvPrintMediaHeat, strDataValue)
+            Case "HEATBALANCE" : strDefaultHEATBALANCE = strDataValue : ShowNumber(nudAdvPrintMediaHeatBalance, strDataValue)
+            Case "HEADPRESSURE" : strDefaultHEADPRESSURE = strDataValue : ShowNumber(nudAdvPrintMediaHeadPressure, strDataValue)
+            Case "RIBBONTENSIONFRONT" : strDefaultRIBBONTENSIONFRONT = strDataValue : ShowNumber(nudAdvPrintMediaRibbonTensionFront, strDataValue)
+            Case "RIBBONTENSIONREAR" : strDefaultRIBBONTENSIONREAR = strDataValue : ShowNumber(nudAdvPrintMediaRibbonTensionRear, strDataValue)
+            Case "REWINDERTENSION" : strDefaultREWINDERTENSION = strDataValue : ShowNumber(nudAdvPrintMediaRewinderTension, strDataValue)
+            Case "RIBBONLOWDIAMETER" : strDefaultRIBBONLOWDIAMETER = strDataValue : ShowLength(nudAdvPrintMediaRibbonLowDiameter, strDataValue)
+            Case "GAPMARKOFFSET" : strDefaultGAPMARKOFFSET = strDataValue : ShowLength(nudAdvPrintMediaGapMarkOffset, strDataValue)
+            Case "GAPMARKNOISE" : strDefaultGAPMARKNOISE = strDataValue : ShowNumber(nudAdvPrintMediaGapMarkNoise, strDataValue)
+            Case "PRESENTDISTANCEADJ" : strDefaultPRESENTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsPresentDistanceAdj, strDataValue)
+            Case "RIBBONTENSIONFRONTADJ" : strDefaultRIBBONTENSIONFRONTADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRibbonTensionFrontAdj, strDataValue)
+            Case "RIBBONTENSIONREARADJ" : strDefaultRIBBONTENSIONREARADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRibbonTensionRearAdj, strDataValue)
+            Case "REWINDERTENSIONADJ" : strDefaultREWINDERTENSIONADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRewinderTensionAdj, strDataValue)
+            Case "CUTDISTANCEADJ" : strDefaultCUTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsCutDistanceAdj, strDataValue)
+            Case "HEADPRESSUREADJ" : strDefaultHEADPRESSUREADJ = strDataValue : ShowNumber(nudAdvAdjustmentsHeadPressureAdj, strDataValue)
         End Select
     End Sub
 
@@ -279,7 +320,34 @@ Partial Public Class frmConfigUtil
             {"DARKNESS", strDefaultDARKNESS},
             {"SHARPNESS", strDefaultSHARPNESS},
             {"HORIZONTALADJ", strDefaultHORIZONTALADJ},
-            {"VERTICALADJ", strDefaultVERTICALADJ}}
+            {"VERTICALADJ", strDefaultVERTICALADJ},
+            {"PAPERWIDTH", strDefaultPAPERWIDTH},
+            {"PAPERLENGTH", strDefaultPAPERLENGTH},
+            {"HORIZONTALOFFSET", strDefaultHORIZONTALOFFSET},
+            {"VERTICALOFFSET", strDefaultVERTICALOFFSET},
+            {"ORIENTATION", strDefaultORIENTATION},
+            {"RASTERMODE", strDefaultRASTERMODE},
+            {"FONT", strDefaultFONT},
+            {"SYMSET", strDefaultSYMSET},
+            {"POINTSIZE", strDefaultPOINTSIZE},
+            {"PITCH", strDefaultPITCH},
+            {"PRINTONGAP", strDefaultPRINTONGAP},
+            {"TRUNCATION", strDefaultTRUNCATION},
+            {"HEAT", strDefaultHEAT},
+            {"HEATBALANCE", strDefaultHEATBALANCE},
+            {"HEADPRESSURE", strDefaultHEADPRESSURE},
+            {"RIBBONTENSIONFRONT", strDefaultRIBBONTENSIONFRONT},
+            {"RIBBONTENSIONREAR", strDefaultRIBBONTENSIONREAR},
+            {"REWINDERTENSION", strDefaultREWINDERTENSION},
+            {"RIBBONLOWDIAMETER", strDefaultRIBBONLOWDIAMETER},
+            {"GAPMARKOFFSET", strDefaultGAPMARKOFFSET},
+            {"GAPMARKNOISE", strDefaultGAPMARKNOISE},
+            {"PRESENTDISTANCEADJ", strDefaultPRESENTDISTANCEADJ},
+            {"RIBBONTENSIONFRONTADJ", strDefaultRIBBONTENSIONFRONTADJ},
+            {"RIBBONTENSIONREARADJ", strDefaultRIBBONTENSIONREARADJ},
+            {"REWINDERTENSIONADJ", strDefaultREWINDERTENSIONADJ},
+            {"CUTDISTANCEADJ", strDefaultCUTDISTANCEADJ},
+            {"HEADPRESSUREADJ", strDefaultHEADPRESSUREADJ}}
     End Function
 
     ''' <summary>

@@ -219,6 +219,10 @@ Partial Public Class frmConfigUtil
         strDefaultSHARPNESS = "0"
         strDefaultHORIZONTALADJ = "0"
         strDefaultVERTICALADJ = "0"
+        strDefaultORIENTATION = "PORTRAIT"
+        strDefaultRASTERMODE = "OPAQUE"
+        strDefaultPRINTONGAP = "OFF"
+        strDefaultTRUNCATION = "OFF"
     End Sub
 
     ''' <summary>

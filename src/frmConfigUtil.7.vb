@@ -31,6 +31,33 @@ Partial Public Class frmConfigUtil
     Dim strDefaultSHARPNESS As String
     Dim strDefaultHORIZONTALADJ As String
     Dim strDefaultVERTICALADJ As String
+    Dim strDefaultPAPERWIDTH As String
+    Dim strDefaultPAPERLENGTH As String
+    Dim strDefaultHORIZONTALOFFSET As String
+    Dim strDefaultVERTICALOFFSET As String
+    Dim strDefaultORIENTATION As String
+    Dim strDefaultRASTERMODE As String
+    Dim strDefaultFONT As String
+    Dim strDefaultSYMSET As String
+    Dim strDefaultPOINTSIZE As String
+    Dim strDefaultPITCH As String
+    Dim strDefaultPRINTONGAP As String
+    Dim strDefaultTRUNCATION As String
+    Dim strDefaultHEAT As String
+    Dim strDefaultHEATBALANCE As String
+    Dim strDefaultHEADPRESSURE As String
+    Dim strDefaultRIBBONTENSIONFRONT As String
+    Dim strDefaultRIBBONTENSIONREAR As String
+    Dim strDefaultREWINDERTENSION As String
+    Dim strDefaultRIBBONLOWDIAMETER As String
+    Dim strDefaultGAPMARKOFFSET As String
+    Dim strDefaultGAPMARKNOISE As String
+    Dim strDefaultPRESENTDISTANCEADJ As String
+    Dim strDefaultRIBBONTENSIONFRONTADJ As String
+    Dim strDefaultRIBBONTENSIONREARADJ As String
+    Dim strDefaultREWINDERTENSIONADJ As String
+    Dim strDefaultCUTDISTANCEADJ As String
+    Dim strDefaultHEADPRESSUREADJ As String
 
 #End Region
 
@@ -312,7 +339,7 @@ Partial Public Class frmConfigUtil
     ''' AUTOWIND), as the rewinder handlers above convert it.
     ''' </summary>
     Private Function ItemValue(ByVal ddl As ComboBox) As String
-        Return CStr(ddl.SelectedItem).Replace(" ", "").ToUpper
+        Return (ddl.SelectedItem & "").Replace(" ", "").ToUpper
     End Function
 
     ''' <summary>
@@ -441,21 +468,6 @@ Partial Public Class frmConfigUtil
             MessageBox.Show("BasicPrintMediaPaperSensorSide: " & ex.Message, Me.Text)
             WriteMessage("Error", "BasicPrintMediaPaperSensorSide: " & ex.Message, ex.StackTrace)
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' An auto picture leaves its setting to the printer: its list then shows no fixed choice.
-    ''' </summary>
-    Private Sub pbBasicPrintMediaAutoPaperSensorType_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbBasicPrintMediaAutoPaperSensorType.Click
-        strDefaultPAPERSENSOR = "AUTO"
-        ddlBasicPrintMediaPaperSensorType.SelectedIndex = -1
-        ddlAdvPrintMediaPaperSensorType.SelectedIndex = -1
-    End Sub
-
-    Private Sub pbBasicPrintMediaAutoRibbonMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbBasicPrintMediaAutoRibbonMode.Click
-        strDefaultRIBBONMODE = "AUTO"
-        ddlBasicPrintMediaRibbonMode.SelectedIndex = -1
-        ddlAdvPrintMediaRibbonMode.SelectedIndex = -1
     End Sub
 
     Private Sub ddlBasicMediaUserMediaMediaFile_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlBasicMediaUserMediaMediaFile.SelectedIndexChanged

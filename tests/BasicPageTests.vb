@@ -65,6 +65,7 @@ Public Class BasicPageTests
                    Ui.Find(Of ComboBox)(frm, "ddlBasicPrintMediaPaperType").SelectedItem = "Tag Stock"
                    Ui.Find(Of ComboBox)(frm, "ddlBasicPrintMediaRibbonType").SelectedItem = "Resin"
                    Ui.Find(Of RadioButton)(frm, "rbBasicPrintMediaPaperSensorSideOutside").Checked = True
+                   Ui.Find(Of ComboBox)(frm, "ddlBasicPrintMediaPaperSensorType").SelectedItem = "Gap"
                    Ui.Click(Ui.Find(Of Control)(frm, "pbBasicPrintMediaAutoPaperSensorType"))
                    Ui.Find(Of Button)(frm, "btnBasicMediaSelectTypeSubmit").PerformClick()
                End Sub)
@@ -109,7 +110,9 @@ Public Class BasicPageTests
                    Ui.Find(Of Button)(frm, "btnBasicPrintAdjustDarknessIncrease").PerformClick()
                    Ui.Find(Of Button)(frm, "btnBasicPrintAdjustDarknessIncrease").PerformClick()
                    Assert.Equal(tbDarkness.Maximum, tbDarkness.Value)
+                   Ui.Find(Of TrackBar)(frm, "tbBasicPrintAdjustSharpness").Value = 0
                    Ui.Find(Of Button)(frm, "btnBasicPrintAdjustSharpnessDecrease").PerformClick()
+                   Ui.Find(Of NumericUpDown)(frm, "nudBasicPrintAdjustHorizontalAdj").Value = 0
                    Ui.Find(Of NumericUpDown)(frm, "nudBasicPrintAdjustVerticalAdj").Value = -5
                    Ui.Find(Of Button)(frm, "btnBasicPrintAdjustSubmit").PerformClick()
                End Sub)
