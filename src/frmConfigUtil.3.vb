@@ -221,4 +221,251 @@ Partial Public Class frmConfigUtil
 
 #End Region
 
+#Region " Advanced Printer Tab Items "
+
+    Private Sub ckbAdvPrinterOptions_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvPrinterOptionsCutter.CheckedChanged, _
+            ckbAdvPrinterOptionsPresentSensor.CheckedChanged, ckbAdvPrinterOptionsRewinder.CheckedChanged, ddlAdvPrinterOptionsCutMethod.SelectedIndexChanged, _
+            ddlAdvPrinterOptionsRewindMethod.SelectedIndexChanged
+        Try
+            If intUnitsOfMeasureEnabled = 1 Then
+                If PanelAdvancedPrinter.Visible Then
+                    If ckbAdvPrinterOptionsCutter.Checked And ddlAdvPrinterOptionsCutMethod.SelectedIndex < 0 Then ddlAdvPrinterOptionsCutMethod.SelectedIndex = 0
+                    If ckbAdvPrinterOptionsRewinder.Checked And ddlAdvPrinterOptionsRewindMethod.SelectedIndex < 0 Then ddlAdvPrinterOptionsRewindMethod.SelectedIndex = 0
+                    strDefaultCUTTER = If(ckbAdvPrinterOptionsCutter.Checked, ItemValue(ddlAdvPrinterOptionsCutMethod), "OFF")
+                    strDefaultREWINDER = If(ckbAdvPrinterOptionsRewinder.Checked, ItemValue(ddlAdvPrinterOptionsRewindMethod), "OFF")
+                    strDefaultPRESENTSENSOR = If(ckbAdvPrinterOptionsPresentSensor.Checked, "ON", "OFF")
+
+                    ' Without the present sensor there is no key prompt.
+                    If Not ckbAdvPrinterOptionsPresentSensor.Checked Then
+                        strDefaultKEYPROMPT = "OFF"
+                        ckbAdvPrinterPresentationPromptMode.Checked = False
+                        chkBasicPrinterPromptMode.Checked = False
+                    End If
+
+                    chkBasicPrinterCutter.Checked = ckbAdvPrinterOptionsCutter.Checked
+                    ddlBasicPrinterCutMethod.SelectedIndex = ddlAdvPrinterOptionsCutMethod.SelectedIndex
+                    chkBasicPrinterRewinder.Checked = ckbAdvPrinterOptionsRewinder.Checked
+                    ddlBasicPrinterRewindMethod.SelectedIndex = ddlAdvPrinterOptionsRewindMethod.SelectedIndex
+                    chkBasicPrinterPresentSensor.Checked = ckbAdvPrinterOptionsPresentSensor.Checked
+                    ddlAdvPrinterOptionsRewindMethod.Enabled = ckbAdvPrinterOptionsRewinder.Checked
+                    ddlBasicPrinterRewindMethod.Enabled = ckbAdvPrinterOptionsRewinder.Checked
+                    PrinterOptionsDependents()
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("AdvPrinterOptions: " & ex.Message, Me.Text)
+            WriteMessage("Error", "AdvPrinterOptions: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub btnAdvPrinterOptionsSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterOptionsSubmit.Click
+        strDefaultCUTCOUNT = NumberValue(nudAdvPrinterOptionsCutByCount)
+        strDefaultREWINDERTENSIONADJ = NumberValue(nudAdvPrinterOptionsRewinderTensionAdj)
+        strDefaultCUTDISTANCEADJ = NumberValue(nudAdvPrinterOptionsCutDistanceAdj)
+        strDefaultPRESENTDISTANCEADJ = NumberValue(nudAdvPrinterOptionsPresentDistanceAdj)
+        SendSettings("CUTTER", "CUTCOUNT", "PRESENTSENSOR", "REWINDER", "REWINDERTENSIONADJ", "CUTDISTANCEADJ", "PRESENTDISTANCEADJ")
+    End Sub
+    ''' <summary>
+    ''' The signals, their I/O pairs and timings only with the applicator on; a signal's function
+    ''' only when its type is not Disabled.
+    ''' </summary>
+    Private Sub ApplicatorDependents()
+        Dim blApplicator As Boolean = ckbAdvPrinterOptions2Applicator.Checked
+        For Each ddlType As ComboBox In New ComboBox() {ddlAdvPrinterOptions2ApplicatorSigType1, ddlAdvPrinterOptions2ApplicatorSigType2, ddlAdvPrinterOptions2ApplicatorSigType3, ddlAdvPrinterOptions2ApplicatorSigType4, ddlAdvPrinterOptions2ApplicatorSigType5, ddlAdvPrinterOptions2ApplicatorSigType6, ddlAdvPrinterOptions2ApplicatorSigType7, ddlAdvPrinterOptions2ApplicatorSigType8}
+            ddlType.Enabled = blApplicator
+        Next
+        For Each ddlIO As ComboBox In New ComboBox() {ddlAdvPrinterOptions2IOConfigSig12, ddlAdvPrinterOptions2IOConfigSig34, ddlAdvPrinterOptions2IOConfigSig56, ddlAdvPrinterOptions2IOConfigSig78}
+            ddlIO.Enabled = blApplicator
+        Next
+        nudAdvPrinterOptions2ApplicatorPulseWidth.Enabled = blApplicator
+        nudAdvPrinterOptions2ApplicatorSlewSpeed.Enabled = blApplicator
+        ddlAdvPrinterOptions2ApplicatorSigFunction1.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType1.SelectedIndex > 0
+        ddlAdvPrinterOptions2ApplicatorSigFunction2.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType2.SelectedIndex > 0
+        ddlAdvPrinterOptions2ApplicatorSigFunction3.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType3.SelectedIndex > 0
+        ddlAdvPrinterOptions2ApplicatorSigFunction4.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType4.SelectedIndex > 0
+        ddlAdvPrinterOptions2ApplicatorSigFunction5.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType5.SelectedIndex > 0
+        ddlAdvPrinterOptions2ApplicatorSigFunction6.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType6.SelectedIndex > 0
+        ddlAdvPrinterOptions2ApplicatorSigFunction7.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType7.SelectedIndex > 0
+        ddlAdvPrinterOptions2ApplicatorSigFunction8.Enabled = blApplicator And ddlAdvPrinterOptions2ApplicatorSigType8.SelectedIndex > 0
+    End Sub
+
+    Private Sub ckbAdvPrinterOptions2Applicator_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvPrinterOptions2Applicator.CheckedChanged
+        If intUnitsOfMeasureEnabled = 1 And PanelAdvancedPrinter.Visible Then
+            strDefaultGPIO = If(ckbAdvPrinterOptions2Applicator.Checked, "MODE1", "OFF")
+            chkBasicPrinterApplicatorMode.Checked = ckbAdvPrinterOptions2Applicator.Checked
+        End If
+        ApplicatorDependents()
+    End Sub
+
+    Private Sub ddlAdvPrinterOptions2Signal_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvPrinterOptions2ApplicatorSigType1.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigType2.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigType3.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigType4.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigType5.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigType6.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigType7.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigType8.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction1.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction2.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction3.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction4.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction5.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction6.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction7.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2ApplicatorSigFunction8.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2IOConfigSig12.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2IOConfigSig34.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2IOConfigSig56.SelectedIndexChanged, _
+            ddlAdvPrinterOptions2IOConfigSig78.SelectedIndexChanged
+        If intUnitsOfMeasureEnabled = 1 And PanelAdvancedPrinter.Visible And CType(sender, ComboBox).SelectedIndex >= 0 Then
+            Dim strValue As String = ItemValue(CType(sender, ComboBox))
+            Select Case CType(sender, ComboBox).Name
+                Case "ddlAdvPrinterOptions2ApplicatorSigType1" : strDefaultSIGTYPE1 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigType2" : strDefaultSIGTYPE2 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigType3" : strDefaultSIGTYPE3 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigType4" : strDefaultSIGTYPE4 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigType5" : strDefaultSIGTYPE5 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigType6" : strDefaultSIGTYPE6 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigType7" : strDefaultSIGTYPE7 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigType8" : strDefaultSIGTYPE8 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction1" : strDefaultSIGFUNCTION1 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction2" : strDefaultSIGFUNCTION2 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction3" : strDefaultSIGFUNCTION3 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction4" : strDefaultSIGFUNCTION4 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction5" : strDefaultSIGFUNCTION5 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction6" : strDefaultSIGFUNCTION6 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction7" : strDefaultSIGFUNCTION7 = strValue
+                Case "ddlAdvPrinterOptions2ApplicatorSigFunction8" : strDefaultSIGFUNCTION8 = strValue
+                Case "ddlAdvPrinterOptions2IOConfigSig12" : strDefaultIOCONFIG12 = strValue
+                Case "ddlAdvPrinterOptions2IOConfigSig34" : strDefaultIOCONFIG34 = strValue
+                Case "ddlAdvPrinterOptions2IOConfigSig56" : strDefaultIOCONFIG56 = strValue
+                Case "ddlAdvPrinterOptions2IOConfigSig78" : strDefaultIOCONFIG78 = strValue
+            End Select
+        End If
+        ApplicatorDependents()
+    End Sub
+
+    Private Sub btnAdvPrinterOptions2Submit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterOptions2Submit.Click
+        strDefaultPULSEWIDTH = NumberValue(nudAdvPrinterOptions2ApplicatorPulseWidth)
+        strDefaultSLEWSPEED = NumberValue(nudAdvPrinterOptions2ApplicatorSlewSpeed)
+        SendSettings("GPIO", "SIGTYPE1", "SIGTYPE2", "SIGTYPE3", "SIGTYPE4", "SIGTYPE5", "SIGTYPE6", "SIGTYPE7", "SIGTYPE8", "SIGFUNCTION1", "SIGFUNCTION2", "SIGFUNCTION3", "SIGFUNCTION4", "SIGFUNCTION5", "SIGFUNCTION6", "SIGFUNCTION7", "SIGFUNCTION8", "IOCONFIG12", "IOCONFIG34", "IOCONFIG56", "IOCONFIG78", "PULSEWIDTH", "SLEWSPEED")
+    End Sub
+    Private Sub ckbAdvPrinterPresentationPromptMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvPrinterPresentationPromptMode.CheckedChanged
+        If intUnitsOfMeasureEnabled = 1 And PanelAdvancedPrinter.Visible Then
+            strDefaultKEYPROMPT = If(ckbAdvPrinterPresentationPromptMode.Checked, "ON", "OFF")
+            chkBasicPrinterPromptMode.Checked = ckbAdvPrinterPresentationPromptMode.Checked
+        End If
+    End Sub
+
+    Private Sub pbAdvPrinterPresentationAutoPresentDist_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbAdvPrinterPresentationAutoPresentDist.Click
+        ToggleAuto(strDefaultPRESENTDISTANCE, LengthValue(nudAdvPrinterPresentationLabelPresentDistance), nudAdvPrinterPresentationLabelPresentDistance)
+    End Sub
+
+    Private Sub btnAdvPrinterPresentationSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterPresentationSubmit.Click
+        strDefaultPRESENTTIMEOUT = NumberValue(nudAdvPrinterPresentationPresentTimeout)
+        If strDefaultPRESENTDISTANCE <> "AUTO" Then strDefaultPRESENTDISTANCE = LengthValue(nudAdvPrinterPresentationLabelPresentDistance)
+        SendSettings("KEYPROMPT", "PRESENTTIMEOUT", "PRESENTDISTANCE")
+    End Sub
+
+    Private Sub ckbAdvPrinterAuto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvPrinterAutoCalibrate.CheckedChanged, ckbAdvPrinterAutoLoad.CheckedChanged, _
+            ckbAdvPrinterAutoOptionDetect.CheckedChanged, ckbAdvPrinterAutoPresentDistance.CheckedChanged, _
+            ckbAdvPrinterAutoPressure.CheckedChanged, ckbAdvPrinterAutoSpeedAdjust.CheckedChanged, _
+            ckbAdvPrinterAutoTension.CheckedChanged
+        If intUnitsOfMeasureEnabled = 1 Then
+            strDefaultAUTOCALIBRATE = If(ckbAdvPrinterAutoCalibrate.Checked, "ON", "OFF")
+            strDefaultAUTOLOAD = If(ckbAdvPrinterAutoLoad.Checked, "ON", "OFF")
+            strDefaultAUTOOPTIONDETECT = If(ckbAdvPrinterAutoOptionDetect.Checked, "ON", "OFF")
+            strDefaultAUTOPRESENTDISTANCE = If(ckbAdvPrinterAutoPresentDistance.Checked, "ON", "OFF")
+            strDefaultAUTOPRESSURE = If(ckbAdvPrinterAutoPressure.Checked, "ON", "OFF")
+            strDefaultAUTOSPEEDADJUST = If(ckbAdvPrinterAutoSpeedAdjust.Checked, "ON", "OFF")
+            strDefaultAUTOTENSION = If(ckbAdvPrinterAutoTension.Checked, "ON", "OFF")
+        End If
+    End Sub
+
+    Private Sub btnAdvPrinterAutoSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterAutoSubmit.Click
+        SendSettings("AUTOCALIBRATE", "AUTOLOAD", "AUTOOPTIONDETECT", "AUTOPRESENTDISTANCE", "AUTOPRESSURE", "AUTOSPEEDADJUST", "AUTOTENSION")
+    End Sub
+
+    Private Sub ddlAdvPrinterSpeed_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvPrinterSpeedPrintSpeed.SelectedIndexChanged, _
+            ddlAdvPrinterSpeedFeedSpeed.SelectedIndexChanged, _
+            ddlAdvPrinterSpeedReverseSpeed.SelectedIndexChanged
+        If intUnitsOfMeasureEnabled = 1 And CType(sender, ComboBox).SelectedIndex >= 0 Then
+            If sender Is ddlAdvPrinterSpeedPrintSpeed Then strDefaultPRINTSPEED = ItemValue(ddlAdvPrinterSpeedPrintSpeed)
+            If sender Is ddlAdvPrinterSpeedFeedSpeed Then strDefaultFEEDSPEED = ItemValue(ddlAdvPrinterSpeedFeedSpeed)
+            If sender Is ddlAdvPrinterSpeedReverseSpeed Then strDefaultREVERSESPEED = ItemValue(ddlAdvPrinterSpeedReverseSpeed)
+        End If
+    End Sub
+
+    Private Sub pbAdvPrinterSpeedPrintSpeedAuto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbAdvPrinterSpeedPrintSpeedAuto.Click
+        ToggleAuto(strDefaultPRINTSPEED, ItemValue(ddlAdvPrinterSpeedPrintSpeed), ddlAdvPrinterSpeedPrintSpeed)
+    End Sub
+
+    Private Sub pbAdvPrinterSpeedFeedSpeedAuto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbAdvPrinterSpeedFeedSpeedAuto.Click
+        ToggleAuto(strDefaultFEEDSPEED, ItemValue(ddlAdvPrinterSpeedFeedSpeed), ddlAdvPrinterSpeedFeedSpeed)
+    End Sub
+
+    Private Sub pbAdvPrinterSpeedReverseSpeedAuto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbAdvPrinterSpeedReverseSpeedAuto.Click
+        ToggleAuto(strDefaultREVERSESPEED, ItemValue(ddlAdvPrinterSpeedReverseSpeed), ddlAdvPrinterSpeedReverseSpeed)
+    End Sub
+
+    Private Sub btnAdvPrinterSpeedsSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterSpeedsSubmit.Click
+        SendSettings("PRINTSPEED", "FEEDSPEED", "REVERSESPEED")
+    End Sub
+    Private Sub ddlAdvPrinterAlarms_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvPrinterAlarmsError.SelectedIndexChanged, _
+            ddlAdvPrinterAlarmsWarning.SelectedIndexChanged
+        If intUnitsOfMeasureEnabled = 1 And CType(sender, ComboBox).SelectedIndex >= 0 Then
+            If sender Is ddlAdvPrinterAlarmsError Then strDefaultERRORBUZZER = ItemValue(ddlAdvPrinterAlarmsError)
+            If sender Is ddlAdvPrinterAlarmsWarning Then strDefaultWARNINGBUZZER = ItemValue(ddlAdvPrinterAlarmsWarning)
+        End If
+    End Sub
+
+    Private Sub ckbAdvPrinterAlarms_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvPrinterAlarmsDisablePaperOutWarning.CheckedChanged, _
+            ckbAdvPrinterAlarmsDisablePaperLowWarning.CheckedChanged, _
+            ckbAdvPrinterAlarmsDisableCoverOpenWarning.CheckedChanged, _
+            ckbAdvPrinterAlarmsDisableReprintOnError.CheckedChanged
+        If intUnitsOfMeasureEnabled = 1 Then
+            strDefaultDISABLEPAPEROUT = If(ckbAdvPrinterAlarmsDisablePaperOutWarning.Checked, "ON", "OFF")
+            strDefaultDISABLEPAPERLOW = If(ckbAdvPrinterAlarmsDisablePaperLowWarning.Checked, "ON", "OFF")
+            strDefaultDISABLECOVEROPEN = If(ckbAdvPrinterAlarmsDisableCoverOpenWarning.Checked, "ON", "OFF")
+            strDefaultDISABLEREPRINT = If(ckbAdvPrinterAlarmsDisableReprintOnError.Checked, "ON", "OFF")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Plays the buzzer sound that its list has chosen. Where the machine has no sound device the
+    ''' failure is logged and nothing else happens.
+    ''' </summary>
+    Private Sub btnAdvPrinterAlarmsPlay_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterAlarmsErrorPlay.Click, btnAdvPrinterAlarmsWarningPlay.Click
+        Dim ddlBuzzer As ComboBox = If(sender Is btnAdvPrinterAlarmsErrorPlay, ddlAdvPrinterAlarmsError, ddlAdvPrinterAlarmsWarning)
+        Try
+            Select Case ddlBuzzer.SelectedIndex
+                Case 1 : My.Computer.Audio.Play(My.Resources.Resources.Sound1, AudioPlayMode.Background)
+                Case 2 : My.Computer.Audio.Play(My.Resources.Resources.Sound2, AudioPlayMode.Background)
+            End Select
+        Catch ex As Exception
+            WriteMessage("Warning", "AdvPrinterAlarmsPlay: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub btnAdvPrinterAlarmsSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterAlarmsSubmit.Click
+        SendSettings("ERRORBUZZER", "WARNINGBUZZER", "DISABLEPAPEROUT", "DISABLEPAPERLOW", "DISABLECOVEROPEN", "DISABLEREPRINT")
+    End Sub
+
+    ''' <summary>
+    ''' Returns the printer to its factory settings, once the user agrees, and reads them back.
+    ''' </summary>
+    Private Sub btnAdvancedSetDefaults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvancedSetDefaults.Click
+        Try
+            If MessageBox.Show("Return the printer to its factory settings?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                SendPrinterCommand("SetDefaults", "@PJL INITIALIZE")
+                GetPrinterValues()
+            End If
+        Catch ex As Exception
+            MessageBox.Show("AdvancedSetDefaults: " & ex.Message, Me.Text)
+            WriteMessage("Error", "AdvancedSetDefaults: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+#End Region
+
 End Class

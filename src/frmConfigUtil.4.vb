@@ -296,6 +296,59 @@ Partial Public Class frmConfigUtil
             Case "REWINDERTENSIONADJ" : strDefaultREWINDERTENSIONADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRewinderTensionAdj, strDataValue)
             Case "CUTDISTANCEADJ" : strDefaultCUTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsCutDistanceAdj, strDataValue)
             Case "HEADPRESSUREADJ" : strDefaultHEADPRESSUREADJ = strDataValue : ShowNumber(nudAdvAdjustmentsHeadPressureAdj, strDataValue)
+            ' Advanced printer tabs
+            Case "PRESENTTIMEOUT" : strDefaultPRESENTTIMEOUT = strDataValue : ShowNumber(nudAdvPrinterPresentationPresentTimeout, strDataValue)
+            Case "PRESENTDISTANCE"
+                strDefaultPRESENTDISTANCE = strDataValue
+                If strDataValue = "AUTO" Then ShowNumber(nudAdvPrinterPresentationLabelPresentDistance, strDataValue) Else ShowLength(nudAdvPrinterPresentationLabelPresentDistance, strDataValue)
+            Case "AUTOCALIBRATE" : strDefaultAUTOCALIBRATE = strDataValue : ckbAdvPrinterAutoCalibrate.Checked = strDataValue = "ON"
+            Case "AUTOLOAD" : strDefaultAUTOLOAD = strDataValue : ckbAdvPrinterAutoLoad.Checked = strDataValue = "ON"
+            Case "AUTOOPTIONDETECT" : strDefaultAUTOOPTIONDETECT = strDataValue : ckbAdvPrinterAutoOptionDetect.Checked = strDataValue = "ON"
+            Case "AUTOPRESENTDISTANCE" : strDefaultAUTOPRESENTDISTANCE = strDataValue : ckbAdvPrinterAutoPresentDistance.Checked = strDataValue = "ON"
+            Case "AUTOPRESSURE" : strDefaultAUTOPRESSURE = strDataValue : ckbAdvPrinterAutoPressure.Checked = strDataValue = "ON"
+            Case "AUTOSPEEDADJUST" : strDefaultAUTOSPEEDADJUST = strDataValue : ckbAdvPrinterAutoSpeedAdjust.Checked = strDataValue = "ON"
+            Case "AUTOTENSION" : strDefaultAUTOTENSION = strDataValue : ckbAdvPrinterAutoTension.Checked = strDataValue = "ON"
+            Case "PRINTSPEED"
+                strDefaultPRINTSPEED = strDataValue
+                SelectItemValue(ddlAdvPrinterSpeedPrintSpeed, strDataValue)
+                ddlAdvPrinterSpeedPrintSpeed.Enabled = strDataValue <> "AUTO"
+            Case "FEEDSPEED"
+                strDefaultFEEDSPEED = strDataValue
+                SelectItemValue(ddlAdvPrinterSpeedFeedSpeed, strDataValue)
+                ddlAdvPrinterSpeedFeedSpeed.Enabled = strDataValue <> "AUTO"
+            Case "REVERSESPEED"
+                strDefaultREVERSESPEED = strDataValue
+                SelectItemValue(ddlAdvPrinterSpeedReverseSpeed, strDataValue)
+                ddlAdvPrinterSpeedReverseSpeed.Enabled = strDataValue <> "AUTO"
+            Case "ERRORBUZZER" : strDefaultERRORBUZZER = strDataValue : SelectItemValue(ddlAdvPrinterAlarmsError, strDataValue)
+            Case "WARNINGBUZZER" : strDefaultWARNINGBUZZER = strDataValue : SelectItemValue(ddlAdvPrinterAlarmsWarning, strDataValue)
+            Case "DISABLEPAPEROUT" : strDefaultDISABLEPAPEROUT = strDataValue : ckbAdvPrinterAlarmsDisablePaperOutWarning.Checked = strDataValue = "ON"
+            Case "DISABLEPAPERLOW" : strDefaultDISABLEPAPERLOW = strDataValue : ckbAdvPrinterAlarmsDisablePaperLowWarning.Checked = strDataValue = "ON"
+            Case "DISABLECOVEROPEN" : strDefaultDISABLECOVEROPEN = strDataValue : ckbAdvPrinterAlarmsDisableCoverOpenWarning.Checked = strDataValue = "ON"
+            Case "DISABLEREPRINT" : strDefaultDISABLEREPRINT = strDataValue : ckbAdvPrinterAlarmsDisableReprintOnError.Checked = strDataValue = "ON"
+            Case "CUTCOUNT" : strDefaultCUTCOUNT = strDataValue : ShowNumber(nudAdvPrinterOptionsCutByCount, strDataValue) : ShowNumber(nudBasicPrinterCutByCount, strDataValue)
+            Case "SIGTYPE1" : strDefaultSIGTYPE1 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType1, strDataValue)
+            Case "SIGFUNCTION1" : strDefaultSIGFUNCTION1 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction1, strDataValue)
+            Case "SIGTYPE2" : strDefaultSIGTYPE2 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType2, strDataValue)
+            Case "SIGFUNCTION2" : strDefaultSIGFUNCTION2 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction2, strDataValue)
+            Case "SIGTYPE3" : strDefaultSIGTYPE3 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType3, strDataValue)
+            Case "SIGFUNCTION3" : strDefaultSIGFUNCTION3 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction3, strDataValue)
+            Case "SIGTYPE4" : strDefaultSIGTYPE4 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType4, strDataValue)
+            Case "SIGFUNCTION4" : strDefaultSIGFUNCTION4 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction4, strDataValue)
+            Case "SIGTYPE5" : strDefaultSIGTYPE5 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType5, strDataValue)
+            Case "SIGFUNCTION5" : strDefaultSIGFUNCTION5 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction5, strDataValue)
+            Case "SIGTYPE6" : strDefaultSIGTYPE6 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType6, strDataValue)
+            Case "SIGFUNCTION6" : strDefaultSIGFUNCTION6 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction6, strDataValue)
+            Case "SIGTYPE7" : strDefaultSIGTYPE7 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType7, strDataValue)
+            Case "SIGFUNCTION7" : strDefaultSIGFUNCTION7 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction7, strDataValue)
+            Case "SIGTYPE8" : strDefaultSIGTYPE8 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType8, strDataValue)
+            Case "SIGFUNCTION8" : strDefaultSIGFUNCTION8 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction8, strDataValue)
+            Case "IOCONFIG12" : strDefaultIOCONFIG12 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2IOConfigSig12, strDataValue)
+            Case "IOCONFIG34" : strDefaultIOCONFIG34 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2IOConfigSig34, strDataValue)
+            Case "IOCONFIG56" : strDefaultIOCONFIG56 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2IOConfigSig56, strDataValue)
+            Case "IOCONFIG78" : strDefaultIOCONFIG78 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2IOConfigSig78, strDataValue)
+            Case "PULSEWIDTH" : strDefaultPULSEWIDTH = strDataValue : ShowNumber(nudAdvPrinterOptions2ApplicatorPulseWidth, strDataValue)
+            Case "SLEWSPEED" : strDefaultSLEWSPEED = strDataValue : ShowNumber(nudAdvPrinterOptions2ApplicatorSlewSpeed, strDataValue)
         End Select
     End Sub
 
@@ -347,7 +400,48 @@ Partial Public Class frmConfigUtil
             {"RIBBONTENSIONREARADJ", strDefaultRIBBONTENSIONREARADJ},
             {"REWINDERTENSIONADJ", strDefaultREWINDERTENSIONADJ},
             {"CUTDISTANCEADJ", strDefaultCUTDISTANCEADJ},
-            {"HEADPRESSUREADJ", strDefaultHEADPRESSUREADJ}}
+            {"HEADPRESSUREADJ", strDefaultHEADPRESSUREADJ},
+            {"PRESENTTIMEOUT", strDefaultPRESENTTIMEOUT},
+            {"PRESENTDISTANCE", strDefaultPRESENTDISTANCE},
+            {"AUTOCALIBRATE", strDefaultAUTOCALIBRATE},
+            {"AUTOLOAD", strDefaultAUTOLOAD},
+            {"AUTOOPTIONDETECT", strDefaultAUTOOPTIONDETECT},
+            {"AUTOPRESENTDISTANCE", strDefaultAUTOPRESENTDISTANCE},
+            {"AUTOPRESSURE", strDefaultAUTOPRESSURE},
+            {"AUTOSPEEDADJUST", strDefaultAUTOSPEEDADJUST},
+            {"AUTOTENSION", strDefaultAUTOTENSION},
+            {"PRINTSPEED", strDefaultPRINTSPEED},
+            {"FEEDSPEED", strDefaultFEEDSPEED},
+            {"REVERSESPEED", strDefaultREVERSESPEED},
+            {"ERRORBUZZER", strDefaultERRORBUZZER},
+            {"WARNINGBUZZER", strDefaultWARNINGBUZZER},
+            {"DISABLEPAPEROUT", strDefaultDISABLEPAPEROUT},
+            {"DISABLEPAPERLOW", strDefaultDISABLEPAPERLOW},
+            {"DISABLECOVEROPEN", strDefaultDISABLECOVEROPEN},
+            {"DISABLEREPRINT", strDefaultDISABLEREPRINT},
+            {"CUTCOUNT", strDefaultCUTCOUNT},
+            {"SIGTYPE1", strDefaultSIGTYPE1},
+            {"SIGTYPE2", strDefaultSIGTYPE2},
+            {"SIGTYPE3", strDefaultSIGTYPE3},
+            {"SIGTYPE4", strDefaultSIGTYPE4},
+            {"SIGTYPE5", strDefaultSIGTYPE5},
+            {"SIGTYPE6", strDefaultSIGTYPE6},
+            {"SIGTYPE7", strDefaultSIGTYPE7},
+            {"SIGTYPE8", strDefaultSIGTYPE8},
+            {"SIGFUNCTION1", strDefaultSIGFUNCTION1},
+            {"SIGFUNCTION2", strDefaultSIGFUNCTION2},
+            {"SIGFUNCTION3", strDefaultSIGFUNCTION3},
+            {"SIGFUNCTION4", strDefaultSIGFUNCTION4},
+            {"SIGFUNCTION5", strDefaultSIGFUNCTION5},
+            {"SIGFUNCTION6", strDefaultSIGFUNCTION6},
+            {"SIGFUNCTION7", strDefaultSIGFUNCTION7},
+            {"SIGFUNCTION8", strDefaultSIGFUNCTION8},
+            {"IOCONFIG12", strDefaultIOCONFIG12},
+            {"IOCONFIG34", strDefaultIOCONFIG34},
+            {"IOCONFIG56", strDefaultIOCONFIG56},
+            {"IOCONFIG78", strDefaultIOCONFIG78},
+            {"PULSEWIDTH", strDefaultPULSEWIDTH},
+            {"SLEWSPEED", strDefaultSLEWSPEED}}
     End Function
 
     ''' <summary>

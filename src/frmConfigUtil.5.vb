@@ -67,6 +67,7 @@ Partial Public Class frmConfigUtil
             CanCancel = True
 
             ShowPage(PanelDashBoard)
+            SetSTpPrinterModelSettings(strSelectedPrinterModel)
 
             WriteMessage("Informational", My.Resources.Resources.strAppName & " Started", "")
 
@@ -241,6 +242,11 @@ Partial Public Class frmConfigUtil
     Public Sub SetSTpPrinterModelSettings(ByVal strPrinterModel As String)
         strSelectedPrinterModel = strPrinterModel
         sstlPrtModel.Text = "Printer Model = " & strPrinterModel
+
+        ' The speeds, in inches per second, that the models print, feed and reverse at.
+        For Each ddlSpeed As ComboBox In New ComboBox() {ddlAdvPrinterSpeedPrintSpeed, ddlAdvPrinterSpeedFeedSpeed, ddlAdvPrinterSpeedReverseSpeed}
+            If ddlSpeed.Items.Count = 0 Then ddlSpeed.Items.AddRange(New Object() {"2", "3", "4", "5", "6", "7", "8"})
+        Next
     End Sub
 
 #End Region

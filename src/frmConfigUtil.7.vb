@@ -58,6 +58,47 @@ Partial Public Class frmConfigUtil
     Dim strDefaultREWINDERTENSIONADJ As String
     Dim strDefaultCUTDISTANCEADJ As String
     Dim strDefaultHEADPRESSUREADJ As String
+    Dim strDefaultPRESENTTIMEOUT As String
+    Dim strDefaultPRESENTDISTANCE As String
+    Dim strDefaultAUTOCALIBRATE As String
+    Dim strDefaultAUTOLOAD As String
+    Dim strDefaultAUTOOPTIONDETECT As String
+    Dim strDefaultAUTOPRESENTDISTANCE As String
+    Dim strDefaultAUTOPRESSURE As String
+    Dim strDefaultAUTOSPEEDADJUST As String
+    Dim strDefaultAUTOTENSION As String
+    Dim strDefaultPRINTSPEED As String
+    Dim strDefaultFEEDSPEED As String
+    Dim strDefaultREVERSESPEED As String
+    Dim strDefaultERRORBUZZER As String
+    Dim strDefaultWARNINGBUZZER As String
+    Dim strDefaultDISABLEPAPEROUT As String
+    Dim strDefaultDISABLEPAPERLOW As String
+    Dim strDefaultDISABLECOVEROPEN As String
+    Dim strDefaultDISABLEREPRINT As String
+    Dim strDefaultCUTCOUNT As String
+    Dim strDefaultSIGTYPE1 As String
+    Dim strDefaultSIGTYPE2 As String
+    Dim strDefaultSIGTYPE3 As String
+    Dim strDefaultSIGTYPE4 As String
+    Dim strDefaultSIGTYPE5 As String
+    Dim strDefaultSIGTYPE6 As String
+    Dim strDefaultSIGTYPE7 As String
+    Dim strDefaultSIGTYPE8 As String
+    Dim strDefaultSIGFUNCTION1 As String
+    Dim strDefaultSIGFUNCTION2 As String
+    Dim strDefaultSIGFUNCTION3 As String
+    Dim strDefaultSIGFUNCTION4 As String
+    Dim strDefaultSIGFUNCTION5 As String
+    Dim strDefaultSIGFUNCTION6 As String
+    Dim strDefaultSIGFUNCTION7 As String
+    Dim strDefaultSIGFUNCTION8 As String
+    Dim strDefaultIOCONFIG12 As String
+    Dim strDefaultIOCONFIG34 As String
+    Dim strDefaultIOCONFIG56 As String
+    Dim strDefaultIOCONFIG78 As String
+    Dim strDefaultPULSEWIDTH As String
+    Dim strDefaultSLEWSPEED As String
 
 #End Region
 

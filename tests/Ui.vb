@@ -158,6 +158,19 @@ Public Module Ui
     End Function
 
     ''' <summary>
+    ''' Answers the message box that the program shows, by its button's caption.
+    ''' </summary>
+    Public Sub AnswerMessageBox(ByVal strButton As String)
+        Dim btnAnswer As Button = Nothing
+        WaitFor(Function()
+                    btnAnswer = Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of Button)()) _
+                                .FirstOrDefault(Function(b) b.Text.Replace("&", "") = strButton)
+                    Return btnAnswer IsNot Nothing
+                End Function)
+        Run(Sub() btnAnswer.PerformClick())
+    End Sub
+
+    ''' <summary>
     ''' Clicks a control that has no PerformClick, such as a picture.
     ''' </summary>
     Public Sub Click(ByVal ctl As Control)

@@ -1,7 +1,8 @@
 ' Stand-in for the label printer (a device), for the program's TCP/IP port 9100 and, through the
 ' USB stand-in, its USB path. It listens on 127.0.0.1 and keeps a table of PJL variables, read
 ' from table.txt: "@PJL INFO <CATEGORY>" is answered with "@PJL INFO <CATEGORY>", CR LF and the
-' category's NAME=value; pairs, "@PJL SET NAME=value" changes the table (VARIABLES first), and every other job
+' category's NAME=value; pairs, "@PJL SET NAME=value" changes the table (VARIABLES first),
+' "@PJL INITIALIZE" returns it to the file's factory values, and every other job
 ' (labels, reports, printed files, feed, reboot, calibrate) is written to the jobs folder.
 ' Usage: printer [port] [jobs folder] [table file]; defaults 9100, ./jobs, table.txt beside it.
 Imports System.IO
@@ -14,12 +15,14 @@ Module Printer
     ReadOnly UEL As String = ChrW(27) & "%-12345X"
     ReadOnly Table As New List(Of KeyValuePair(Of String, List(Of String)))
     Dim strJobs As String
+    Dim strTableFile As String
     Dim intJob As Integer
 
     Sub Main(ByVal args() As String)
         Dim intPort As Integer = If(args.Length > 0, CInt(args(0)), 9100)
         strJobs = If(args.Length > 1, args(1), "jobs")
-        LoadTable(If(args.Length > 2, args(2), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "table.txt")))
+        strTableFile = If(args.Length > 2, args(2), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "table.txt"))
+        LoadTable(strTableFile)
         Directory.CreateDirectory(strJobs)
 
         Dim listener As New TcpListener(IPAddress.Loopback, intPort)
@@ -93,6 +96,10 @@ Module Printer
                 Dim lstValues As List(Of String) = Category(strName)
                 sbReply.Append("@PJL INFO " & strName & vbCrLf)
                 If lstValues IsNot Nothing Then sbReply.Append(String.Join("", lstValues.Select(Function(v) v & ";")))
+            ElseIf strCommand = "@PJL INITIALIZE" Then
+                ' Back to the factory values: the table as the file holds it.
+                Table.Clear()
+                LoadTable(strTableFile)
             ElseIf strCommand.StartsWith("@PJL SET ") AndAlso strCommand.Contains("=") Then
                 SetValue(strCommand.Substring(9, strCommand.IndexOf("=") - 9).Trim.ToUpper, strCommand.Substring(strCommand.IndexOf("=") + 1).Trim)
             ElseIf Not (strCommand = "@PJL" OrElse strCommand.StartsWith("@PJL JOB") OrElse strCommand.StartsWith("@PJL EOJ")) Then
