@@ -47,6 +47,13 @@ Partial Public Class frmConfigUtil
         Next
     End Sub
 
+    ''' <summary>
+    ''' Moves a track bar one step up or down, within its range.
+    ''' </summary>
+    Private Sub StepTrackBar(ByVal tb As TrackBar, ByVal blIncrease As Boolean)
+        tb.Value = Math.Max(tb.Minimum, Math.Min(tb.Maximum, tb.Value + If(blIncrease, tb.SmallChange, -tb.SmallChange)))
+    End Sub
+
     ' Page Defaults
 
     Private Sub ddlAdvPageFormatPrintOrientation_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvPageFormatPrintOrientation.SelectedIndexChanged
@@ -194,9 +201,8 @@ Partial Public Class frmConfigUtil
 
     Private Sub btnAdvAdjustmentsPrintStep_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvAdjustmentsPrintDarknessIncrease.Click, _
             btnAdvAdjustmentsPrintDarknessDecrease.Click, btnAdvAdjustmentsPrintSharpnessIncrease.Click, btnAdvAdjustmentsPrintSharpnessDecrease.Click
-        Dim tb As TrackBar = If(sender Is btnAdvAdjustmentsPrintDarknessIncrease Or sender Is btnAdvAdjustmentsPrintDarknessDecrease, tbAdvAdjustmentsPrintDarkness, tbAdvAdjustmentsPrintSharpness)
-        Dim intStep As Integer = If(sender Is btnAdvAdjustmentsPrintDarknessIncrease Or sender Is btnAdvAdjustmentsPrintSharpnessIncrease, tb.SmallChange, -tb.SmallChange)
-        tb.Value = Math.Max(tb.Minimum, Math.Min(tb.Maximum, tb.Value + intStep))
+        StepTrackBar(If(sender Is btnAdvAdjustmentsPrintDarknessIncrease Or sender Is btnAdvAdjustmentsPrintDarknessDecrease, tbAdvAdjustmentsPrintDarkness, tbAdvAdjustmentsPrintSharpness), _
+                     sender Is btnAdvAdjustmentsPrintDarknessIncrease Or sender Is btnAdvAdjustmentsPrintSharpnessIncrease)
         lblAdvAdjustmentsPrintDarknessCount.Text = tbAdvAdjustmentsPrintDarkness.Value
         lblAdvAdjustmentsPrintSharpnessCount.Text = tbAdvAdjustmentsPrintSharpness.Value
     End Sub

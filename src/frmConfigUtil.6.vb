@@ -887,40 +887,22 @@ Partial Public Class frmConfigUtil
     End Sub
 
     ''' <summary>
-    ''' The USB path of GetLanguages, as GetMediaFilesViaUSB does it for the media files.
+    ''' The USB path of GetLanguages: the request goes through the USB exchange that every query
+    ''' uses, and a reply without its heading is reported by DataParsingLanguage.
     ''' </summary>
     Public Sub GetLanguagesViaUSB()
 
         If strUSBHandle <> Nothing Then
 
-            Dim bData As Byte() = System.Text.Encoding.ASCII.GetBytes(strPrintData)
-
-            usbConn.OpenUSBdevicehandle(strUSBHandle)
-            usbConn.OpenUSBdeviceWrite(bData, bData.Length)
-            usbConn.CloseUSBdevice()
-            Thread.Sleep(250)
-            usbConn.OpenUSBdeviceRead(strUSBHandle, 5000)
-
-            strPrintDataReceived = USBDataRead.Trim().Replace(vbNullChar, "")
+            strPrintDataReceived = PrinterExchange(strPrintData).Replace(vbNullChar, "").Trim
 
             If EndOfComm = True Then
                 'Stop all communications and processing data
-            ElseIf strPrintDataReceived.Contains("@PJL INFO LANGUAGEFILES") Then
-                Call DataParsingLanguage()
             Else
-                ' Drains leftover output, then sends the request again.
-                Do Until strPrintDataReceived = Nothing
-                    usbConn.OpenUSBdeviceRead(strUSBHandle, 1000)
-                    strPrintDataReceived = USBDataRead.Trim().Replace(vbNullChar, "")
-                Loop
-
-                Call GetLanguagesViaUSB()
-                Exit Sub
+                Call DataParsingLanguage()
             End If
 
-            strPrintDataReceived = Nothing
             strPrintData = Nothing
-            USBDataRead = Nothing
 
         Else
             MessageBox.Show("There is no USB Device Handle available.", Me.Text)

@@ -550,9 +550,8 @@ Partial Public Class frmConfigUtil
     ''' </summary>
     Private Sub btnBasicPrintAdjustStep_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicPrintAdjustDarknessIncrease.Click, _
             btnBasicPrintAdjustDarknessDecrease.Click, btnBasicPrintAdjustSharpnessIncrease.Click, btnBasicPrintAdjustSharpnessDecrease.Click
-        Dim tb As TrackBar = If(sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustDarknessDecrease, tbBasicPrintAdjustDarkness, tbBasicPrintAdjustSharpness)
-        Dim intStep As Integer = If(sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustSharpnessIncrease, tb.SmallChange, -tb.SmallChange)
-        tb.Value = Math.Max(tb.Minimum, Math.Min(tb.Maximum, tb.Value + intStep))
+        StepTrackBar(If(sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustDarknessDecrease, tbBasicPrintAdjustDarkness, tbBasicPrintAdjustSharpness), _
+                     sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustSharpnessIncrease)
         lblBasicPrintAdjustDarknessCount.Text = tbBasicPrintAdjustDarkness.Value
         lblBasicPrintAdjustSharpnessCount.Text = tbBasicPrintAdjustSharpness.Value
     End Sub
