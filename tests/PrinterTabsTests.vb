@@ -114,9 +114,11 @@ Public Class PrinterTabsTests
     Public Sub SetDefaultsReturnsThePrinterToItsFactoryValues()
         Dim frm As frmConfigUtil = ShowTab("tpAdvancedPrinterSetDefaults")
         printer.SetValue("HEAT", "9")
-        Ui.Post(Sub() Ui.Find(Of Button)(frm, "btnAdvancedSetDefaults").PerformClick())
-        Ui.AnswerMessageBox("Yes")
-        Ui.WaitFor(Function() Ui.Find(Of NumericUpDown)(frm, "nudAdvPrintMediaHeat").Value = 4)
+        ' The click returns once the values are read again; the answer comes from another thread.
+        Dim tskAnswer As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() Ui.AnswerMessageBox("Yes"))
+        Ui.Run(Sub() Ui.Find(Of Button)(frm, "btnAdvancedSetDefaults").PerformClick())
+        tskAnswer.Wait()
+        Assert.Equal(4D, Ui.Run(Function() Ui.Find(Of NumericUpDown)(frm, "nudAdvPrintMediaHeat").Value))
         Assert.Contains("HEAT=4;", printer.Query("VARIABLES"))
     End Sub
 
