@@ -474,4 +474,220 @@ Partial Public Class frmConfigUtil
 
 #End Region
 
+#Region " Advanced Communications Tab Items "
+
+    ''' <summary>
+    ''' An address box as frmConnectNetwork's txtIPAddress_TextChanged checks it: green when the
+    ''' text is an IPv4 address, red when it is not (or empty). A disabled box counts as valid.
+    ''' </summary>
+    Private Function AddressValid(ByVal txtAddress As TextBox) As Boolean
+        Dim objRexExPattern As New System.Text.RegularExpressions.Regex("^(([01]?\d\d?|2[0-4]\d|25[0-5])\.){3}([01]?\d\d?|25[0-5]|2[0-4]\d)$")
+        Dim blValid As Boolean = objRexExPattern.IsMatch(txtAddress.Text)
+        txtAddress.ForeColor = If(blValid, Color.Green, Color.Red)
+        Return blValid Or Not txtAddress.Enabled
+    End Function
+
+    ''' <summary>
+    ''' Each tab's Submit only while its addresses, host name and keys are valid.
+    ''' </summary>
+    Private Sub CommunicationsSubmitsEnabled()
+        btnAdvCommEthernetSubmitSettings.Enabled = AddressValid(txtAdvCommEthernetIPAddress) And AddressValid(txtAdvCommEthernetSubnetMask) And _
+            AddressValid(txtAdvCommEthernetGateway) And AddressValid(txtAdvCommEthernetPrimaryDNS) And AddressValid(txtAdvCommEthernetSecondaryDNS)
+
+        Dim blHostName As Boolean = System.Text.RegularExpressions.Regex.IsMatch(txtAdvCommGeneralNetworkID.Text, "^[A-Za-z0-9]([A-Za-z0-9-]{0,61}[A-Za-z0-9])?$")
+        txtAdvCommGeneralNetworkID.ForeColor = If(blHostName, Color.Green, Color.Red)
+        btnAdvCommGeneralSettingsSubmitSettings.Enabled = blHostName
+
+        Dim blKeysEqual As Boolean = txtAdvCommWirelessSecurityKey.Text = txtAdvCommWirelessSecurityKeyConfirm.Text
+        pbAdvCommWirelessSecurityKeysEqual.Image = If(blKeysEqual, My.Resources.Resources.TextBoxes_Equal, My.Resources.Resources.TextBoxes_NotEqual)
+        pbAdvCommWirelessSecurityKeysEqual.Tag = If(blKeysEqual, "Equal", "NotEqual")
+        btnAdvCommWirelessSubmitSettings.Enabled = AddressValid(txtAdvCommWirelessIPAddress) And AddressValid(txtAdvCommWirelessSubnetMask) And _
+            AddressValid(txtAdvCommWirelessGateway) And (blKeysEqual Or Not PanelAdvCommWirelessSecurityKey.Visible)
+    End Sub
+
+    ''' <summary>
+    ''' The address boxes only with DHCP off, the DNS boxes only with automatic DNS off, the wireless
+    ''' controls only with wireless on and a wireless card present, the key boxes by security type.
+    ''' </summary>
+    Private Sub CommunicationsDependents()
+        PanelAdvCommEthernetDHCP.Enabled = blWiredEnabled
+        PanelAdvCommEthernetDNSAuto.Enabled = blWiredEnabled
+        txtAdvCommEthernetIPAddress.Enabled = blWiredEnabled And rbAdvCommEthernetDHCPDisable.Checked
+        txtAdvCommEthernetSubnetMask.Enabled = txtAdvCommEthernetIPAddress.Enabled
+        txtAdvCommEthernetGateway.Enabled = txtAdvCommEthernetIPAddress.Enabled
+        txtAdvCommEthernetPrimaryDNS.Enabled = blWiredEnabled And rbAdvCommEthernetDNSAutoDisable.Checked
+        txtAdvCommEthernetSecondaryDNS.Enabled = txtAdvCommEthernetPrimaryDNS.Enabled
+
+        Dim blWireless As Boolean = blWirelessEnabled And rbAdvCommWirelessWirelessEnableEnable.Checked
+        gbAdvCommWirelessInfrastruture.Enabled = blWirelessEnabled
+        lblAdvCommWirelessConnectivityNoWirelessCard.Visible = Not blWirelessEnabled
+        For Each ctl As Control In New Control() {txtAdvCommWirelessSSID, ddlAdvCommWirelessAvailableWirelessNets, btnAdvCommWirelessAvailableNetRefresh, _
+                                                  ddlAdvCommWirelessSecurityType, ddlAdvCommWirelessEncryptionType, PanelAdvCommWirelessSecurityKey, _
+                                                  PanelAdvCommWirelessWPAENTUserPass, gbAdvCommWirelessDHCP}
+            ctl.Enabled = blWireless
+        Next
+        txtAdvCommWirelessIPAddress.Enabled = blWireless And rbAdvCommWirelessDHCPDisable.Checked
+        txtAdvCommWirelessSubnetMask.Enabled = txtAdvCommWirelessIPAddress.Enabled
+        txtAdvCommWirelessGateway.Enabled = txtAdvCommWirelessIPAddress.Enabled
+
+        Dim strSecurity As String = ItemValue(ddlAdvCommWirelessSecurityType)
+        PanelAdvCommWirelessSecurityKey.Visible = strSecurity = "WEP" Or strSecurity = "WPA-PSK"
+        PanelAdvCommWirelessWPAENTUserPass.Visible = strSecurity = "WPAENTERPRISE"
+        CommunicationsSubmitsEnabled()
+    End Sub
+
+    Private Sub rbAdvComm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbAdvCommEthernetDHCPEnable.CheckedChanged, _
+            rbAdvCommEthernetDHCPDisable.CheckedChanged, rbAdvCommEthernetDNSAutoEnable.CheckedChanged, rbAdvCommEthernetDNSAutoDisable.CheckedChanged, _
+            rbAdvCommWirelessDHCPEnable.CheckedChanged, rbAdvCommWirelessDHCPDisable.CheckedChanged, rbAdvCommWirelessWirelessEnableEnable.CheckedChanged, _
+            rbAdvCommWirelessWirelessEnableDisable.CheckedChanged
+        If intUnitsOfMeasureEnabled = 1 Then
+            strDefaultDHCP = If(rbAdvCommEthernetDHCPEnable.Checked, "ON", "OFF")
+            strDefaultDNSAUTO = If(rbAdvCommEthernetDNSAutoEnable.Checked, "ON", "OFF")
+            strDefaultWIRELESSDHCP = If(rbAdvCommWirelessDHCPEnable.Checked, "ON", "OFF")
+            strDefaultWIRELESS = If(rbAdvCommWirelessWirelessEnableEnable.Checked, "ON", "OFF")
+        End If
+        CommunicationsDependents()
+    End Sub
+
+    Private Sub txtAdvComm_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAdvCommEthernetIPAddress.TextChanged, _
+            txtAdvCommEthernetSubnetMask.TextChanged, txtAdvCommEthernetGateway.TextChanged, txtAdvCommEthernetPrimaryDNS.TextChanged, _
+            txtAdvCommEthernetSecondaryDNS.TextChanged, txtAdvCommGeneralNetworkID.TextChanged, txtAdvCommWirelessIPAddress.TextChanged, _
+            txtAdvCommWirelessSubnetMask.TextChanged, txtAdvCommWirelessGateway.TextChanged, txtAdvCommWirelessSSID.TextChanged, _
+            txtAdvCommWirelessSecurityKey.TextChanged, txtAdvCommWirelessSecurityKeyConfirm.TextChanged
+        If intUnitsOfMeasureEnabled = 1 Then
+            Select Case CType(sender, TextBox).Name
+                Case "txtAdvCommEthernetIPAddress" : strDefaultIPADDRESS = txtAdvCommEthernetIPAddress.Text
+                Case "txtAdvCommEthernetSubnetMask" : strDefaultSUBNETMASK = txtAdvCommEthernetSubnetMask.Text
+                Case "txtAdvCommEthernetGateway" : strDefaultGATEWAY = txtAdvCommEthernetGateway.Text
+                Case "txtAdvCommEthernetPrimaryDNS" : strDefaultPRIMARYDNS = txtAdvCommEthernetPrimaryDNS.Text
+                Case "txtAdvCommEthernetSecondaryDNS" : strDefaultSECONDARYDNS = txtAdvCommEthernetSecondaryDNS.Text
+                Case "txtAdvCommGeneralNetworkID" : strDefaultHOSTNAME = txtAdvCommGeneralNetworkID.Text
+                Case "txtAdvCommWirelessIPAddress" : strDefaultWIRELESSIP = txtAdvCommWirelessIPAddress.Text
+                Case "txtAdvCommWirelessSubnetMask" : strDefaultWIRELESSSUBNET = txtAdvCommWirelessSubnetMask.Text
+                Case "txtAdvCommWirelessGateway" : strDefaultWIRELESSGATEWAY = txtAdvCommWirelessGateway.Text
+                Case "txtAdvCommWirelessSSID" : strDefaultSSID = txtAdvCommWirelessSSID.Text
+                Case "txtAdvCommWirelessSecurityKey" : strDefaultWIRELESSKEY = txtAdvCommWirelessSecurityKey.Text
+            End Select
+        End If
+        CommunicationsSubmitsEnabled()
+    End Sub
+
+    Private Sub ckbAdvCommGeneral_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvCommGeneralEnableLPD.CheckedChanged, _
+            ckbAdvCommGeneralEnableNTP.CheckedChanged, ckbAdvCommGeneralEnableSNMP.CheckedChanged, ckbAdvCommGeneralEnableSSH.CheckedChanged, _
+            ckbAdvCommGeneralEnableWWW.CheckedChanged
+        If intUnitsOfMeasureEnabled = 1 Then
+            strDefaultLPD = If(ckbAdvCommGeneralEnableLPD.Checked, "ON", "OFF")
+            strDefaultNTP = If(ckbAdvCommGeneralEnableNTP.Checked, "ON", "OFF")
+            strDefaultSNMP = If(ckbAdvCommGeneralEnableSNMP.Checked, "ON", "OFF")
+            strDefaultSSH = If(ckbAdvCommGeneralEnableSSH.Checked, "ON", "OFF")
+            strDefaultWWW = If(ckbAdvCommGeneralEnableWWW.Checked, "ON", "OFF")
+        End If
+    End Sub
+
+    Private Sub ddlAdvCommSerial_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvCommSerialBaudRate.SelectedIndexChanged, _
+            ddlAdvCommSerialDataBits.SelectedIndexChanged, ddlAdvCommSerialParity.SelectedIndexChanged, ddlAdvCommSerialStopBits.SelectedIndexChanged, _
+            ddlAdvCommSerialFlowControl.SelectedIndexChanged
+        If intUnitsOfMeasureEnabled = 1 And CType(sender, ComboBox).SelectedIndex >= 0 Then
+            Select Case CType(sender, ComboBox).Name
+                Case "ddlAdvCommSerialBaudRate" : strDefaultBAUDRATE = ItemValue(ddlAdvCommSerialBaudRate)
+                Case "ddlAdvCommSerialDataBits" : strDefaultDATABITS = ItemValue(ddlAdvCommSerialDataBits)
+                Case "ddlAdvCommSerialParity" : strDefaultPARITY = ItemValue(ddlAdvCommSerialParity)
+                Case "ddlAdvCommSerialStopBits" : strDefaultSTOPBITS = ItemValue(ddlAdvCommSerialStopBits)
+                Case "ddlAdvCommSerialFlowControl" : strDefaultFLOWCONTROL = ItemValue(ddlAdvCommSerialFlowControl)
+            End Select
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The security type chooses the key boxes and the encryptions it offers.
+    ''' </summary>
+    Private Sub ddlAdvCommWirelessSecurityType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvCommWirelessSecurityType.SelectedIndexChanged
+        Dim strSecurity As String = ItemValue(ddlAdvCommWirelessSecurityType)
+        ddlAdvCommWirelessEncryptionType.Items.Clear()
+        If strSecurity = "WEP" Then
+            ddlAdvCommWirelessEncryptionType.Items.AddRange(New Object() {"64 Bit", "128 Bit"})
+        ElseIf strSecurity <> "NONE" And strSecurity <> "" Then
+            ddlAdvCommWirelessEncryptionType.Items.AddRange(New Object() {"TKIP", "AES"})
+        End If
+        If ddlAdvCommWirelessEncryptionType.Items.Count > 0 Then ddlAdvCommWirelessEncryptionType.SelectedIndex = 0
+        If intUnitsOfMeasureEnabled = 1 Then strDefaultSECURITYTYPE = strSecurity
+        CommunicationsDependents()
+    End Sub
+
+    Private Sub ddlAdvCommWirelessEncryptionType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvCommWirelessEncryptionType.SelectedIndexChanged
+        If intUnitsOfMeasureEnabled = 1 Then strDefaultENCRYPTION = ItemValue(ddlAdvCommWirelessEncryptionType)
+    End Sub
+
+    Private Sub ckbAdvCommWirelessSecurityKeyShowChar_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvCommWirelessSecurityKeyShowChar.CheckedChanged
+        txtAdvCommWirelessSecurityKey.UseSystemPasswordChar = Not ckbAdvCommWirelessSecurityKeyShowChar.Checked
+        txtAdvCommWirelessSecurityKeyConfirm.UseSystemPasswordChar = Not ckbAdvCommWirelessSecurityKeyShowChar.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Asks the printer for the wireless networks it sees, answered as SSID=signal bars,security
+    ''' type; pairs, into ds.WirelessCells and the list.
+    ''' </summary>
+    Private Sub btnAdvCommWirelessAvailableNetRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvCommWirelessAvailableNetRefresh.Click
+        Try
+            Dim strData As String = PrinterExchange(PJLInfoQuery("WIRELESSNETWORKS"))
+            strData = strData.Replace("@PJL INFO WIRELESSNETWORKS", "").Replace(vbCr, "").Replace(vbLf, "").Replace(vbNullChar, "")
+
+            ds.WirelessCells.Clear()
+            ddlAdvCommWirelessAvailableWirelessNets.Items.Clear()
+            ddlAdvCommWirelessAvailableWirelessNets.Items.Add("Select a Network")
+            For Each strCell As String In strData.Split(";"c)
+                If strCell.Contains("=") Then
+                    Dim strValues() As String = strCell.Substring(strCell.IndexOf("=") + 1).Split(","c)
+                    ds.WirelessCells.Rows.Add(strCell.Substring(0, strCell.IndexOf("=")), strValues(0), strValues(1))
+                    ddlAdvCommWirelessAvailableWirelessNets.Items.Add(strCell.Substring(0, strCell.IndexOf("=")))
+                End If
+            Next
+            ddlAdvCommWirelessAvailableWirelessNets.SelectedIndex = 0
+        Catch ex As Exception
+            MessageBox.Show("AdvCommWirelessRefresh: " & ex.Message, Me.Text)
+            WriteMessage("Error", "AdvCommWirelessRefresh: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub ddlAdvCommWirelessAvailableWirelessNets_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAdvCommWirelessAvailableWirelessNets.SelectedIndexChanged
+        ' Index 0 is the "Select a Network" placeholder.
+        If ddlAdvCommWirelessAvailableWirelessNets.SelectedIndex > 0 Then
+            Dim rowCell As DataRow = ds.WirelessCells.Rows(ddlAdvCommWirelessAvailableWirelessNets.SelectedIndex - 1)
+            txtAdvCommWirelessSSID.Text = rowCell("SSID")
+            SelectItemValue(ddlAdvCommWirelessSecurityType, rowCell("SecurityType"))
+            pbAdvCommWirelessSignalStrenth.Image = CType(My.Resources.Resources.ResourceManager.GetObject("wireless_bar" & rowCell("SignalStrength")), Image)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A tab's "connectivity required" note shows while no printer is connected.
+    ''' </summary>
+    Private Sub tcAdvancedCommunications_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcAdvancedCommunications.SelectedIndexChanged
+        For Each lblRequired As Label In New Label() {lblAdvCommEthernetConnectivityRequired, lblAdvCommSerialConnectivityRequired, _
+                                                     lblAdvCommWirelessConnectivityRequired, lblAdvCommGeneralSettingsRequired}
+            lblRequired.Visible = strConnectionStatus <> "Connected"
+        Next
+    End Sub
+
+    Private Sub btnAdvCommEthernetSubmitSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvCommEthernetSubmitSettings.Click
+        SendSettings("DHCP", "IPADDRESS", "SUBNETMASK", "GATEWAY", "DNSAUTO", "PRIMARYDNS", "SECONDARYDNS")
+    End Sub
+
+    Private Sub btnAdvCommGeneralSettingsSubmitSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvCommGeneralSettingsSubmitSettings.Click
+        strDefaultHOSTIOTIMEOUT = NumberValue(nudAdvCommGeneralHostIOTimeout)
+        SendSettings("HOSTNAME", "LPD", "NTP", "SNMP", "SSH", "WWW", "HOSTIOTIMEOUT")
+    End Sub
+
+    Private Sub btnAdvCommSerialSubmitSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvCommSerialSubmitSettings.Click
+        SendSettings("BAUDRATE", "DATABITS", "PARITY", "STOPBITS", "FLOWCONTROL")
+    End Sub
+
+    Private Sub btnAdvCommWirelessSubmitSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvCommWirelessSubmitSettings.Click
+        strDefaultWPAUSERNAME = txtAdvCommWirelessWPAENTUserName.Text
+        strDefaultWPAPASSWORD = txtAdvCommWirelessWPAENTPassword.Text
+        SendSettings("WIRELESS", "SSID", "SECURITYTYPE", "ENCRYPTION", "WIRELESSKEY", "WPAUSERNAME", "WPAPASSWORD", "WIRELESSDHCP", "WIRELESSIP", "WIRELESSSUBNET", "WIRELESSGATEWAY")
+    End Sub
+
+#End Region
+
 End Class

@@ -349,6 +349,39 @@ Partial Public Class frmConfigUtil
             Case "IOCONFIG78" : strDefaultIOCONFIG78 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2IOConfigSig78, strDataValue)
             Case "PULSEWIDTH" : strDefaultPULSEWIDTH = strDataValue : ShowNumber(nudAdvPrinterOptions2ApplicatorPulseWidth, strDataValue)
             Case "SLEWSPEED" : strDefaultSLEWSPEED = strDataValue : ShowNumber(nudAdvPrinterOptions2ApplicatorSlewSpeed, strDataValue)
+            ' Communications
+            Case "DHCP" : strDefaultDHCP = strDataValue : rbAdvCommEthernetDHCPEnable.Checked = strDataValue = "ON" : rbAdvCommEthernetDHCPDisable.Checked = strDataValue <> "ON"
+            Case "IPADDRESS" : strDefaultIPADDRESS = strDataValue : txtAdvCommEthernetIPAddress.Text = strDataValue
+            Case "SUBNETMASK" : strDefaultSUBNETMASK = strDataValue : txtAdvCommEthernetSubnetMask.Text = strDataValue
+            Case "GATEWAY" : strDefaultGATEWAY = strDataValue : txtAdvCommEthernetGateway.Text = strDataValue
+            Case "DNSAUTO" : strDefaultDNSAUTO = strDataValue : rbAdvCommEthernetDNSAutoEnable.Checked = strDataValue = "ON" : rbAdvCommEthernetDNSAutoDisable.Checked = strDataValue <> "ON"
+            Case "PRIMARYDNS" : strDefaultPRIMARYDNS = strDataValue : txtAdvCommEthernetPrimaryDNS.Text = strDataValue
+            Case "SECONDARYDNS" : strDefaultSECONDARYDNS = strDataValue : txtAdvCommEthernetSecondaryDNS.Text = strDataValue
+            Case "HOSTNAME" : strDefaultHOSTNAME = strDataValue : strHostNameInit = strDataValue : txtAdvCommGeneralNetworkID.Text = strDataValue
+            Case "LPD" : strDefaultLPD = strDataValue : ckbAdvCommGeneralEnableLPD.Checked = strDataValue = "ON"
+            Case "NTP" : strDefaultNTP = strDataValue : ckbAdvCommGeneralEnableNTP.Checked = strDataValue = "ON"
+            Case "SNMP" : strDefaultSNMP = strDataValue : ckbAdvCommGeneralEnableSNMP.Checked = strDataValue = "ON"
+            Case "SSH" : strDefaultSSH = strDataValue : ckbAdvCommGeneralEnableSSH.Checked = strDataValue = "ON"
+            Case "WWW" : strDefaultWWW = strDataValue : ckbAdvCommGeneralEnableWWW.Checked = strDataValue = "ON"
+            Case "HOSTIOTIMEOUT" : strDefaultHOSTIOTIMEOUT = strDataValue : ShowNumber(nudAdvCommGeneralHostIOTimeout, strDataValue)
+            Case "BAUDRATE" : strDefaultBAUDRATE = strDataValue : SelectItemValue(ddlAdvCommSerialBaudRate, strDataValue)
+            Case "DATABITS" : strDefaultDATABITS = strDataValue : SelectItemValue(ddlAdvCommSerialDataBits, strDataValue)
+            Case "PARITY" : strDefaultPARITY = strDataValue : SelectItemValue(ddlAdvCommSerialParity, strDataValue)
+            Case "STOPBITS" : strDefaultSTOPBITS = strDataValue : SelectItemValue(ddlAdvCommSerialStopBits, strDataValue)
+            Case "FLOWCONTROL" : strDefaultFLOWCONTROL = strDataValue : SelectItemValue(ddlAdvCommSerialFlowControl, strDataValue)
+            Case "WIRELESS" : strDefaultWIRELESS = strDataValue : rbAdvCommWirelessWirelessEnableEnable.Checked = strDataValue = "ON" : rbAdvCommWirelessWirelessEnableDisable.Checked = strDataValue <> "ON"
+            Case "SSID" : strDefaultSSID = strDataValue : txtAdvCommWirelessSSID.Text = strDataValue
+            Case "SECURITYTYPE" : strDefaultSECURITYTYPE = strDataValue : SelectItemValue(ddlAdvCommWirelessSecurityType, strDataValue)
+            Case "ENCRYPTION" : strDefaultENCRYPTION = strDataValue : SelectItemValue(ddlAdvCommWirelessEncryptionType, strDataValue)
+            Case "WIRELESSKEY" : strDefaultWIRELESSKEY = strDataValue : txtAdvCommWirelessSecurityKey.Text = strDataValue
+            Case "WPAUSERNAME" : strDefaultWPAUSERNAME = strDataValue : txtAdvCommWirelessWPAENTUserName.Text = strDataValue
+            Case "WPAPASSWORD" : strDefaultWPAPASSWORD = strDataValue : txtAdvCommWirelessWPAENTPassword.Text = strDataValue
+            Case "WIRELESSDHCP" : strDefaultWIRELESSDHCP = strDataValue : rbAdvCommWirelessDHCPEnable.Checked = strDataValue = "ON" : rbAdvCommWirelessDHCPDisable.Checked = strDataValue <> "ON"
+            Case "WIRELESSIP" : strDefaultWIRELESSIP = strDataValue : txtAdvCommWirelessIPAddress.Text = strDataValue
+            Case "WIRELESSSUBNET" : strDefaultWIRELESSSUBNET = strDataValue : txtAdvCommWirelessSubnetMask.Text = strDataValue
+            Case "WIRELESSGATEWAY" : strDefaultWIRELESSGATEWAY = strDataValue : txtAdvCommWirelessGateway.Text = strDataValue
+            Case "WIREDCARD" : blWiredEnabled = strDataValue <> "0" : CommunicationsDependents()
+            Case "WIRELESSCARD" : blWirelessEnabled = strDataValue <> "0" : CommunicationsDependents()
         End Select
     End Sub
 
@@ -441,7 +474,37 @@ Partial Public Class frmConfigUtil
             {"IOCONFIG56", strDefaultIOCONFIG56},
             {"IOCONFIG78", strDefaultIOCONFIG78},
             {"PULSEWIDTH", strDefaultPULSEWIDTH},
-            {"SLEWSPEED", strDefaultSLEWSPEED}}
+            {"SLEWSPEED", strDefaultSLEWSPEED},
+            {"DHCP", strDefaultDHCP},
+            {"IPADDRESS", strDefaultIPADDRESS},
+            {"SUBNETMASK", strDefaultSUBNETMASK},
+            {"GATEWAY", strDefaultGATEWAY},
+            {"DNSAUTO", strDefaultDNSAUTO},
+            {"PRIMARYDNS", strDefaultPRIMARYDNS},
+            {"SECONDARYDNS", strDefaultSECONDARYDNS},
+            {"HOSTNAME", strDefaultHOSTNAME},
+            {"LPD", strDefaultLPD},
+            {"NTP", strDefaultNTP},
+            {"SNMP", strDefaultSNMP},
+            {"SSH", strDefaultSSH},
+            {"WWW", strDefaultWWW},
+            {"HOSTIOTIMEOUT", strDefaultHOSTIOTIMEOUT},
+            {"BAUDRATE", strDefaultBAUDRATE},
+            {"DATABITS", strDefaultDATABITS},
+            {"PARITY", strDefaultPARITY},
+            {"STOPBITS", strDefaultSTOPBITS},
+            {"FLOWCONTROL", strDefaultFLOWCONTROL},
+            {"WIRELESS", strDefaultWIRELESS},
+            {"SSID", strDefaultSSID},
+            {"SECURITYTYPE", strDefaultSECURITYTYPE},
+            {"ENCRYPTION", strDefaultENCRYPTION},
+            {"WIRELESSKEY", strDefaultWIRELESSKEY},
+            {"WPAUSERNAME", strDefaultWPAUSERNAME},
+            {"WPAPASSWORD", strDefaultWPAPASSWORD},
+            {"WIRELESSDHCP", strDefaultWIRELESSDHCP},
+            {"WIRELESSIP", strDefaultWIRELESSIP},
+            {"WIRELESSSUBNET", strDefaultWIRELESSSUBNET},
+            {"WIRELESSGATEWAY", strDefaultWIRELESSGATEWAY}}
     End Function
 
     ''' <summary>

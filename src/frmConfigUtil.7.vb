@@ -99,6 +99,36 @@ Partial Public Class frmConfigUtil
     Dim strDefaultIOCONFIG78 As String
     Dim strDefaultPULSEWIDTH As String
     Dim strDefaultSLEWSPEED As String
+    Dim strDefaultDHCP As String
+    Dim strDefaultIPADDRESS As String
+    Dim strDefaultSUBNETMASK As String
+    Dim strDefaultGATEWAY As String
+    Dim strDefaultDNSAUTO As String
+    Dim strDefaultPRIMARYDNS As String
+    Dim strDefaultSECONDARYDNS As String
+    Dim strDefaultHOSTNAME As String
+    Dim strDefaultLPD As String
+    Dim strDefaultNTP As String
+    Dim strDefaultSNMP As String
+    Dim strDefaultSSH As String
+    Dim strDefaultWWW As String
+    Dim strDefaultHOSTIOTIMEOUT As String
+    Dim strDefaultBAUDRATE As String
+    Dim strDefaultDATABITS As String
+    Dim strDefaultPARITY As String
+    Dim strDefaultSTOPBITS As String
+    Dim strDefaultFLOWCONTROL As String
+    Dim strDefaultWIRELESS As String
+    Dim strDefaultSSID As String
+    Dim strDefaultSECURITYTYPE As String
+    Dim strDefaultENCRYPTION As String
+    Dim strDefaultWIRELESSKEY As String
+    Dim strDefaultWPAUSERNAME As String
+    Dim strDefaultWPAPASSWORD As String
+    Dim strDefaultWIRELESSDHCP As String
+    Dim strDefaultWIRELESSIP As String
+    Dim strDefaultWIRELESSSUBNET As String
+    Dim strDefaultWIRELESSGATEWAY As String
 
 #End Region
 
