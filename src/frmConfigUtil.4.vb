@@ -175,14 +175,25 @@ Partial Public Class frmConfigUtil
             Case "FLASHSIZE" : lblDashBoardInfoFlashSizeData.Text = strDataValue
             Case "SECURITYKEY" : lblDashBoardInfoSecurityKey.Text = strDataValue
             Case "OPTIONS" : lblDashBoardInfoDetectedOptions.Text = strDataValue
-            Case "DATETIME" : lblDashBoardInfoPrintersDateTimeData.Text = strDataValue
+            Case "DATETIME" : lblDashBoardInfoPrintersDateTimeData.Text = strDataValue : ShowDateTime(strDataValue)
             Case "STATUS" : lblDashBoardSystemStatusData.Text = strDataValue
             Case "ERROR" : lblDashBoardSystemErrorData.Text = strDataValue
             Case "WARNING" : lblDashBoardSystemWarningData.Text = strDataValue
             Case "PAPERLEVEL" : lblDashBoardSystemPaperLevelData.Text = strDataValue
             Case "RIBBONLEVEL" : lblDashBoardSystemRibbonLevelData.Text = strDataValue
-            Case "ODOMETER" : lblDashBoardSystemOdometerData.Text = strDataValue
-            Case "PRINTHEADODOMETER" : lblDashBoardSystemPrintheadOdometerData.Text = strDataValue
+            Case "ODOMETER" : lblDashBoardSystemOdometerData.Text = strDataValue : lblToolsOdometersPrinterData.Text = strDataValue
+            Case "PRINTHEADODOMETER" : lblDashBoardSystemPrintheadOdometerData.Text = strDataValue : lblToolsOdometersPrintheadData.Text = strDataValue
+            ' Tools and Language pages
+            Case "TIMEZONE" : ddlToolsDateTimeTimeZone.SelectedItem = ddlToolsDateTimeTimeZone.Items.Cast(Of clsTimeZoneInfo).FirstOrDefault(Function(z) z.Id = strDataValue)
+            Case "MAINTALARMDISTANCE" : ShowLength(nudToolsMaintenanceMaintAlarmDist, strDataValue)
+            Case "MENUSECURITY"
+                strPrinterMenuSecurityMode = strDataValue
+                rbToolsSecuritySecurityLevelNone.Checked = strDataValue = "NONE"
+                rbToolsSecuritySecurityLevelProtected.Checked = strDataValue = "PROTECTED"
+                rbToolsSecuritySecurityLevelAll.Checked = strDataValue = "ALL"
+            Case "MENUPASSWORD" : strPrinterMenuPassword = strDataValue
+            Case "PJLPASSWORD" : strPJLPassword = strDataValue
+            Case "LANGUAGE" : strDefaultLANGUAGE = strDataValue : SelectItemValue(ddlLanguageMenuLanguage, strDataValue)
 
             ' Settings
             Case "REWINDER"
@@ -664,12 +675,25 @@ Partial Public Class frmConfigUtil
     ''' A setting that has no value yet is left out.
     ''' </summary>
     Private Sub SendSettings(ByVal ParamArray strNames() As String)
+        SendValues(PrinterSettings().Where(Function(kvSetting) kvSetting.Value IsNot Nothing And (strNames.Length = 0 Or strNames.Contains(kvSetting.Key))))
+    End Sub
+
+    ''' <summary>
+    ''' Sends the values as @PJL SET lines in one job, and tells whether they were sent. A printer
+    ''' whose PJL is protected by a password gets them only after the user gives it (frmSecurityCheck).
+    ''' </summary>
+    Private Function SendValues(ByVal kvSettings As IEnumerable(Of KeyValuePair(Of String, String))) As Boolean
         Try
+            If strPJLPassword <> "" Then
+                Dim frmCheck As New frmSecurityCheck
+                frmCheck.strSecurityType = "PJL Password"
+                frmCheck.strPassword = strPJLPassword
+                If frmCheck.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return False
+            End If
+
             strPrintData = strPrintDataBegin
-            For Each kvSetting As KeyValuePair(Of String, String) In PrinterSettings()
-                If kvSetting.Value IsNot Nothing And (strNames.Length = 0 Or strNames.Contains(kvSetting.Key)) Then
-                    strPrintData &= "@PJL SET " & kvSetting.Key & "=" & kvSetting.Value & vbCrLf
-                End If
+            For Each kvSetting As KeyValuePair(Of String, String) In kvSettings
+                strPrintData &= "@PJL SET " & kvSetting.Key & "=" & kvSetting.Value & vbCrLf
             Next
             strPrintData &= strPrintDataEnd
 
@@ -677,11 +701,13 @@ Partial Public Class frmConfigUtil
             strPrintData = Nothing
 
             WriteMessage("Informational", "Send To Printer was Successful", "")
+            Return True
         Catch ex As Exception
             MessageBox.Show("SendToPrinter: " & ex.Message, Me.Text)
             WriteMessage("Error", "SendToPrinter: " & ex.Message, ex.StackTrace)
+            Return False
         End Try
-    End Sub
+    End Function
 
 #End Region
 

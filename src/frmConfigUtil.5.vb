@@ -68,6 +68,7 @@ Partial Public Class frmConfigUtil
 
             ShowPage(PanelDashBoard)
             SetSTpPrinterModelSettings(strSelectedPrinterModel)
+            ddlToolsDateTimeTimeZone.Items.AddRange(clsTimeZoneInfo.GetTimeZones())
 
             WriteMessage("Informational", My.Resources.Resources.strAppName & " Started", "")
 

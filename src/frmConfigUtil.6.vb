@@ -933,7 +933,9 @@ Partial Public Class frmConfigUtil
                 End If
             Next
 
-            If ddlLanguageMenuLanguage.Items.Count > 0 Then ddlLanguageMenuLanguage.SelectedIndex = 0
+            ' The printer's own menu language, else the first.
+            SelectItemValue(ddlLanguageMenuLanguage, strDefaultLANGUAGE)
+            If ddlLanguageMenuLanguage.SelectedIndex < 0 And ddlLanguageMenuLanguage.Items.Count > 0 Then ddlLanguageMenuLanguage.SelectedIndex = 0
 
             strPrintDataReceived = Nothing
 

@@ -129,6 +129,7 @@ Partial Public Class frmConfigUtil
     Dim strDefaultWIRELESSIP As String
     Dim strDefaultWIRELESSSUBNET As String
     Dim strDefaultWIRELESSGATEWAY As String
+    Dim strDefaultLANGUAGE As String
 
 #End Region
 
@@ -614,6 +615,244 @@ Partial Public Class frmConfigUtil
         pbBasicPrintMediaAutoPaperSensorType.Hide()
         pbBasicPrintMediaAutoRibbonType.Hide()
         pbBasicPrintMediaAutoRibbonMode.Hide()
+    End Sub
+
+#End Region
+
+#Region " Tools Tab Items "
+
+    ' Date / Time
+
+    ''' <summary>
+    ''' Shows the printer's date and time (yyyy-MM-dd HH:mm:ss) and sets the lists to it.
+    ''' </summary>
+    Private Sub ShowDateTime(ByVal strDateTime As String)
+        lblToolsDateTimeCurrentData.Text = strDateTime
+        Dim dtPrinter As DateTime = DateTime.ParseExact(strDateTime, "yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        ddlToolsDateTimeYear.SelectedItem = dtPrinter.Year.ToString
+        ddlToolsDateTimeMonth.SelectedIndex = dtPrinter.Month - 1
+        ddlToolsDateTimeDay.SelectedIndex = dtPrinter.Day - 1
+        ddlToolsDateTimeHour.SelectedItem = dtPrinter.ToString("%h", Globalization.CultureInfo.InvariantCulture)
+        ddlToolsDateTimeMinutes.SelectedIndex = dtPrinter.Minute
+        ddlToolsDateTimeAMPM.SelectedItem = dtPrinter.ToString("tt", Globalization.CultureInfo.InvariantCulture)
+    End Sub
+
+    ''' <summary>
+    ''' The time of day that an hour, minutes and AM/PM list show, as HH:mm.
+    ''' </summary>
+    Private Function TimeOfDayValue(ByVal ddlHour As ComboBox, ByVal ddlMinutes As ComboBox, ByVal ddlAMPM As ComboBox) As String
+        Return (CInt(ddlHour.SelectedItem) Mod 12 + If(ddlAMPM.SelectedItem = "PM", 12, 0)).ToString("00") & ":" & ddlMinutes.SelectedItem
+    End Function
+
+    Private Sub btnToolsDateTimeSubmitDateTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnToolsDateTimeSubmitDateTime.Click
+        Try
+            Dim dtChosen As DateTime = DateTime.ParseExact(ddlToolsDateTimeYear.SelectedItem & "-" & (ddlToolsDateTimeMonth.SelectedIndex + 1).ToString("00") & "-" & _
+                CInt(ddlToolsDateTimeDay.SelectedItem).ToString("00") & " " & TimeOfDayValue(ddlToolsDateTimeHour, ddlToolsDateTimeMinutes, ddlToolsDateTimeAMPM), _
+                "yyyy-MM-dd HH:mm", Globalization.CultureInfo.InvariantCulture)
+            If SendValues(New Dictionary(Of String, String) From {{"DATETIME", dtChosen.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)}}) Then
+                ReadPrinterValues(strGetDateTime)
+            End If
+        Catch ex As Exception
+            MessageBox.Show("ToolsDateTime: " & ex.Message, Me.Text)
+            WriteMessage("Error", "ToolsDateTime: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ' Time Zone
+
+    Private Function DSTBeginLists() As ComboBox()
+        Return New ComboBox() {ddlToolsDateTimeDSTBeginMonth, ddlToolsDateTimeDSTBeginWeek, ddlToolsDateTimeDSTBeginDay, _
+                               ddlToolsDateTimeDSTBeginHour, ddlToolsDateTimeDSTBeginMinutes, ddlToolsDateTimeDSTBeginAMPM}
+    End Function
+
+    Private Function DSTEndLists() As ComboBox()
+        Return New ComboBox() {ddlToolsDateTimeDSTEndMonth, ddlToolsDateTimeDSTEndWeek, ddlToolsDateTimeDSTEndDay, _
+                               ddlToolsDateTimeDSTEndHour, ddlToolsDateTimeDSTEndMinutes, ddlToolsDateTimeDSTEndAMPM}
+    End Function
+
+    ''' <summary>
+    ''' Sets a DST row (month, week, day, hour, minutes, AM/PM) to a change of the clocks: the
+    ''' week is the weekday's count in its month, the Last one where no other follows.
+    ''' </summary>
+    Private Sub ShowDSTChange(ByVal ddlRow() As ComboBox, ByVal dtChange As DateTime)
+        ddlRow(0).SelectedIndex = dtChange.Month - 1
+        ddlRow(1).SelectedIndex = If(dtChange.Day + 7 > DateTime.DaysInMonth(dtChange.Year, dtChange.Month), 4, (dtChange.Day - 1) \ 7)
+        ddlRow(2).SelectedIndex = dtChange.DayOfWeek
+        ddlRow(3).SelectedItem = dtChange.ToString("%h", Globalization.CultureInfo.InvariantCulture)
+        ddlRow(4).SelectedIndex = dtChange.Minute
+        ddlRow(5).SelectedItem = dtChange.ToString("tt", Globalization.CultureInfo.InvariantCulture)
+    End Sub
+
+    ''' <summary>
+    ''' A DST row as the printer takes it, such as MARCH,SECOND,SUNDAY,02:00.
+    ''' </summary>
+    Private Function DSTChangeValue(ByVal ddlRow() As ComboBox) As String
+        Return ItemValue(ddlRow(0)) & "," & ItemValue(ddlRow(1)) & "," & ItemValue(ddlRow(2)) & "," & TimeOfDayValue(ddlRow(3), ddlRow(4), ddlRow(5))
+    End Function
+
+    ''' <summary>
+    ''' Custom DST only where DST is observed; the DST rows can be changed only with custom DST,
+    ''' and otherwise show the zone's own rule.
+    ''' </summary>
+    Private Sub DSTRowsEnabled()
+        ckbToolsDateTimeTimeZoneCustomDST.Enabled = Not ckbToolsDateTimeTimeZoneDSTNotObserved.Checked
+        For Each ddl As ComboBox In DSTBeginLists().Concat(DSTEndLists())
+            ddl.Enabled = ckbToolsDateTimeTimeZoneCustomDST.Enabled And ckbToolsDateTimeTimeZoneCustomDST.Checked
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A chosen zone fills its offsets and this year's DST rule; a zone whose clocks do not change
+    ''' is marked DST not observed.
+    ''' </summary>
+    Private Sub ddlToolsDateTimeTimeZone_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlToolsDateTimeTimeZone.SelectedIndexChanged
+        Try
+            If ddlToolsDateTimeTimeZone.SelectedIndex >= 0 Then
+                Tzi = ddlToolsDateTimeTimeZone.SelectedItem
+                txtToolsDateTimeUTCStdOffset.Text = Tzi.StandardOffset
+                txtToolsDateTimeUTCCurOffset.Text = Tzi.CurrentOffset
+                Dim dtChanges() As DateTime = Tzi.DaylightChanges(Now.Year)
+                If dtChanges IsNot Nothing Then
+                    ShowDSTChange(DSTBeginLists, dtChanges(0))
+                    ShowDSTChange(DSTEndLists, dtChanges(1))
+                End If
+                ckbToolsDateTimeTimeZoneCustomDST.Checked = False
+                ckbToolsDateTimeTimeZoneDSTNotObserved.Checked = dtChanges Is Nothing
+                DSTRowsEnabled()
+            End If
+        Catch ex As Exception
+            MessageBox.Show("ToolsTimeZone: " & ex.Message, Me.Text)
+            WriteMessage("Error", "ToolsTimeZone: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub ckbToolsDateTimeTimeZoneDST_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbToolsDateTimeTimeZoneCustomDST.CheckedChanged, _
+            ckbToolsDateTimeTimeZoneDSTNotObserved.CheckedChanged
+        DSTRowsEnabled()
+    End Sub
+
+    ''' <summary>
+    ''' An offset box as frmConnectNetwork's txtIPAddress_TextChanged checks an address: green for
+    ''' an offset such as -05:00, red otherwise; Submit Time Zone only while both are valid.
+    ''' </summary>
+    Private Sub txtToolsDateTimeUTCOffset_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtToolsDateTimeUTCCurOffset.TextChanged, _
+            txtToolsDateTimeUTCStdOffset.TextChanged
+        Dim objRexExPattern As New System.Text.RegularExpressions.Regex("^[+-](0\d|1[0-4]):[0-5]\d$")
+        For Each txtOffset As TextBox In New TextBox() {txtToolsDateTimeUTCStdOffset, txtToolsDateTimeUTCCurOffset}
+            txtOffset.ForeColor = If(objRexExPattern.IsMatch(txtOffset.Text), Color.Green, Color.Red)
+        Next
+        btnToolsDateTimeSubmitTimeZone.Enabled = objRexExPattern.IsMatch(txtToolsDateTimeUTCStdOffset.Text) And objRexExPattern.IsMatch(txtToolsDateTimeUTCCurOffset.Text) _
+            And Tzi IsNot Nothing
+    End Sub
+
+    Private Sub btnToolsDateTimeSubmitTimeZone_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnToolsDateTimeSubmitTimeZone.Click
+        Dim blObserved As Boolean = Not ckbToolsDateTimeTimeZoneDSTNotObserved.Checked
+        SendValues(New Dictionary(Of String, String) From {{"TIMEZONE", Tzi.Id}, {"UTCSTDOFFSET", txtToolsDateTimeUTCStdOffset.Text}, _
+            {"UTCCUROFFSET", txtToolsDateTimeUTCCurOffset.Text}, {"DSTOBSERVED", If(blObserved, "ON", "OFF")}, _
+            {"DSTBEGIN", If(blObserved, DSTChangeValue(DSTBeginLists), "")}, {"DSTEND", If(blObserved, DSTChangeValue(DSTEndLists), "")}})
+    End Sub
+
+    ' Maintenance
+
+    Private Sub btnToolsMaintenanceSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnToolsMaintenanceSubmit.Click
+        SendValues(New Dictionary(Of String, String) From {{"MAINTALARMDISTANCE", LengthValue(nudToolsMaintenanceMaintAlarmDist)}})
+    End Sub
+
+    ' Calibrate
+
+    Private Sub btnToolsCalibrateCalibratePaper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnToolsCalibrateCalibratePaper.Click
+        SendPrinterCommand("CalibratePaper", "@PJL CALIBRATE PAPER")
+    End Sub
+
+    Private Sub btnToolsCalibrateCalibrateSensors_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnToolsCalibrateCalibrateSensors.Click
+        SendPrinterCommand("CalibrateSensors", "@PJL CALIBRATE SENSORS")
+    End Sub
+
+    ' Security
+
+    Private Function SecurityLevelValue() As String
+        Return If(rbToolsSecuritySecurityLevelAll.Checked, "ALL", If(rbToolsSecuritySecurityLevelProtected.Checked, "PROTECTED", "NONE"))
+    End Function
+
+    ''' <summary>
+    ''' The password boxes only where a password applies; Submit only while they match.
+    ''' </summary>
+    Private Sub ToolsSecurity_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbToolsSecuritySecurityLevelAll.CheckedChanged, _
+            rbToolsSecuritySecurityLevelNone.CheckedChanged, rbToolsSecuritySecurityLevelProtected.CheckedChanged, _
+            txtToolsSecurityMenuPassword.TextChanged, txtToolsSecurityMenuPasswordConfirm.TextChanged
+        Dim blPassword As Boolean = SecurityLevelValue() <> "NONE"
+        txtToolsSecurityMenuPassword.Enabled = blPassword
+        txtToolsSecurityMenuPasswordConfirm.Enabled = blPassword
+        Dim blEqual As Boolean = txtToolsSecurityMenuPassword.Text = txtToolsSecurityMenuPasswordConfirm.Text
+        pbToolsSecurityPasswordCheck.Image = If(blEqual, My.Resources.Resources.TextBoxes_Equal, My.Resources.Resources.TextBoxes_NotEqual)
+        pbToolsSecurityPasswordCheck.Tag = If(blEqual, "Equal", "NotEqual")
+        pbToolsSecurityPasswordCheck.Visible = blPassword
+        btnToolsSecuritySubmit.Enabled = blEqual Or Not blPassword
+    End Sub
+
+    ''' <summary>
+    ''' A printer whose menu is protected is changed only after its current menu password is given.
+    ''' </summary>
+    Private Sub btnToolsSecuritySubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnToolsSecuritySubmit.Click
+        Try
+            If strPrinterMenuSecurityMode <> "" And strPrinterMenuSecurityMode <> "NONE" Then
+                Dim frmMenuPassword As New frmMenuSecurityChange
+                frmMenuPassword.strPassword = strPrinterMenuPassword
+                If frmMenuPassword.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
+            End If
+
+            Dim strPassword As String = If(SecurityLevelValue() = "NONE", "", txtToolsSecurityMenuPassword.Text)
+            If SendValues(New Dictionary(Of String, String) From {{"MENUSECURITY", SecurityLevelValue()}, {"MENUPASSWORD", strPassword}}) Then
+                strPrinterMenuSecurityMode = SecurityLevelValue()
+                strPrinterMenuPassword = strPassword
+            End If
+        Catch ex As Exception
+            MessageBox.Show("ToolsSecurity: " & ex.Message, Me.Text)
+            WriteMessage("Error", "ToolsSecurity: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Language Tab Items "
+
+    Private Sub ddlLanguageMenuLanguage_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlLanguageMenuLanguage.SelectedIndexChanged
+        btnLanguageSubmit.Enabled = ddlLanguageMenuLanguage.SelectedIndex >= 0
+    End Sub
+
+    Private Sub btnLanguageSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLanguageSubmit.Click
+        If SendValues(New Dictionary(Of String, String) From {{"LANGUAGE", ItemValue(ddlLanguageMenuLanguage)}}) Then strDefaultLANGUAGE = ItemValue(ddlLanguageMenuLanguage)
+    End Sub
+
+    ''' <summary>
+    ''' Inches or millimetres: the length controls are shown again in the new units, with their
+    ''' ranges, and read back in inches, so the same length is sent either way.
+    ''' </summary>
+    Private Sub rbLanguageUnits_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbLanguageInches.CheckedChanged, rbLanguageMM.CheckedChanged
+        If Not CType(sender, RadioButton).Checked Or intUnitsOfMeasureEnabled <> 1 Or strUnitsOfMeasure = If(rbLanguageMM.Checked, "mm", "inches") Then Exit Sub
+        Dim nudLengths() As NumericUpDown = {nudAdvPageFormatPrintWidth, nudAdvPageFormatPrintLength, nudAdvPageFormatHorizontalOffset, nudAdvPageFormatVerticalOffset, _
+                                             nudAdvPrintMediaRibbonLowDiameter, nudAdvPrintMediaGapMarkOffset, nudAdvPrinterPresentationLabelPresentDistance, _
+                                             nudToolsMaintenanceMaintAlarmDist}
+        Dim strInches() As String = nudLengths.Select(Function(nud) LengthValue(nud)).ToArray
+
+        intUnitsOfMeasureEnabled = 0
+        strUnitsOfMeasure = If(rbLanguageMM.Checked, "mm", "inches")
+        For i As Integer = 0 To nudLengths.Length - 1
+            Dim blEnabled As Boolean = nudLengths(i).Enabled
+            If strUnitsOfMeasure = "mm" Then
+                nudLengths(i).Maximum *= 25.4D
+                nudLengths(i).Minimum *= 25.4D
+            Else
+                nudLengths(i).Minimum /= 25.4D
+                nudLengths(i).Maximum /= 25.4D
+            End If
+            ShowLength(nudLengths(i), strInches(i))
+            nudLengths(i).Enabled = blEnabled
+        Next
+        For Each lblUnits As Label In New Label() {lblUnitsOfMeasure1, lblUnitsOfMeasure2, lblUnitsOfMeasure3, lblUnitsOfMeasure4, lblUnitsOfMeasure8, lblUnitsOfMeasure13}
+            lblUnits.Text = strUnitsOfMeasure
+        Next
+        intUnitsOfMeasureEnabled = 1
     End Sub
 
 #End Region

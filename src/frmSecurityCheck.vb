@@ -37,7 +37,8 @@ Public Class frmSecurityCheck
             txtPassword.Text = ""
 
             ' Fields and controls are cleared before Close because FormClosed only hides this
-            ' instance, so a later showing starts empty.
+            ' instance, so a later showing starts empty. Only a match answers OK.
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Else
             MessageBox.Show("We are sorry, but the password entered does not match.", Me.Text)

@@ -163,7 +163,9 @@ Public Module Ui
     Public Sub AnswerMessageBox(ByVal strButton As String)
         Dim btnAnswer As Button = Nothing
         WaitFor(Function()
-                    btnAnswer = Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of Button)()) _
+                    ' Only a message box: the program's own dialogs have OK buttons too.
+                    btnAnswer = Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Assembly Is GetType(Form).Assembly) _
+                                .SelectMany(Function(f) f.Controls.OfType(Of Button)()) _
                                 .FirstOrDefault(Function(b) b.Text.Replace("&", "") = strButton)
                     Return btnAnswer IsNot Nothing
                 End Function)
