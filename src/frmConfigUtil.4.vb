@@ -136,6 +136,8 @@ Partial Public Class frmConfigUtil
             ' The fonts and symbol sets are answered as a list of names.
             Dim ddlNames As ComboBox = If(strGetValueType = "FONTS", ddlAdvPageFormatFont, If(strGetValueType = "SYMSETS", ddlAdvPageFormatSymbolSet, Nothing))
             If ddlNames IsNot Nothing AndAlso strData <> "" Then ddlNames.Items.Clear()
+            ' The sensors are read into the Test page's grid.
+            If strGetValueType = "SENSORS" Then dgvTestDiagnosticsSensorReadings.Rows.Clear()
 
             Do Until strData = ""
                 Dim strPiece As String = strData.Substring(0, strData.IndexOf(";"))
@@ -146,6 +148,8 @@ Partial Public Class frmConfigUtil
                     Dim strValue As String = strPiece.Substring(strPiece.IndexOf("=") + 1).Trim
                     If strGetValueType = "MODELINFO" Then
                         ModelInfoValuePlacement(strName, strValue)
+                    ElseIf strGetValueType = "SENSORS" Then
+                        dgvTestDiagnosticsSensorReadings.Rows.Add(strName, strValue)
                     Else
                         PrinterValuePlacement(strName, strValue)
                     End If
@@ -183,6 +187,15 @@ Partial Public Class frmConfigUtil
             Case "RIBBONLEVEL" : lblDashBoardSystemRibbonLevelData.Text = strDataValue
             Case "ODOMETER" : lblDashBoardSystemOdometerData.Text = strDataValue : lblToolsOdometersPrinterData.Text = strDataValue
             Case "PRINTHEADODOMETER" : lblDashBoardSystemPrintheadOdometerData.Text = strDataValue : lblToolsOdometersPrintheadData.Text = strDataValue
+            ' Test page
+            Case "CUTTERTOTALCYCLES" : lblTestTestOptionsTestResultsCutterTotalCyclesData.Text = strDataValue
+            Case "CUTTERERRORCOUNT" : lblTestTestOptionsTestResultsCutterErrorCountData.Text = strDataValue
+            Case "PRESENTSENSORTOTALCYCLES" : lblTestTestOptionsTestResultsPresentSensorTotalCyclesData.Text = strDataValue
+            Case "PRESENTSENSORERRORCOUNT" : lblTestTestOptionsTestResultsPresentSensorErrorCountData.Text = strDataValue
+            Case "REWINDERTOTALCYCLES" : lblTestTestOptionsTestResultsRewinderTotalCyclesData.Text = strDataValue
+            Case "REWINDERERRORCOUNT" : lblTestTestOptionsTestResultsRewinderErrorCountData.Text = strDataValue
+            Case "RIBBONASMTOTALCYCLES" : lblTestTestOptionsTestResultsRibbonAsmTotalCyclesData.Text = strDataValue
+            Case "RIBBONASMERRORCOUNT" : lblTestTestOptionsTestResultsRibbonAsmErrorCountData.Text = strDataValue
             ' Tools and Language pages
             Case "TIMEZONE" : ddlToolsDateTimeTimeZone.SelectedItem = ddlToolsDateTimeTimeZone.Items.Cast(Of clsTimeZoneInfo).FirstOrDefault(Function(z) z.Id = strDataValue)
             Case "MAINTALARMDISTANCE" : ShowLength(nudToolsMaintenanceMaintAlarmDist, strDataValue)

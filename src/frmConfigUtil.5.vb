@@ -69,6 +69,9 @@ Partial Public Class frmConfigUtil
             ShowPage(PanelDashBoard)
             SetSTpPrinterModelSettings(strSelectedPrinterModel)
             ddlToolsDateTimeTimeZone.Items.AddRange(clsTimeZoneInfo.GetTimeZones())
+            ' A test label is printed once one is chosen; the test tabs work in test mode only.
+            btnTestTestLabelsPrintTestLabel.Enabled = False
+            tcTestTestOptions.Enabled = False
 
             WriteMessage("Informational", My.Resources.Resources.strAppName & " Started", "")
 
@@ -107,11 +110,12 @@ Partial Public Class frmConfigUtil
             If CanCancel Then
 
                 ' The button's caption reflects the test-mode state: "Disable Test Options" means
-                ' test mode is on. Clicking it leaves test mode before the printer is
-                ' disconnected.
+                ' test mode is on. Its click leaves test mode before the printer is
+                ' disconnected; the handler is called, as PerformClick does nothing while the
+                ' button is hidden on another page.
                 If btnTestTestOptionsEnableTestOptions.Text = "Disable Test Options" Then
 
-                    btnTestTestOptionsEnableTestOptions.PerformClick()
+                    btnTestTestOptionsEnableTestOptions_Click(btnTestTestOptionsEnableTestOptions, EventArgs.Empty)
 
                 End If
 

@@ -235,6 +235,8 @@ Partial Public Class frmConfigUtil
                         chkBasicPrinterApplicatorMode.Enabled = False
                         'Advanced Forms
                         tpAdvancedPrinterOptions2.Enabled = False
+                        'Info Forms
+                        btnInfoApplicatorReport.Enabled = False
                     Else
                         blModelGpio = True
                         'Advanced Forms
@@ -243,6 +245,8 @@ Partial Public Class frmConfigUtil
                         chkBasicPrinterApplicatorMode.Enabled = True
                         'Advanced Forms
                         tpAdvancedPrinterOptions2.Enabled = True
+                        'Info Forms
+                        btnInfoApplicatorReport.Enabled = True
                     End If
                 Case "CUTTER"
                     If strDataValue = "0" Then

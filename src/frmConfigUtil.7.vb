@@ -857,4 +857,76 @@ Partial Public Class frmConfigUtil
 
 #End Region
 
+#Region " Test Tab Items "
+
+    Private Sub ddlTestPrintTestLabel_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlTestPrintTestLabel.SelectedIndexChanged
+        btnTestTestLabelsPrintTestLabel.Enabled = ddlTestPrintTestLabel.SelectedIndex >= 0
+    End Sub
+
+    ''' <summary>
+    ''' Prints the chosen test label as many times as the count says, in one job.
+    ''' </summary>
+    Private Sub btnTestTestLabelsPrintTestLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTestTestLabelsPrintTestLabel.Click
+        SendPrinterCommand("PrintTestLabel", String.Join(vbCrLf, Enumerable.Repeat("@PJL TESTLABEL " & ItemValue(ddlTestPrintTestLabel), CInt(nudTestTestLabelsCount.Value))))
+    End Sub
+
+    ''' <summary>
+    ''' Reads the printer's sensors again into the readings grid (DataParsingPrinterValues).
+    ''' </summary>
+    Private Sub btnTestDiagnosticsSensorRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTestDiagnosticsSensorRefresh.Click
+        Try
+            ReadPrinterValues(strGetStatSensors)
+        Catch ex As Exception
+            MessageBox.Show("TestDiagnosticsSensorRefresh: " & ex.Message, Me.Text)
+            WriteMessage("Error", "TestDiagnosticsSensorRefresh: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Puts the printer in test mode, or takes it out of it; the caption tells which, and the
+    ''' test tabs work only in test mode.
+    ''' </summary>
+    Private Sub btnTestTestOptionsEnableTestOptions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTestTestOptionsEnableTestOptions.Click
+        Try
+            Dim blTestMode As Boolean = btnTestTestOptionsEnableTestOptions.Text = "Enable Test Options"
+            PrinterExchange(If(blTestMode, strControlModeON, strControlModeOFF), False)
+            btnTestTestOptionsEnableTestOptions.Text = If(blTestMode, "Disable Test Options", "Enable Test Options")
+            tcTestTestOptions.Enabled = blTestMode
+            WriteMessage("Informational", "Test Options " & If(blTestMode, "Enabled", "Disabled"), "")
+        Catch ex As Exception
+            MessageBox.Show("TestOptions: " & ex.Message, Me.Text)
+            WriteMessage("Error", "TestOptions: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Asks the printer for one unit's test results (CUTTERRESULTS, PRESENTSENSORRESULTS,
+    ''' REWINDERRESULTS, RIBBONASMRESULTS), which fill the unit's total cycles and error count.
+    ''' </summary>
+    Private Sub btnTestTestOptionsViewResults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTestTestOptionsCutterViewResults.Click, _
+            btnTestTestOptionsPresentSensorViewResults.Click, btnTestTestOptionsRewinderViewResults.Click, btnTestTestOptionsRibbonAsmViewResults.Click
+        Try
+            ReadPrinterValues(PJLInfoQuery(CType(sender, Button).Name.Replace("btnTestTestOptions", "").Replace("ViewResults", "").ToUpper & "RESULTS"))
+        Catch ex As Exception
+            MessageBox.Show("TestOptionsViewResults: " & ex.Message, Me.Text)
+            WriteMessage("Error", "TestOptionsViewResults: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Info Tab Items "
+
+    ''' <summary>
+    ''' Each report button has the printer print its report: SYSTEMINFO, SYSTEM, SETTINGS, NETWORK,
+    ''' SERIAL, FONTS or APPLICATOR.
+    ''' </summary>
+    Private Sub btnInfoReport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInfoSystemInfo.Click, btnInfoSystemReport.Click, _
+            btnInfoSettingsReport.Click, btnInfoNetworkReport.Click, btnInfoSerialReport.Click, btnInfoFontsReport.Click, btnInfoApplicatorReport.Click
+        Dim strReport As String = CType(sender, Button).Name.Replace("btnInfo", "").Replace("Report", "").ToUpper
+        SendPrinterCommand(strReport & "Report", "@PJL PRINTREPORT " & strReport)
+    End Sub
+
+#End Region
+
 End Class
