@@ -52,6 +52,7 @@ Public Class ToolsPageTests
     Public Sub DateTimeIsShownAndSent()
         Dim frm As frmConfigUtil = ShowTools("btnToolsDateTime")
         Ui.Run(Sub()
+                   Ui.Find(Of TabControl)(frm, "tcToolsDateTime").SelectedTab = Ui.Find(Of TabPage)(frm, "tpToolsDateTime")
                    Assert.Equal("2026-12-15 12:00:00", Ui.Find(Of Label)(frm, "lblToolsDateTimeCurrentData").Text)
                    Assert.Equal("December", Ui.Find(Of ComboBox)(frm, "ddlToolsDateTimeMonth").SelectedItem)
                    Assert.Equal("12", Ui.Find(Of ComboBox)(frm, "ddlToolsDateTimeHour").SelectedItem)
@@ -235,6 +236,7 @@ Public Class ToolsPageTests
                        Assert.Equal("mm", Ui.Find(Of Label)(frm, "lblUnitsOfMeasure1").Text)
                        Ui.Find(Of Button)(frm, "btnAdvanced").PerformClick()
                        Ui.Find(Of Button)(frm, "btnAdvancedPageDefaults").PerformClick()
+                       Ui.Find(Of TabControl)(frm, "tcAdvPageDefaults").SelectedIndex = 0
                        Ui.Find(Of Button)(frm, "btnAdvPageDefaultsMediaSizeSubmit").PerformClick()
                        Ui.Find(Of RadioButton)(frm, "rbLanguageInches").Checked = True
                        Assert.Equal(4.25D, nudWidth.Value)
