@@ -247,6 +247,9 @@ Partial Public Class frmConfigUtil
     Public Sub SetSTpPrinterModelSettings(ByVal strPrinterModel As String)
         strSelectedPrinterModel = strPrinterModel
         sstlPrtModel.Text = "Printer Model = " & strPrinterModel
+        For i As Integer = 0 To PrinterModelItems.Length - 1
+            PrinterModelItems(i).Checked = PrinterModels(i) = strPrinterModel
+        Next
 
         ' The speeds, in inches per second, that the models print, feed and reverse at.
         For Each ddlSpeed As ComboBox In New ComboBox() {ddlAdvPrinterSpeedPrintSpeed, ddlAdvPrinterSpeedFeedSpeed, ddlAdvPrinterSpeedReverseSpeed}

@@ -929,4 +929,197 @@ Partial Public Class frmConfigUtil
 
 #End Region
 
+#Region " Menu Items "
+
+    ' File
+
+    ''' <summary>
+    ''' The settings the window holds, as the printer answers them: the text of a configuration file.
+    ''' </summary>
+    Private Function ConfigurationText() As String
+        Return "@PJL INFO VARIABLES" & vbCrLf & String.Concat(PrinterSettings().Where(Function(kvSetting) kvSetting.Value IsNot Nothing) _
+            .Select(Function(kvSetting) kvSetting.Key & "=" & kvSetting.Value & ";" & vbCrLf))
+    End Function
+
+    ''' <summary>
+    ''' Places the values of a configuration's text in the window, as Get Printer Values does.
+    ''' </summary>
+    Private Sub PlaceConfiguration(ByVal strConfiguration As String)
+        strGetValueType = "VARIABLES"
+        DataParsingPrinterValues(strConfiguration)
+    End Sub
+
+    Private Sub tsmiFileSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileSave.Click
+        Try
+            sfdConfigUtil.InitialDirectory = dirMyDocAppPath.FullName
+            sfdConfigUtil.FileName = My.Resources.strFileSaveDefFileName
+            sfdConfigUtil.DefaultExt = My.Resources.strFileSaveFilenameExtension
+            sfdConfigUtil.Filter = My.Resources.strFileSaveFilenameExtFilter
+            If sfdConfigUtil.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                IO.File.WriteAllText(sfdConfigUtil.FileName, ConfigurationText())
+                WriteMessage("Informational", "Configuration Saved: " & sfdConfigUtil.FileName, "")
+            End If
+        Catch ex As Exception
+            MessageBox.Show("FileSave: " & ex.Message, Me.Text)
+            WriteMessage("Error", "FileSave: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub tsmiFileOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileOpen.Click
+        Try
+            ofdConfigUtil.InitialDirectory = dirMyDocAppPath.FullName
+            ofdConfigUtil.FileName = ""
+            ofdConfigUtil.Filter = My.Resources.strFileOpenFilenameFilter
+            If ofdConfigUtil.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                Dim strConfiguration As String = IO.File.ReadAllText(ofdConfigUtil.FileName)
+                If strConfiguration.StartsWith("@PJL INFO VARIABLES") Then
+                    PlaceConfiguration(strConfiguration)
+                    WriteMessage("Informational", "Configuration Opened: " & ofdConfigUtil.FileName, "")
+                Else
+                    MessageBox.Show("We are sorry, but " & ofdConfigUtil.FileName & " is not a configuration file.", Me.Text)
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("FileOpen: " & ex.Message, Me.Text)
+            WriteMessage("Error", "FileOpen: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub tsmiFileResetDefaults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileResetDefaults.Click
+        If MessageBox.Show("Are you sure you want to return the settings to their defaults?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            ApplyPrinterModel(strSelectedPrinterModel)
+            PlaceConfiguration(ConfigurationText())
+            WriteMessage("Informational", "Reset Defaults was Successful", "")
+        End If
+    End Sub
+
+    Private Sub tsmiFileExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileExit.Click
+        Me.Close()
+    End Sub
+
+    ' Printer Model
+
+    Private Function PrinterModelItems() As ToolStripMenuItem()
+        Return New ToolStripMenuItem() {tsmiPrinterModelPrinter1, tsmiPrinterModelPrinter2, tsmiPrinterModelPrinter3, tsmiPrinterModelPrinter4, _
+                                        tsmiPrinterModelPrinter5, tsmiPrinterModelPrinter6, tsmiPrinterModelPrinter7}
+    End Function
+
+    Private Function PrinterModels() As String()
+        Return New String() {My.Resources.strPrt1ProductNameShort, My.Resources.strPrt2ProductNameShort, My.Resources.strPrt3ProductNameShort, My.Resources.strPrt4ProductNameShort, _
+                             My.Resources.strPrt5ProductNameShort, My.Resources.strPrt6ProductNameShort, My.Resources.strPrt7ProductNameShort}
+    End Function
+
+    ''' <summary>
+    ''' Takes on a model with its defaults, as frmConnectNetwork does for the printer it finds: the
+    ''' settings' defaults, the model's settings and its print media.
+    ''' </summary>
+    Private Sub ApplyPrinterModel(ByVal strModel As String)
+        Dim intModel As Integer = Array.IndexOf(PrinterModels(), strModel)
+        ResetDefaults()
+        LoadDataSetDefaultValues()
+        SetSTpPrinterModelSettings(strModel)
+        ddlBasicPrintMediaPaperType.SelectedIndex = If(intModel = 5, 1, 5)
+        ddlBasicPrintMediaRibbonType.SelectedIndex = If(intModel = 2 Or intModel = 5, 0, 1)
+        ddlBasicPrintMediaRibbonMode.SelectedIndex = If(intModel = 5, 0, 1)
+    End Sub
+
+    Private Sub tsmiPrinterModel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiPrinterModelPrinter1.Click, tsmiPrinterModelPrinter2.Click, _
+            tsmiPrinterModelPrinter3.Click, tsmiPrinterModelPrinter4.Click, tsmiPrinterModelPrinter5.Click, tsmiPrinterModelPrinter6.Click, tsmiPrinterModelPrinter7.Click
+        Try
+            ApplyPrinterModel(PrinterModels()(Array.IndexOf(PrinterModelItems(), sender)))
+            WriteMessage("Informational", "Printer Model " & strSelectedPrinterModel & " Selected", "")
+        Catch ex As Exception
+            MessageBox.Show("PrinterModel: " & ex.Message, Me.Text)
+            WriteMessage("Error", "PrinterModel: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    ' Help
+
+    Private Sub tsmiHelpHelpTopics_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiHelpHelpTopics.Click
+        OpenHelpFile("htmfiles/Contents.htm")
+    End Sub
+
+    Private Sub tsmiHelpViewLogFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiHelpViewLogFile.Click
+        ' Not modal: the viewer disposes itself as it closes, which ends no modal loop under Mono.
+        Dim frmLog As New frmViewLogFile
+        frmLog.Show(Me)
+    End Sub
+
+    Private Sub tsmiHelpCheckForUpdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiHelpCheckForUpdates.Click
+        ' The form's own instance, which Web_update.Main gives the newest version; not modal, as it
+        ' disposes itself as it closes.
+        frmAppUpdate.Show(Me)
+    End Sub
+
+    ''' <summary>
+    ''' The program's name, version and part number, with the link to its web site.
+    ''' </summary>
+    Private Sub tsmiHelpAbout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiHelpAbout.Click
+        Using frmAbout As New Form
+            frmAbout.Text = "About " & My.Resources.strAppName
+            frmAbout.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
+            frmAbout.StartPosition = FormStartPosition.CenterParent
+            frmAbout.ClientSize = New Size(380, 150)
+            frmAbout.Controls.Add(New PictureBox With {.Image = My.Resources.AboutScreen_Logo, .Location = New Point(10, 10), .Size = New Size(64, 64), .SizeMode = PictureBoxSizeMode.Zoom})
+            frmAbout.Controls.Add(New Label With {.Name = "lblAbout", .Location = New Point(90, 10), .Size = New Size(280, 60), _
+                .Text = My.Resources.strAppName & vbCrLf & "Version " & Application.ProductVersion & vbCrLf & "Part Number " & My.Resources.strAppPartNumber})
+            Dim lnkWeb As New LinkLabel With {.Name = "lnkAbout", .Location = New Point(90, 80), .AutoSize = True, .Text = My.Resources.strMenuHelpWWWURL, _
+                .LinkColor = Color.FromArgb(CInt(My.Resources.strAboutURLLinkColorR), CInt(My.Resources.strAboutURLLinkColorG), CInt(My.Resources.strAboutURLLinkColorB))}
+            AddHandler lnkWeb.LinkClicked, Sub() Process.Start(My.Resources.strMenuHelpWWWURL)
+            frmAbout.Controls.Add(lnkWeb)
+            Dim btnOK As New Button With {.Text = "OK", .DialogResult = Windows.Forms.DialogResult.OK, .Location = New Point(290, 115)}
+            frmAbout.Controls.Add(btnOK)
+            frmAbout.AcceptButton = btnOK
+            frmAbout.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ' Utilities: each dialog works through the main window's connection. They dispose themselves
+    ' as they close, so they are not modal (a modal loop would not end under Mono).
+
+    Private Sub tsmiUtilitiesFontDownload_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiUtilitiesFontDownload.Click
+        Try
+            Dim frmFonts As New frmFontDownload
+            frmFonts.strConnectivityStatus = strConnectionStatus
+            frmFonts.strConnectivityType = lblConnectivityResult.Text
+            frmFonts.TCPIPAddress = TCPIPAddress
+            frmFonts.strUSBHandle = strUSBHandle
+            frmFonts.Show(Me)
+        Catch ex As Exception
+            MessageBox.Show("FontDownload: " & ex.Message, Me.Text)
+            WriteMessage("Error", "FontDownload: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub tsmiUtilitiesPingTest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiUtilitiesPingTest.Click
+        Dim frmPing As New frmPingTest
+        frmPing.Show(Me)
+    End Sub
+
+    Private Sub tsmiUtilitiesPrintFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiUtilitiesPrintFile.Click
+        Dim frmPrint As New frmPrintFile
+        frmPrint.strConnectivityStatus = strConnectionStatus
+        frmPrint.strConnectivityType = lblConnectivityResult.Text
+        frmPrint.TCPIPAddress = TCPIPAddress
+        frmPrint.strUSBHandle = strUSBHandle
+        frmPrint.strSTPrinterUpgradeUtilPath = strSTPrinterUpgradeUtilPath
+        frmPrint.Show(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the printer upgrade utility that frmConfigUtil_Load found.
+    ''' </summary>
+    Private Sub tsmiUtilitiesSTPrinterUpgradeUtility_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiUtilitiesSTPrinterUpgradeUtility.Click
+        Try
+            Process.Start(strSTPrinterUpgradeUtilPath)
+            WriteMessage("Informational", My.Resources.strUpgradeUtilityProductName & " Started", "")
+        Catch ex As Exception
+            MessageBox.Show("UpgradeUtility: " & ex.Message, Me.Text)
+            WriteMessage("Error", "UpgradeUtility: " & ex.Message, ex.StackTrace)
+        End Try
+    End Sub
+
+#End Region
+
 End Class

@@ -40,12 +40,7 @@ Public Class NavigationTests
 
     <Fact>
     Public Sub HelpLinkOpensItsPageInTheHelpProgram()
-        ' As the start command does, the help stand-in is put where OpenHelpFile looks.
-        Dim strHelpDir As String = Path.Combine(Application.StartupPath, "Help")
-        Directory.CreateDirectory(strHelpDir)
-        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(NavigationTests).Assembly.Location), "Help", "helpviewer"), Path.Combine(strHelpDir, "helpviewer"), True)
-        Dim strPages As String = Path.GetTempFileName()
-        Environment.SetEnvironmentVariable("PW_HELP_LOG", strPages)
+        Dim strPages As String = Ui.HelpLog()
 
         Dim frm As frmConfigUtil = Ui.OpenMainWindow()
         Ui.Run(Sub()

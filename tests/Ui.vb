@@ -23,7 +23,11 @@ Public Module Ui
                                 ctl = New Control
                                 ctl.CreateControl()
                                 ready.Set()
-                                Application.Run()
+                                ' The loop goes on after the program ends (Application.Exit), as Mono's
+                                ' asynchronous work (a download, say) reports back to this thread alone.
+                                Do
+                                    Application.Run()
+                                Loop
                             End Sub)
         thdLoop.IsBackground = True
         thdLoop.SetApartmentState(ApartmentState.STA)
@@ -164,13 +168,46 @@ Public Module Ui
         Dim btnAnswer As Button = Nothing
         WaitFor(Function()
                     ' Only a message box: the program's own dialogs have OK buttons too.
-                    btnAnswer = Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Assembly Is GetType(Form).Assembly) _
+                    btnAnswer = Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Assembly Is GetType(Form).Assembly And f.Visible) _
                                 .SelectMany(Function(f) f.Controls.OfType(Of Button)()) _
                                 .FirstOrDefault(Function(b) b.Text.Replace("&", "") = strButton)
                     Return btnAnswer IsNot Nothing
                 End Function)
         Run(Sub() btnAnswer.PerformClick())
     End Sub
+
+    ''' <summary>
+    ''' Answers Mono's open or save file dialog with a file's full path, by its button's caption.
+    ''' </summary>
+    Public Sub AnswerFileDialog(ByVal strPath As String, ByVal strButton As String)
+        Dim cbFileName As ComboBox = Nothing
+        WaitFor(Function()
+                    cbFileName = Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Assembly Is GetType(Form).Assembly And f.Visible) _
+                                 .SelectMany(Function(f) AllControls(f)).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                    Return cbFileName IsNot Nothing
+                End Function)
+        Run(Sub()
+                cbFileName.Text = strPath
+                AllControls(cbFileName.FindForm).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = strButton).PerformClick()
+            End Sub)
+    End Sub
+
+    Private Function AllControls(ByVal ctlParent As Control) As IEnumerable(Of Control)
+        Return ctlParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>
+    ''' Puts the help stand-in where OpenHelpFile looks, as the start command does, and returns the
+    ''' file where it records the pages asked for.
+    ''' </summary>
+    Public Function HelpLog() As String
+        Dim strHelpDir As String = IO.Path.Combine(Application.StartupPath, "Help")
+        IO.Directory.CreateDirectory(strHelpDir)
+        IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Ui).Assembly.Location), "Help", "helpviewer"), IO.Path.Combine(strHelpDir, "helpviewer"), True)
+        Dim strPages As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("PW_HELP_LOG", strPages)
+        Return strPages
+    End Function
 
     ''' <summary>
     ''' Clicks a control that has no PerformClick, such as a picture.

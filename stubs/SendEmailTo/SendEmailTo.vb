@@ -27,7 +27,7 @@ Namespace SendEmailTo
             Directory.CreateDirectory(strMessage)
             File.WriteAllText(Path.Combine(strMessage, "message.txt"), "To: " & String.Join("; ", lstRecipientsTo) & vbCrLf & "Subject: " & strSubject & vbCrLf & vbCrLf & strBody & vbCrLf)
             For Each strFile As String In lstAttachments
-                File.Copy(strFile, Path.Combine(strMessage, Path.GetFileName(strFile)))
+                File.Copy(strFile, Path.Combine(strMessage, Path.GetFileName(strFile.Replace("\"c, "/"c))))
             Next
             Return strMessage
         End Function

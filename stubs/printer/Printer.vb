@@ -2,13 +2,15 @@
 ' USB stand-in, its USB path. It listens on 127.0.0.1 and keeps a table of PJL variables, read
 ' from table.txt: "@PJL INFO <CATEGORY>" is answered with "@PJL INFO <CATEGORY>", CR LF and the
 ' category's NAME=value; pairs, "@PJL SET NAME=value" changes the table (VARIABLES first),
-' "@PJL INITIALIZE" returns it to the file's factory values, and every other job
+' "@PJL INITIALIZE" returns it to the file's factory values, FSDOWNLOAD and FSDELETE add and
+' remove downloaded fonts, and every other job
 ' (labels, reports, printed files, feed, reboot, calibrate) is written to the jobs folder.
 ' Usage: printer [port] [jobs folder] [table file]; defaults 9100, ./jobs, table.txt beside it.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
+Imports System.Text.RegularExpressions
 
 Module Printer
 
@@ -89,13 +91,29 @@ Module Printer
     Function HandleJob(ByVal strJob As String) As String
         Dim sbReply As New StringBuilder
         Dim blOther As Boolean = False
+
+        ' A font download or delete names the font as "0:<name>=<typeface id>.ttf"; a download's
+        ' font bytes follow its line. The font joins, or leaves, the font files and resident fonts.
+        Dim mtFont As Match = Regex.Match(strJob, "@PJL FS(DOWNLOAD|DELETE) [^\r\n]*NAME=""0:([^=""]+)=([^.""]+)\.ttf""")
+        If mtFont.Success Then
+            Dim strName As String = mtFont.Groups(2).Value
+            Dim strId As String = mtFont.Groups(3).Value
+            Category("FONTFILES").RemoveAll(Function(v) v.EndsWith("=" & strId & ".ttf"))
+            Category("RESIDENTFONTS").RemoveAll(Function(v) v.StartsWith(strId & ","))
+            If mtFont.Groups(1).Value = "DOWNLOAD" Then
+                Category("FONTFILES").Add(strName & "=" & strId & ".ttf")
+                Category("RESIDENTFONTS").Add(strId & "," & strName)
+            End If
+            Return ""
+        End If
         For Each strLine As String In strJob.Replace(UEL, vbLf).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
             Dim strCommand As String = strLine.Trim
             If strCommand.StartsWith("@PJL INFO ") Then
                 Dim strName As String = strCommand.Substring(10).Trim.ToUpper
                 Dim lstValues As List(Of String) = Category(strName)
                 sbReply.Append("@PJL INFO " & strName & vbCrLf)
-                If lstValues IsNot Nothing Then sbReply.Append(String.Join("", lstValues.Select(Function(v) v & ";")))
+                ' The font lists answer one font a line.
+                If lstValues IsNot Nothing Then sbReply.Append(String.Join(If(strName.Contains("FONT"), vbCrLf, ""), lstValues.Select(Function(v) v & ";")))
             ElseIf strCommand = "@PJL INITIALIZE" Then
                 ' Back to the factory values: the table as the file holds it.
                 Table.Clear()

@@ -1,0 +1,254 @@
+Imports System.IO
+Imports System.Net.Sockets
+Imports System.Threading.Tasks
+
+''' <summary>
+''' The registry setup step (stubs/registry) and the update server (stubs/update on
+''' 127.0.0.1:8089), as the README sets them up.
+''' </summary>
+Public Class MenuStandIns
+    Implements IDisposable
+
+    Public Shared ReadOnly strRoot As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(MenuStandIns).Assembly.Location), "..", "..", "..", ".."))
+    Private ReadOnly prcUpdate As Process
+
+    Public Sub New()
+        Using prcSetup As Process = Process.Start(New ProcessStartInfo("csharp", "stubs/registry/setup.cs") With {.WorkingDirectory = strRoot, .UseShellExecute = False})
+            prcSetup.WaitForExit()
+            Assert.Equal(0, prcSetup.ExitCode)
+        End Using
+        prcUpdate = Process.Start(New ProcessStartInfo("python3", "-m http.server --bind 127.0.0.1 8089 --directory stubs/update") With {.WorkingDirectory = strRoot, .UseShellExecute = False})
+        Ui.WaitFor(Function()
+                       Try
+                           Using client As New TcpClient("127.0.0.1", 8089)
+                           End Using
+                           Return True
+                       Catch ex As SocketException
+                           Return False
+                       End Try
+                   End Function)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        prcUpdate.Kill()
+        prcUpdate.WaitForExit()
+    End Sub
+
+End Class
+
+''' <summary>
+''' The File, Printer Model, Help and Utilities menus with their dialogs.
+''' </summary>
+Public Class MenuTests
+    Implements IClassFixture(Of PrinterStandIn), IClassFixture(Of MenuStandIns)
+
+    Private ReadOnly printer As PrinterStandIn
+
+    Public Sub New(ByVal printer As PrinterStandIn, ByVal standIns As MenuStandIns)
+        Me.printer = printer
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a menu item whose job shows a modal dialog, and answers the dialog meanwhile.
+    ''' </summary>
+    Private Shared Sub ClickAndAnswer(ByVal frm As Form, ByVal strItem As String, ByVal answer As Action)
+        ClickAndAnswer(Sub() Ui.MenuItem(frm, strItem).PerformClick(), answer)
+    End Sub
+
+    Private Shared Sub ClickAndAnswer(ByVal click As Action, ByVal answer As Action)
+        Dim tskAnswer As Task = Task.Run(answer)
+        Ui.Run(click)
+        tskAnswer.Wait()
+    End Sub
+
+    Private Shared Function TempFile(ByVal strExtension As String) As String
+        Return Path.Combine(Path.GetTempPath(), "pwtest-" & Guid.NewGuid().ToString("N") & strExtension)
+    End Function
+
+    <Fact>
+    Public Sub SavedConfigurationIsOpenedAgainAndOtherFilesAreRefused()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Dim strFile As String = TempFile(".stc")
+        Dim rbTransparent As RadioButton = Ui.Run(Function() Ui.Find(Of RadioButton)(frm, "rbAdvPageFormatRasterModeTransparent"))
+        Ui.Run(Sub() rbTransparent.Checked = True)
+        ClickAndAnswer(frm, "tsmiFileSave", Sub() Ui.AnswerFileDialog(strFile, "Save"))
+        Assert.Contains("RASTERMODE=TRANSPARENT;", File.ReadAllText(strFile))
+
+        Ui.Run(Sub() Ui.Find(Of RadioButton)(frm, "rbAdvPageFormatRasterModeOpaque").Checked = True)
+        ClickAndAnswer(frm, "tsmiFileOpen", Sub() Ui.AnswerFileDialog(strFile, "Open"))
+        Assert.True(Ui.Run(Function() rbTransparent.Checked))
+
+        Dim strOther As String = TempFile(".stc")
+        File.WriteAllText(strOther, "RASTERMODE=OPAQUE;")
+        ClickAndAnswer(frm, "tsmiFileOpen", Sub()
+                                                Ui.AnswerFileDialog(strOther, "Open")
+                                                Ui.AnswerMessageBox("OK")
+                                            End Sub)
+        Assert.True(Ui.Run(Function() rbTransparent.Checked))
+    End Sub
+
+    <Fact>
+    Public Sub ResetDefaultsReturnsTheSettingsToTheirDefaults()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub() Ui.Find(Of RadioButton)(frm, "rbAdvPageFormatRasterModeTransparent").Checked = True)
+        ClickAndAnswer(frm, "tsmiFileResetDefaults", Sub() Ui.AnswerMessageBox("Yes"))
+        Assert.True(Ui.Run(Function() Ui.Find(Of RadioButton)(frm, "rbAdvPageFormatRasterModeOpaque").Checked))
+    End Sub
+
+    <Fact>
+    Public Sub PrinterModelItemsSwitchTheModel()
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Ui.Run(Sub()
+                   Dim tsmiModel7 As ToolStripMenuItem = CType(Ui.MenuItem(frm, "tsmiPrinterModelPrinter7"), ToolStripMenuItem)
+                   Dim tsmiModel3 As ToolStripMenuItem = CType(Ui.MenuItem(frm, "tsmiPrinterModelPrinter3"), ToolStripMenuItem)
+                   tsmiModel7.PerformClick()
+                   Assert.Equal("H8308p", frm.strSelectedPrinterModel)
+                   Assert.True(tsmiModel7.Checked)
+                   Assert.False(tsmiModel3.Checked)
+                   tsmiModel3.PerformClick()
+                   Assert.Equal("p1120n", frm.strSelectedPrinterModel)
+                   Assert.True(tsmiModel3.Checked)
+                   Assert.False(tsmiModel7.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitEndsTheProgram()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiFileExit").PerformClick())
+        Assert.True(Ui.ProgramEnded())
+    End Sub
+
+    <Fact>
+    Public Sub HelpTopicsOpenTheContents()
+        Dim strPages As String = Ui.HelpLog()
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiHelpHelpTopics").PerformClick())
+        Ui.WaitFor(Function() File.ReadAllText(strPages).Contains("page htmfiles/Contents.htm"))
+    End Sub
+
+    <Fact>
+    Public Sub LogViewerShowsTheLogAndMailsIt()
+        Dim strOutbox As String = TempFile("")
+        Environment.SetEnvironmentVariable("PW_OUTBOX", strOutbox)
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiHelpViewLogFile").PerformClick())
+        Dim frmLog As frmViewLogFile = Ui.WaitForForm(Of frmViewLogFile)()
+        Ui.Run(Sub()
+                   Assert.Contains("Configuration Utility Started", Ui.Find(Of RichTextBox)(frmLog, "rtbViewLogFile").Text)
+                   Ui.Find(Of Button)(frmLog, "btnEmailLogFile").PerformClick()
+                   Ui.Find(Of Button)(frmLog, "btnClose").PerformClick()
+               End Sub)
+        Assert.Single(Directory.GetFiles(strOutbox, "ConfigUtil.log", SearchOption.AllDirectories))
+    End Sub
+
+    <Fact>
+    Public Sub CheckForUpdatesReportsTheNewerVersionAndDownloadsIt()
+        Dim strFolder As String = TempFile("")
+        Directory.CreateDirectory(strFolder)
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiHelpCheckForUpdates").PerformClick())
+        Dim frmUpdate As frmAppUpdate = Ui.WaitForForm(Of frmAppUpdate)()
+        Dim btnDownload As Button = Ui.Run(Function()
+                                               Assert.Equal("1.1.0", Ui.Find(Of Label)(frmUpdate, "lblNewVersionData").Text)
+                                               ' Application.ProductVersion is the test runner's here ("2.9.3+..."), which the
+                                               ' form cannot compare; the program's own (1.0.0) is older than 1.1.0.
+                                               Ui.Find(Of Panel)(frmUpdate, "PanelNoConnection").Visible = False
+                                               Ui.Find(Of Panel)(frmUpdate, "PanelUpdateAvailable").Visible = True
+                                               frmUpdate.fbdAppUpdate.SelectedPath = strFolder
+                                               Return Ui.Find(Of Button)(frmUpdate, "btnDownload")
+                                           End Function)
+        Try
+            ClickAndAnswer(Sub() btnDownload.PerformClick(), Sub() Ui.AnswerMessageBox("OK"))
+            Dim strDownload As String = File.ReadAllText(Path.Combine(MenuStandIns.strRoot, "stubs", "update", "ConfigUtilSetup.exe"))
+            Dim strDownloaded As String = Path.Combine(strFolder, "ConfigUtilSetup.exe")
+            ' Cancel is enabled again once the download has ended.
+            Ui.WaitFor(Function() Ui.Find(Of Button)(frmUpdate, "btnCancel").Enabled)
+            Assert.Equal(strDownload, File.ReadAllText(strDownloaded))
+        Finally
+            Ui.Run(Sub() frmUpdate.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheVersionAndPartNumber()
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Dim strAbout As String = Nothing
+        ClickAndAnswer(frm, "tsmiHelpAbout", Sub()
+                                                 Dim frmAbout As Form = Nothing
+                                                 Ui.WaitFor(Function()
+                                                                frmAbout = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "About Configuration Utility")
+                                                                Return frmAbout IsNot Nothing
+                                                            End Function)
+                                                 strAbout = Ui.Run(Function() frmAbout.Controls("lblAbout").Text)
+                                                 Ui.AnswerMessageBox("OK")
+                                             End Sub)
+        Assert.Contains("Version " & Application.ProductVersion, strAbout)
+        Assert.Contains("PW-CU-100", strAbout)
+    End Sub
+
+    <Fact>
+    Public Sub FontIsDownloadedToThePrinterAndDeleted()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiUtilitiesFontDownload").PerformClick())
+        Dim frmFonts As frmFontDownload = Ui.WaitForForm(Of frmFontDownload)()
+        Ui.Run(Sub()
+                   Assert.Contains("0 - Courier", Ui.Find(Of ComboBox)(frmFonts, "ddlCurrentPrinterFonts").Items.Cast(Of String))
+                   Ui.Find(Of ComboBox)(frmFonts, "ddlFontList").SelectedItem = "DejaVuSans (TrueType)"
+                   Ui.Find(Of TextBox)(frmFonts, "txtTypefaceID").Text = "123"
+               End Sub)
+        ClickAndAnswer(Sub() Ui.Find(Of Button)(frmFonts, "btnDownloadFont").PerformClick(), Sub() Ui.AnswerMessageBox("Yes"))
+        Assert.Contains("DejaVuSans=123.ttf;", printer.Query("FONTFILES"))
+        Assert.Equal("DejaVuSans (123)", Ui.Run(Function() Ui.Find(Of ComboBox)(frmFonts, "ddlCurrentDownloadedFonts").SelectedItem))
+
+        ClickAndAnswer(Sub() Ui.Find(Of Button)(frmFonts, "btnDeleteCurrentDownloadedFont").PerformClick(), Sub() Ui.AnswerMessageBox("Yes"))
+        Assert.DoesNotContain("DejaVuSans=123.ttf", printer.Query("FONTFILES"))
+        Ui.Run(Sub() frmFonts.Close())
+    End Sub
+
+    <Fact>
+    Public Sub PingTestAnswersForTheLoopbackAddress()
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiUtilitiesPingTest").PerformClick())
+        Dim frmPing As frmPingTest = Ui.WaitForForm(Of frmPingTest)()
+        Dim strReply As String = Ui.Run(Function()
+                                            Ui.Find(Of TextBox)(frmPing, "txtIPAddress").Text = "127.0.0.1"
+                                            Ui.Find(Of Button)(frmPing, "btnPingSingle").PerformClick()
+                                            Dim strText As String = Ui.Find(Of TextBox)(frmPing, "txtPingReply").Text
+                                            frmPing.Close()
+                                            Return strText
+                                        End Function)
+        Assert.Contains("Status: Success", strReply)
+    End Sub
+
+    <Fact>
+    Public Sub PrintedFileReachesThePrinter()
+        Dim strFile As String = TempFile(".prn")
+        Dim strMark As String = Guid.NewGuid().ToString("N")
+        File.WriteAllText(strFile, ChrW(27) & "%-12345X@PJL" & vbCrLf & "@PJL COMMENT " & strMark & vbCrLf & ChrW(27) & "%-12345X")
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiUtilitiesPrintFile").PerformClick())
+        Dim frmPrint As frmPrintFile = Ui.WaitForForm(Of frmPrintFile)()
+        ClickAndAnswer(Sub() Ui.Find(Of Button)(frmPrint, "btnSelectFile").PerformClick(), Sub() Ui.AnswerFileDialog(strFile, "Open"))
+        Ui.Run(Sub()
+                   Ui.Find(Of Button)(frmPrint, "btnSendToPrinter").PerformClick()
+                   frmPrint.Close()
+               End Sub)
+        Ui.WaitFor(Function() Directory.GetFiles(printer.strJobs).Any(Function(f) File.ReadAllText(f).Contains(strMark)))
+    End Sub
+
+    <Fact>
+    Public Sub UpgradeUtilityIsOfferedAndStarted()
+        Dim strStarted As String = TempFile(".txt")
+        Environment.SetEnvironmentVariable("PW_UPGRADE_LOG", strStarted)
+        ' A new start reads the registry that the setup step wrote.
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow(blNewStart:=True)
+        Ui.Run(Sub()
+                   Dim tsmiUpgrade As ToolStripItem = Ui.MenuItem(frm, "tsmiUtilitiesSTPrinterUpgradeUtility")
+                   Assert.True(tsmiUpgrade.Available)
+                   tsmiUpgrade.PerformClick()
+               End Sub)
+        Ui.WaitFor(Function() File.Exists(strStarted) AndAlso File.ReadAllText(strStarted).Contains("started"))
+    End Sub
+
+End Class
