@@ -69,8 +69,11 @@ Partial Public Class frmConfigUtil
             ShowPage(PanelDashBoard)
             SetSTpPrinterModelSettings(strSelectedPrinterModel)
             ddlToolsDateTimeTimeZone.Items.AddRange(clsTimeZoneInfo.GetTimeZones())
-            ' A test label is printed once one is chosen; the test tabs work in test mode only.
+            ' A test label, a time zone or a language is sent once one is chosen; the test tabs work
+            ' in test mode only.
             btnTestTestLabelsPrintTestLabel.Enabled = False
+            btnToolsDateTimeSubmitTimeZone.Enabled = False
+            btnLanguageSubmit.Enabled = False
             tcTestTestOptions.Enabled = False
 
             WriteMessage("Informational", My.Resources.Resources.strAppName & " Started", "")

@@ -986,11 +986,16 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub tsmiFileResetDefaults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileResetDefaults.Click
-        If MessageBox.Show("Are you sure you want to return the settings to their defaults?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            ApplyPrinterModel(strSelectedPrinterModel)
-            PlaceConfiguration(ConfigurationText())
-            WriteMessage("Informational", "Reset Defaults was Successful", "")
-        End If
+        Try
+            If MessageBox.Show("Are you sure you want to return the settings to their defaults?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                ApplyPrinterModel(strSelectedPrinterModel)
+                PlaceConfiguration(ConfigurationText())
+                WriteMessage("Informational", "Reset Defaults was Successful", "")
+            End If
+        Catch ex As Exception
+            MessageBox.Show("ResetDefaults: " & ex.Message, Me.Text)
+            WriteMessage("Error", "ResetDefaults: " & ex.Message, ex.StackTrace)
+        End Try
     End Sub
 
     Private Sub tsmiFileExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiFileExit.Click
