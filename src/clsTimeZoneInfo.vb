@@ -6,10 +6,6 @@ Public Class clsTimeZoneInfo
     Public ReadOnly Property Id As String
     Private ReadOnly tziZone As TimeZoneInfo
 
-    Public Sub New(ByVal strId As String)
-        Me.New(TimeZoneInfo.FindSystemTimeZoneById(strId))
-    End Sub
-
     Private Sub New(ByVal tziSystemZone As TimeZoneInfo)
         Id = tziSystemZone.Id
         tziZone = tziSystemZone

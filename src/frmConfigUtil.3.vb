@@ -477,14 +477,30 @@ Partial Public Class frmConfigUtil
 #Region " Advanced Communications Tab Items "
 
     ''' <summary>
-    ''' An address box as frmConnectNetwork's txtIPAddress_TextChanged checks it: green when the
-    ''' text is an IPv4 address, red when it is not (or empty). A disabled box counts as valid.
+    ''' A box as frmConnectNetwork's txtIPAddress_TextChanged checks it: green when its text matches
+    ''' the pattern, red when it does not (or is empty). A disabled box counts as valid.
+    ''' </summary>
+    Private Function TextValid(ByVal txtBox As TextBox, ByVal strPattern As String) As Boolean
+        Dim blValid As Boolean = System.Text.RegularExpressions.Regex.IsMatch(txtBox.Text, strPattern)
+        txtBox.ForeColor = If(blValid, Color.Green, Color.Red)
+        Return blValid Or Not txtBox.Enabled
+    End Function
+
+    ''' <summary>
+    ''' An IPv4 address box.
     ''' </summary>
     Private Function AddressValid(ByVal txtAddress As TextBox) As Boolean
-        Dim objRexExPattern As New System.Text.RegularExpressions.Regex("^(([01]?\d\d?|2[0-4]\d|25[0-5])\.){3}([01]?\d\d?|25[0-5]|2[0-4]\d)$")
-        Dim blValid As Boolean = objRexExPattern.IsMatch(txtAddress.Text)
-        txtAddress.ForeColor = If(blValid, Color.Green, Color.Red)
-        Return blValid Or Not txtAddress.Enabled
+        Return TextValid(txtAddress, "^(([01]?\d\d?|2[0-4]\d|25[0-5])\.){3}([01]?\d\d?|25[0-5]|2[0-4]\d)$")
+    End Function
+
+    ''' <summary>
+    ''' A key or password and its confirmation: the picture beside them shows whether they are equal.
+    ''' </summary>
+    Private Function TextBoxesEqual(ByVal txtFirst As TextBox, ByVal txtConfirm As TextBox, ByVal pbCheck As PictureBox) As Boolean
+        Dim blEqual As Boolean = txtFirst.Text = txtConfirm.Text
+        pbCheck.Image = If(blEqual, My.Resources.Resources.TextBoxes_Equal, My.Resources.Resources.TextBoxes_NotEqual)
+        pbCheck.Tag = If(blEqual, "Equal", "NotEqual")
+        Return blEqual
     End Function
 
     ''' <summary>
@@ -494,13 +510,9 @@ Partial Public Class frmConfigUtil
         btnAdvCommEthernetSubmitSettings.Enabled = AddressValid(txtAdvCommEthernetIPAddress) And AddressValid(txtAdvCommEthernetSubnetMask) And _
             AddressValid(txtAdvCommEthernetGateway) And AddressValid(txtAdvCommEthernetPrimaryDNS) And AddressValid(txtAdvCommEthernetSecondaryDNS)
 
-        Dim blHostName As Boolean = System.Text.RegularExpressions.Regex.IsMatch(txtAdvCommGeneralNetworkID.Text, "^[A-Za-z0-9]([A-Za-z0-9-]{0,61}[A-Za-z0-9])?$")
-        txtAdvCommGeneralNetworkID.ForeColor = If(blHostName, Color.Green, Color.Red)
-        btnAdvCommGeneralSettingsSubmitSettings.Enabled = blHostName
+        btnAdvCommGeneralSettingsSubmitSettings.Enabled = TextValid(txtAdvCommGeneralNetworkID, "^[A-Za-z0-9]([A-Za-z0-9-]{0,61}[A-Za-z0-9])?$")
 
-        Dim blKeysEqual As Boolean = txtAdvCommWirelessSecurityKey.Text = txtAdvCommWirelessSecurityKeyConfirm.Text
-        pbAdvCommWirelessSecurityKeysEqual.Image = If(blKeysEqual, My.Resources.Resources.TextBoxes_Equal, My.Resources.Resources.TextBoxes_NotEqual)
-        pbAdvCommWirelessSecurityKeysEqual.Tag = If(blKeysEqual, "Equal", "NotEqual")
+        Dim blKeysEqual As Boolean = TextBoxesEqual(txtAdvCommWirelessSecurityKey, txtAdvCommWirelessSecurityKeyConfirm, pbAdvCommWirelessSecurityKeysEqual)
         btnAdvCommWirelessSubmitSettings.Enabled = AddressValid(txtAdvCommWirelessIPAddress) And AddressValid(txtAdvCommWirelessSubnetMask) And _
             AddressValid(txtAdvCommWirelessGateway) And (blKeysEqual Or Not PanelAdvCommWirelessSecurityKey.Visible)
     End Sub

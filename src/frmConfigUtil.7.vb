@@ -732,16 +732,13 @@ Partial Public Class frmConfigUtil
     End Sub
 
     ''' <summary>
-    ''' An offset box as frmConnectNetwork's txtIPAddress_TextChanged checks an address: green for
-    ''' an offset such as -05:00, red otherwise; Submit Time Zone only while both are valid.
+    ''' The offset boxes are checked as the address boxes are (TextValid), for an offset such as
+    ''' -05:00; Submit Time Zone only while both are valid.
     ''' </summary>
     Private Sub txtToolsDateTimeUTCOffset_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtToolsDateTimeUTCCurOffset.TextChanged, _
             txtToolsDateTimeUTCStdOffset.TextChanged
-        Dim objRexExPattern As New System.Text.RegularExpressions.Regex("^[+-](0\d|1[0-4]):[0-5]\d$")
-        For Each txtOffset As TextBox In New TextBox() {txtToolsDateTimeUTCStdOffset, txtToolsDateTimeUTCCurOffset}
-            txtOffset.ForeColor = If(objRexExPattern.IsMatch(txtOffset.Text), Color.Green, Color.Red)
-        Next
-        btnToolsDateTimeSubmitTimeZone.Enabled = objRexExPattern.IsMatch(txtToolsDateTimeUTCStdOffset.Text) And objRexExPattern.IsMatch(txtToolsDateTimeUTCCurOffset.Text) _
+        Const strOffsetPattern As String = "^[+-](0\d|1[0-4]):[0-5]\d$"
+        btnToolsDateTimeSubmitTimeZone.Enabled = TextValid(txtToolsDateTimeUTCStdOffset, strOffsetPattern) And TextValid(txtToolsDateTimeUTCCurOffset, strOffsetPattern) _
             And Tzi IsNot Nothing
     End Sub
 
@@ -783,9 +780,7 @@ Partial Public Class frmConfigUtil
         Dim blPassword As Boolean = SecurityLevelValue() <> "NONE"
         txtToolsSecurityMenuPassword.Enabled = blPassword
         txtToolsSecurityMenuPasswordConfirm.Enabled = blPassword
-        Dim blEqual As Boolean = txtToolsSecurityMenuPassword.Text = txtToolsSecurityMenuPasswordConfirm.Text
-        pbToolsSecurityPasswordCheck.Image = If(blEqual, My.Resources.Resources.TextBoxes_Equal, My.Resources.Resources.TextBoxes_NotEqual)
-        pbToolsSecurityPasswordCheck.Tag = If(blEqual, "Equal", "NotEqual")
+        Dim blEqual As Boolean = TextBoxesEqual(txtToolsSecurityMenuPassword, txtToolsSecurityMenuPasswordConfirm, pbToolsSecurityPasswordCheck)
         pbToolsSecurityPasswordCheck.Visible = blPassword
         btnToolsSecuritySubmit.Enabled = blEqual Or Not blPassword
     End Sub

@@ -11,12 +11,8 @@ Public Class CommunicationsTests
     End Sub
 
     Private Shared Function ShowTab(ByVal strTabPage As String) As frmConfigUtil
-        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
-        Ui.Run(Sub()
-                   Ui.Find(Of Button)(frm, "btnAdvanced").PerformClick()
-                   Ui.Find(Of Button)(frm, "btnAdvancedCommunications").PerformClick()
-                   Ui.Find(Of TabControl)(frm, "tcAdvancedCommunications").SelectedTab = Ui.Find(Of TabPage)(frm, strTabPage)
-               End Sub)
+        Dim frm As frmConfigUtil = Ui.ShowPanel("btnAdvanced", "btnAdvancedCommunications")
+        Ui.Run(Sub() Ui.Find(Of TabControl)(frm, "tcAdvancedCommunications").SelectedTab = Ui.Find(Of TabPage)(frm, strTabPage))
         Return frm
     End Function
 

@@ -11,12 +11,8 @@ Public Class PrinterTabsTests
     End Sub
 
     Private Shared Function ShowTab(ByVal strTabPage As String) As frmConfigUtil
-        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
-        Ui.Run(Sub()
-                   Ui.Find(Of Button)(frm, "btnAdvanced").PerformClick()
-                   Ui.Find(Of Button)(frm, "btnAdvancedPrinter").PerformClick()
-                   Ui.Find(Of TabControl)(frm, "tcAdvancedPrinter").SelectedTab = Ui.Find(Of TabPage)(frm, strTabPage)
-               End Sub)
+        Dim frm As frmConfigUtil = Ui.ShowPanel("btnAdvanced", "btnAdvancedPrinter")
+        Ui.Run(Sub() Ui.Find(Of TabControl)(frm, "tcAdvancedPrinter").SelectedTab = Ui.Find(Of TabPage)(frm, strTabPage))
         Return frm
     End Function
 

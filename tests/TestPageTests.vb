@@ -14,12 +14,7 @@ Public Class TestPageTests
     End Sub
 
     Private Shared Function ShowTest(ByVal strPanelButton As String) As frmConfigUtil
-        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
-        Ui.Run(Sub()
-                   Ui.Find(Of Button)(frm, "btnTest").PerformClick()
-                   Ui.Find(Of Button)(frm, strPanelButton).PerformClick()
-               End Sub)
-        Return frm
+        Return Ui.ShowPanel("btnTest", strPanelButton)
     End Function
 
     Private Function JobWith(ByVal strCommand As String) As String

@@ -14,12 +14,7 @@ Public Class ToolsPageTests
     End Sub
 
     Private Shared Function ShowTools(ByVal strPanelButton As String) As frmConfigUtil
-        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
-        Ui.Run(Sub()
-                   Ui.Find(Of Button)(frm, "btnTools").PerformClick()
-                   Ui.Find(Of Button)(frm, strPanelButton).PerformClick()
-               End Sub)
-        Return frm
+        Return Ui.ShowPanel("btnTools", strPanelButton)
     End Function
 
     Private Shared Sub GetPrinterValues(ByVal frm As frmConfigUtil)

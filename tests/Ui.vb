@@ -147,6 +147,18 @@ Public Module Ui
         Return frm
     End Function
 
+    ''' <summary>
+    ''' The connected main window, showing one panel of a page as the page's buttons do.
+    ''' </summary>
+    Public Function ShowPanel(ByVal strPageButton As String, ByVal strPanelButton As String) As frmConfigUtil
+        Dim frm As frmConfigUtil = ConnectedMainWindow()
+        Run(Sub()
+                Find(Of Button)(frm, strPageButton).PerformClick()
+                Find(Of Button)(frm, strPanelButton).PerformClick()
+            End Sub)
+        Return frm
+    End Function
+
     Public Function MenuItem(ByVal frm As Form, ByVal strName As String) As ToolStripItem
         Return MenuItem(frm.MainMenuStrip.Items, strName)
     End Function
