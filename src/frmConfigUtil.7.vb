@@ -321,8 +321,7 @@ Partial Public Class frmConfigUtil
                     Exit Sub
                 End If
 
-                ' The button is enabled for any status other than exactly "Disconnected",
-                ' including Nothing.
+                ' The button is enabled for any status other than exactly "Disconnected".
                 If strConnectionStatus = "Disconnected" Then
                 Else
                     btnBasicMediaUpdateMediaRibbonIDonly.Enabled = True

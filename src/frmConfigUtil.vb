@@ -308,7 +308,7 @@ Partial Public Class frmConfigUtil
     ''' blConnected, blOKtoDisconnect and the other flags in this group all start False until set.
     ''' </summary>
     Dim blConnected As Boolean 'Added 20100507 RUID-5ZTR45
-    Dim strConnectionStatus As String 'Added 20100508 RUID-65HP9A
+    Dim strConnectionStatus As String = "Disconnected" 'Added 20100508 RUID-65HP9A
     Dim blOKtoDisconnect As Boolean 'Added 20100507 RUID-5ZTR45
     Dim blExitButtonInvoked As Boolean 'Added 20100518 RUID-658QR5
     Dim blOnPrinterError As Boolean 'Added 20100527 RUID-6752E2

@@ -424,7 +424,13 @@ Public Class frmConnectNetwork
 
         For i = NumOfStartIPPieces To 254
             scanAddress = System.Net.IPAddress.Parse(ipRangeStart & i.ToString)
-            client.Connect(scanAddress, 9100)
+            ' A client for each address: a closed one can't connect again, and an address that
+            ' refuses the connection is not a printer.
+            client = New System.Net.Sockets.TcpClient()
+            Try
+                client.Connect(scanAddress, 9100)
+            Catch ex As SocketException
+            End Try
             If client.Connected = True Then
                 lbScannedIPs.Items.Add(scanAddress.ToString)
                 client.Close()

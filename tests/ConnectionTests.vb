@@ -46,9 +46,32 @@ Public Class ConnectionTests
     <Fact>
     Public Sub TestingAnAddressWithoutAPrinterGivesTheError()
         Dim dlg As frmConnectNetwork = Ui.OpenNetworkDialog(Ui.OpenMainWindow())
+        ' Connect waits for a successful test.
+        Assert.False(Ui.Run(Function() Ui.Find(Of Button)(dlg, "btnUpdate").Enabled))
         Assert.Contains("refused", Ui.TestAddress(dlg, "127.0.0.2"))
         Ui.Run(Sub()
                    Assert.False(Ui.Find(Of Button)(dlg, "btnUpdate").Enabled)
+                   Ui.Find(Of Button)(dlg, "btnCancel").PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickScanListsThePrinterAndGoesOn()
+        Dim dlg As frmConnectNetwork = Ui.OpenNetworkDialog(Ui.OpenMainWindow())
+        Dim exScan As Exception = Nothing
+        Dim blScanned As Boolean
+        Ui.Post(Sub()
+                    Ui.Find(Of TextBox)(dlg, "txtStartScanIP").Text = "127.0.0.1"
+                    Ui.Find(Of TextBox)(dlg, "txtEndScanIP").Text = "127.0.0.4"
+                    exScan = Record.Exception(Sub() Ui.Find(Of Button)(dlg, "Button1").PerformClick())
+                    blScanned = True
+                End Sub)
+        Ui.AnswerMessageBox("OK")
+        Ui.AnswerMessageBox("OK")
+        Ui.WaitFor(Function() blScanned)
+        Assert.Null(exScan)
+        Ui.Run(Sub()
+                   Assert.Equal(New Object() {"127.0.0.1"}, Ui.Find(Of ListBox)(dlg, "lbScannedIPs").Items.Cast(Of Object).ToArray())
                    Ui.Find(Of Button)(dlg, "btnCancel").PerformClick()
                End Sub)
     End Sub
