@@ -203,8 +203,6 @@ Partial Public Class frmConfigUtil
             btnAdvAdjustmentsPrintDarknessDecrease.Click, btnAdvAdjustmentsPrintSharpnessIncrease.Click, btnAdvAdjustmentsPrintSharpnessDecrease.Click
         StepTrackBar(If(sender Is btnAdvAdjustmentsPrintDarknessIncrease Or sender Is btnAdvAdjustmentsPrintDarknessDecrease, tbAdvAdjustmentsPrintDarkness, tbAdvAdjustmentsPrintSharpness), _
                      sender Is btnAdvAdjustmentsPrintDarknessIncrease Or sender Is btnAdvAdjustmentsPrintSharpnessIncrease)
-        lblAdvAdjustmentsPrintDarknessCount.Text = tbAdvAdjustmentsPrintDarkness.Value
-        lblAdvAdjustmentsPrintSharpnessCount.Text = tbAdvAdjustmentsPrintSharpness.Value
     End Sub
 
     Private Sub btnAdvAdjustmentsPrintSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvAdjustmentsPrintSubmit.Click

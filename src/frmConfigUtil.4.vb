@@ -111,13 +111,15 @@ Partial Public Class frmConfigUtil
 
     ''' <summary>
     ''' Reads every value of the printer into the window: its model, settings and status, its
-    ''' media files and its languages.
+    ''' media files and its languages. The settings come last, once the lists that they select from
+    ''' are filled.
     ''' </summary>
     Private Sub GetPrinterValues()
         ReadPrinterValues(strGetModelInfo, strGetStatInfo, strGetStatSystem, strGetDateTime, strGetStatSensors, strGetStatCInfo, _
-                          strGetNetCommInfo, strGetSerCommInfo, strGetFontInfo, strGetSymSetInfo, strGetServiceInfo, strGetGPIOValues, strGetPrinterValues)
+                          strGetNetCommInfo, strGetSerCommInfo, strGetFontInfo, strGetSymSetInfo, strGetServiceInfo, strGetGPIOValues)
         GetMediaFiles()
         GetLanguages()
+        ReadPrinterValues(strGetPrinterValues)
         WriteMessage("Informational", "Get Printer Values was Successful", "")
     End Sub
 
@@ -198,6 +200,12 @@ Partial Public Class frmConfigUtil
             Case "RIBBONASMERRORCOUNT" : lblTestTestOptionsTestResultsRibbonAsmErrorCountData.Text = strDataValue
             ' Tools and Language pages
             Case "TIMEZONE" : ddlToolsDateTimeTimeZone.SelectedItem = ddlToolsDateTimeTimeZone.Items.Cast(Of clsTimeZoneInfo).FirstOrDefault(Function(z) z.Id = strDataValue)
+            ' The printer's own offsets and DST rule, after the zone's (TIMEZONE comes first).
+            Case "UTCSTDOFFSET" : txtToolsDateTimeUTCStdOffset.Text = strDataValue
+            Case "UTCCUROFFSET" : txtToolsDateTimeUTCCurOffset.Text = strDataValue
+            Case "DSTOBSERVED" : ckbToolsDateTimeTimeZoneDSTNotObserved.Checked = strDataValue = "OFF"
+            Case "DSTBEGIN" : ShowDSTChangeValue(DSTBeginLists, strDataValue)
+            Case "DSTEND" : ShowDSTChangeValue(DSTEndLists, strDataValue)
             Case "MAINTALARMDISTANCE" : ShowLength(nudToolsMaintenanceMaintAlarmDist, strDataValue)
             Case "MENUSECURITY"
                 strPrinterMenuSecurityMode = strDataValue
@@ -227,7 +235,10 @@ Partial Public Class frmConfigUtil
                 ckbAdvPrinterOptions2Applicator.Checked = strDataValue <> "OFF"
             Case "PAPERID"
                 strDefaultPAPERID = strDataValue
+                ' The media ID's handler lists its ribbons.
+                intUnitsOfMeasureEnabled = 1
                 If ddlBasicMediaPaperID.Items.Contains(strDataValue) Then ddlBasicMediaPaperID.SelectedItem = strDataValue
+                intUnitsOfMeasureEnabled = 0
             Case "RIBBONID"
                 strDefaultRIBBONID = strDataValue
                 If ddlBasicMediaRibbonID.Items.Contains(strDataValue) Then ddlBasicMediaRibbonID.SelectedItem = strDataValue
@@ -271,16 +282,15 @@ Partial Public Class frmConfigUtil
                 ddlAdvPrintMediaRibbonMode.Enabled = strDataValue <> "AUTO"
             Case "MEDIAFILE"
                 strDefaultMEDIAFILE = strDataValue
+                If ddlBasicMediaUserMediaMediaFile.Items.Contains(strDataValue) Then ddlBasicMediaUserMediaMediaFile.SelectedItem = strDataValue
             Case "DARKNESS"
                 strDefaultDARKNESS = strDataValue
                 tbBasicPrintAdjustDarkness.Value = CInt(strDataValue)
                 tbAdvAdjustmentsPrintDarkness.Value = CInt(strDataValue)
-                lblBasicPrintAdjustDarknessCount.Text = strDataValue
             Case "SHARPNESS"
                 strDefaultSHARPNESS = strDataValue
                 tbBasicPrintAdjustSharpness.Value = CInt(strDataValue)
                 tbAdvAdjustmentsPrintSharpness.Value = CInt(strDataValue)
-                lblBasicPrintAdjustSharpnessCount.Text = strDataValue
             Case "HORIZONTALADJ"
                 strDefaultHORIZONTALADJ = strDataValue
                 nudBasicPrintAdjustHorizontalAdj.Value = CDec(strDataValue)
@@ -314,11 +324,11 @@ Partial Public Class frmConfigUtil
             Case "RIBBONLOWDIAMETER" : strDefaultRIBBONLOWDIAMETER = strDataValue : ShowLength(nudAdvPrintMediaRibbonLowDiameter, strDataValue)
             Case "GAPMARKOFFSET" : strDefaultGAPMARKOFFSET = strDataValue : ShowLength(nudAdvPrintMediaGapMarkOffset, strDataValue)
             Case "GAPMARKNOISE" : strDefaultGAPMARKNOISE = strDataValue : ShowNumber(nudAdvPrintMediaGapMarkNoise, strDataValue)
-            Case "PRESENTDISTANCEADJ" : strDefaultPRESENTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsPresentDistanceAdj, strDataValue)
+            Case "PRESENTDISTANCEADJ" : strDefaultPRESENTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsPresentDistanceAdj, strDataValue) : ShowNumber(nudAdvPrinterOptionsPresentDistanceAdj, strDataValue)
             Case "RIBBONTENSIONFRONTADJ" : strDefaultRIBBONTENSIONFRONTADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRibbonTensionFrontAdj, strDataValue)
             Case "RIBBONTENSIONREARADJ" : strDefaultRIBBONTENSIONREARADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRibbonTensionRearAdj, strDataValue)
-            Case "REWINDERTENSIONADJ" : strDefaultREWINDERTENSIONADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRewinderTensionAdj, strDataValue)
-            Case "CUTDISTANCEADJ" : strDefaultCUTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsCutDistanceAdj, strDataValue)
+            Case "REWINDERTENSIONADJ" : strDefaultREWINDERTENSIONADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRewinderTensionAdj, strDataValue) : ShowNumber(nudAdvPrinterOptionsRewinderTensionAdj, strDataValue)
+            Case "CUTDISTANCEADJ" : strDefaultCUTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsCutDistanceAdj, strDataValue) : ShowNumber(nudAdvPrinterOptionsCutDistanceAdj, strDataValue)
             Case "HEADPRESSUREADJ" : strDefaultHEADPRESSUREADJ = strDataValue : ShowNumber(nudAdvAdjustmentsHeadPressureAdj, strDataValue)
             ' Advanced printer tabs
             Case "PRESENTTIMEOUT" : strDefaultPRESENTTIMEOUT = strDataValue : ShowNumber(nudAdvPrinterPresentationPresentTimeout, strDataValue)

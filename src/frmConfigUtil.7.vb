@@ -582,8 +582,17 @@ Partial Public Class frmConfigUtil
             btnBasicPrintAdjustDarknessDecrease.Click, btnBasicPrintAdjustSharpnessIncrease.Click, btnBasicPrintAdjustSharpnessDecrease.Click
         StepTrackBar(If(sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustDarknessDecrease, tbBasicPrintAdjustDarkness, tbBasicPrintAdjustSharpness), _
                      sender Is btnBasicPrintAdjustDarknessIncrease Or sender Is btnBasicPrintAdjustSharpnessIncrease)
+    End Sub
+
+    ''' <summary>
+    ''' The darkness and sharpness counts of both pages show their track bars' values.
+    ''' </summary>
+    Private Sub tbPrintAdjust_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbBasicPrintAdjustDarkness.ValueChanged, _
+            tbBasicPrintAdjustSharpness.ValueChanged, tbAdvAdjustmentsPrintDarkness.ValueChanged, tbAdvAdjustmentsPrintSharpness.ValueChanged
         lblBasicPrintAdjustDarknessCount.Text = tbBasicPrintAdjustDarkness.Value
         lblBasicPrintAdjustSharpnessCount.Text = tbBasicPrintAdjustSharpness.Value
+        lblAdvAdjustmentsPrintDarknessCount.Text = tbAdvAdjustmentsPrintDarkness.Value
+        lblAdvAdjustmentsPrintSharpnessCount.Text = tbAdvAdjustmentsPrintSharpness.Value
     End Sub
 
     Private Sub btnBasicPrintAdjustSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicPrintAdjustSubmit.Click
@@ -688,6 +697,23 @@ Partial Public Class frmConfigUtil
     Private Function DSTChangeValue(ByVal ddlRow() As ComboBox) As String
         Return ItemValue(ddlRow(0)) & "," & ItemValue(ddlRow(1)) & "," & ItemValue(ddlRow(2)) & "," & TimeOfDayValue(ddlRow(3), ddlRow(4), ddlRow(5))
     End Function
+
+    ''' <summary>
+    ''' Sets a DST row to a change as the printer gives it; one that is not the zone's own rule is a
+    ''' custom DST.
+    ''' </summary>
+    Private Sub ShowDSTChangeValue(ByVal ddlRow() As ComboBox, ByVal strValue As String)
+        If strValue = "" Or strValue = DSTChangeValue(ddlRow) Then Exit Sub
+        ckbToolsDateTimeTimeZoneCustomDST.Checked = True
+        Dim strParts() As String = strValue.Split(","c)
+        For i As Integer = 0 To 2
+            SelectItemValue(ddlRow(i), strParts(i))
+        Next
+        Dim dtTime As DateTime = DateTime.ParseExact(strParts(3), "HH:mm", Globalization.CultureInfo.InvariantCulture)
+        ddlRow(3).SelectedItem = dtTime.ToString("%h", Globalization.CultureInfo.InvariantCulture)
+        ddlRow(4).SelectedIndex = dtTime.Minute
+        ddlRow(5).SelectedItem = dtTime.ToString("tt", Globalization.CultureInfo.InvariantCulture)
+    End Sub
 
     ''' <summary>
     ''' Custom DST only where DST is observed; the DST rows can be changed only with custom DST,

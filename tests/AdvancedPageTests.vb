@@ -82,9 +82,11 @@ Public Class AdvancedPageTests
         Assert.Contains("PAPERSENSOR=BLACKMARK;", printer.Query("VARIABLES"))
 
         printer.SetValue("HEADPRESSURE", "3")
+        printer.SetValue("DARKNESS", "-3")
         Ui.Run(Sub()
                    Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
                    Assert.Equal(3D, Ui.Find(Of NumericUpDown)(frm, "nudAdvPrintMediaHeadPressure").Value)
+                   Assert.Equal("-3", Ui.Find(Of Label)(frm, "lblAdvAdjustmentsPrintDarknessCount").Text)
                End Sub)
     End Sub
 
@@ -98,6 +100,7 @@ Public Class AdvancedPageTests
                    Ui.Find(Of Button)(frm, "btnAdvAdjustmentsPrintSharpnessDecrease").PerformClick()
                    Assert.Equal(tbSharpness.Minimum, tbSharpness.Value)
                    Ui.Find(Of Button)(frm, "btnAdvAdjustmentsPrintSubmit").PerformClick()
+                   Assert.Equal("-10", Ui.Find(Of Label)(frm, "lblBasicPrintAdjustSharpnessCount").Text)
 
                    Ui.Find(Of TabControl)(frm, "tcAdvAdjustments").SelectedIndex = 1
                    Ui.Find(Of NumericUpDown)(frm, "nudAdvAdjustmentsCutDistanceAdj").Value = -7

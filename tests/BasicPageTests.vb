@@ -84,6 +84,27 @@ Public Class BasicPageTests
     End Sub
 
     <Fact>
+    Public Sub MediaSettingsAreReadIntoTheirListsAndKept()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        For Each strSetting As String In {"PAPERID=MEDIA.381", "RIBBONID=R100", "MEDIAFILE=MyLabels", "MEDIATYPE=VINYL"}
+            printer.SetValue(strSetting.Split("="c)(0), strSetting.Split("="c)(1))
+        Next
+        Ui.Run(Sub()
+                   Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
+                   Assert.Equal("MEDIA.381", Ui.Find(Of ComboBox)(frm, "ddlBasicMediaPaperID").SelectedItem)
+                   Assert.Equal("R100", Ui.Find(Of ComboBox)(frm, "ddlBasicMediaRibbonID").SelectedItem)
+                   Assert.Equal("MyLabels", Ui.Find(Of ComboBox)(frm, "ddlBasicMediaUserMediaMediaFile").SelectedItem)
+                   Assert.Equal("Vinyl", Ui.Find(Of ComboBox)(frm, "ddlBasicPrintMediaPaperType").SelectedItem)
+                   ShowBasic(frm, "btnBasicPrinter")
+                   Ui.Find(Of Button)(frm, "btnBasicPrinterSubmit").PerformClick()
+               End Sub)
+        Dim strVariables As String = Variables()
+        Assert.Contains("PAPERID=MEDIA.381;RIBBONID=R100;", strVariables)
+        Assert.Contains("MEDIATYPE=VINYL;", strVariables)
+        Assert.Contains("MEDIAFILE=MyLabels;", strVariables)
+    End Sub
+
+    <Fact>
     Public Sub MediaAndRibbonIDsFromTheMediaFilesAreSent()
         Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         Ui.Run(Sub()

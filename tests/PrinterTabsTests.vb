@@ -19,7 +19,12 @@ Public Class PrinterTabsTests
     <Fact>
     Public Sub OptionsAreSentAndMirroredOnTheBasicPage()
         Dim frm As frmConfigUtil = ShowTab("tpAdvancedPrinterOptions")
+        printer.SetValue("REWINDERTENSIONADJ", "4")
+        printer.SetValue("CUTDISTANCEADJ", "-12")
         Ui.Run(Sub()
+                   Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
+                   Assert.Equal(4D, Ui.Find(Of NumericUpDown)(frm, "nudAdvPrinterOptionsRewinderTensionAdj").Value)
+                   Assert.Equal(-12D, Ui.Find(Of NumericUpDown)(frm, "nudAdvPrinterOptionsCutDistanceAdj").Value)
                    Dim ckbCutter As CheckBox = Ui.Find(Of CheckBox)(frm, "ckbAdvPrinterOptionsCutter")
                    ckbCutter.Checked = False
                    ckbCutter.Checked = True
@@ -32,6 +37,7 @@ Public Class PrinterTabsTests
         Dim strVariables As String = printer.Query("VARIABLES")
         Assert.Contains("CUTTER=COUNT;", strVariables)
         Assert.Contains("CUTCOUNT=5;", strVariables)
+        Assert.Contains("REWINDERTENSIONADJ=4;CUTDISTANCEADJ=-12;", strVariables)
     End Sub
 
     <Fact>

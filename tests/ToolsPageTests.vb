@@ -102,6 +102,23 @@ Public Class ToolsPageTests
     End Sub
 
     <Fact>
+    Public Sub PrintersOwnOffsetsAndDSTRuleAreShownAndKept()
+        Dim frm As frmConfigUtil = ShowTools("btnToolsDateTime")
+        printer.SetValue("UTCCUROFFSET", "-04:00")
+        printer.SetValue("DSTBEGIN", "APRIL,FIRST,FRIDAY,01:00")
+        GetPrinterValues(frm)
+        Ui.Run(Sub()
+                   Assert.Equal("-04:00", Ui.Find(Of TextBox)(frm, "txtToolsDateTimeUTCCurOffset").Text)
+                   Assert.True(Ui.Find(Of CheckBox)(frm, "ckbToolsDateTimeTimeZoneCustomDST").Checked)
+                   Assert.Equal("Friday", Ui.Find(Of ComboBox)(frm, "ddlToolsDateTimeDSTBeginDay").SelectedItem)
+                   Ui.Find(Of Button)(frm, "btnToolsDateTimeSubmitTimeZone").PerformClick()
+               End Sub)
+        Dim strDateTime As String = printer.Query("DATETIME")
+        Assert.Contains("UTCCUROFFSET=-04:00;", strDateTime)
+        Assert.Contains("DSTBEGIN=APRIL,FIRST,FRIDAY,01:00;", strDateTime)
+    End Sub
+
+    <Fact>
     Public Sub OffsetsMustBeSignedHoursAndMinutes()
         Dim frm As frmConfigUtil = ShowTools("btnToolsDateTime")
         Ui.Run(Sub()
