@@ -235,10 +235,10 @@ Public Class frmFontDownload
                     Application.DoEvents()
                 Loop
 
-                ' For "D:\fonts\my.ttf" this gives file "my.ttf" and path "D:\fonts", which are
-                ' joined again with "\" below.
-                strFontFileName = txtSelectedFontFile.Text.Remove(0, txtSelectedFontFile.Text.LastIndexOf("\") + 1)
-                strFontPath = txtSelectedFontFile.Text.Substring(0, txtSelectedFontFile.Text.LastIndexOf("\")) 'Just want the path
+                ' "D:\fonts\my.ttf" gives file "my.ttf" and path "D:\fonts", and under Mono "/fonts/my.ttf"
+                ' gives "my.ttf" and "/fonts"; they are joined again with "\" below.
+                strFontFileName = System.IO.Path.GetFileName(txtSelectedFontFile.Text)
+                strFontPath = System.IO.Path.GetDirectoryName(txtSelectedFontFile.Text) 'Just want the path
         End Select
 
         ' FileInfo.Length is a Long assigned to an Integer field, so a file over Integer.MaxValue

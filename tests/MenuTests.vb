@@ -207,6 +207,21 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub IndividualFontChosenInTheDialogIsDownloaded()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiUtilitiesFontDownload").PerformClick())
+        Dim frmFonts As frmFontDownload = Ui.WaitForForm(Of frmFontDownload)()
+        Ui.Run(Sub() Ui.Find(Of TabControl)(frmFonts, "tcSelectFont").SelectedIndex = 1)
+        ClickAndAnswer(Sub() Ui.Find(Of Button)(frmFonts, "btnSelectFont").PerformClick(),
+                       Sub() Ui.AnswerFileDialog("/var/lib/pwseries/C:/DejaVuSerif-Italic.ttf", "Open"))
+        Ui.Run(Sub() Ui.Find(Of TextBox)(frmFonts, "txtTypefaceID").Text = "124")
+        ClickAndAnswer(Sub() Ui.Find(Of Button)(frmFonts, "btnDownloadFont").PerformClick(), Sub() Ui.AnswerMessageBox("Yes"))
+        Assert.Contains("DejaVuSerif=124.ttf;", printer.Query("FONTFILES"))
+        Ui.Run(Sub() frmFonts.Close())
+        printer.Exchange("@PJL FSDELETE TYPE=5 NAME=""0:DejaVuSerif=124.ttf""")
+    End Sub
+
+    <Fact>
     Public Sub PingTestAnswersForTheLoopbackAddress()
         Dim frm As frmConfigUtil = Ui.OpenMainWindow()
         Ui.Run(Sub() Ui.MenuItem(frm, "tsmiUtilitiesPingTest").PerformClick())
