@@ -142,32 +142,52 @@ Public Class MenuTests
         Assert.Single(Directory.GetFiles(strOutbox, "ConfigUtil.log", SearchOption.AllDirectories))
     End Sub
 
+    ''' <summary>
+    ''' Help > Check For Updates, showing the update that the update stand-in offers.
+    ''' </summary>
+    Private Shared Function UpdateAvailable() As frmAppUpdate
+        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiHelpCheckForUpdates").PerformClick())
+        Dim frmUpdate As frmAppUpdate = Ui.WaitForForm(Of frmAppUpdate)()
+        Ui.Run(Sub()
+                   Assert.Equal("1.1.0", Ui.Find(Of Label)(frmUpdate, "lblNewVersionData").Text)
+                   ' Application.ProductVersion is the test runner's here ("2.9.3+..."), which the
+                   ' form cannot compare; the program's own (1.0.0) is older than 1.1.0.
+                   Ui.Find(Of Panel)(frmUpdate, "PanelNoConnection").Visible = False
+                   Ui.Find(Of Panel)(frmUpdate, "PanelUpdateAvailable").Visible = True
+               End Sub)
+        Return frmUpdate
+    End Function
+
     <Fact>
     Public Sub CheckForUpdatesReportsTheNewerVersionAndDownloadsIt()
         Dim strFolder As String = TempFile("")
         Directory.CreateDirectory(strFolder)
-        Dim frm As frmConfigUtil = Ui.OpenMainWindow()
-        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiHelpCheckForUpdates").PerformClick())
-        Dim frmUpdate As frmAppUpdate = Ui.WaitForForm(Of frmAppUpdate)()
+        Dim frmUpdate As frmAppUpdate = UpdateAvailable()
         Dim btnDownload As Button = Ui.Run(Function()
-                                               Assert.Equal("1.1.0", Ui.Find(Of Label)(frmUpdate, "lblNewVersionData").Text)
-                                               ' Application.ProductVersion is the test runner's here ("2.9.3+..."), which the
-                                               ' form cannot compare; the program's own (1.0.0) is older than 1.1.0.
-                                               Ui.Find(Of Panel)(frmUpdate, "PanelNoConnection").Visible = False
-                                               Ui.Find(Of Panel)(frmUpdate, "PanelUpdateAvailable").Visible = True
                                                frmUpdate.fbdAppUpdate.SelectedPath = strFolder
                                                Return Ui.Find(Of Button)(frmUpdate, "btnDownload")
                                            End Function)
         Try
             ClickAndAnswer(Sub() btnDownload.PerformClick(), Sub() Ui.AnswerMessageBox("OK"))
-            Dim strDownload As String = File.ReadAllText(Path.Combine(MenuStandIns.strRoot, "stubs", "update", "ConfigUtilSetup.exe"))
+            Dim bDownload As Byte() = File.ReadAllBytes(Path.Combine(MenuStandIns.strRoot, "stubs", "update", "ConfigUtilSetup.exe"))
             Dim strDownloaded As String = Path.Combine(strFolder, "ConfigUtilSetup.exe")
             ' Cancel is enabled again once the download has ended.
             Ui.WaitFor(Function() Ui.Find(Of Button)(frmUpdate, "btnCancel").Enabled)
-            Assert.Equal(strDownload, File.ReadAllText(strDownloaded))
+            Assert.Equal(bDownload, File.ReadAllBytes(strDownloaded))
         Finally
             Ui.Run(Sub() frmUpdate.Close())
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub UpdateStartsTheSetupAndEndsTheProgram()
+        Dim strStarted As String = TempFile(".txt")
+        Environment.SetEnvironmentVariable("PW_SETUP_LOG", strStarted)
+        Dim frmUpdate As frmAppUpdate = UpdateAvailable()
+        ClickAndAnswer(Sub() Ui.Find(Of Button)(frmUpdate, "btnUpdate").PerformClick(), Sub() Ui.AnswerMessageBox("Yes"))
+        Ui.WaitFor(Function() File.Exists(strStarted) AndAlso File.ReadAllText(strStarted).Contains("started"))
+        Assert.True(Ui.ProgramEnded())
     End Sub
 
     <Fact>
