@@ -38,10 +38,18 @@ Partial Public Class frmConfigUtil
 
     ''' <summary>
     ''' An auto picture switches its setting to automatic, and a second click back to the value its
-    ''' control shows; the control, and its twin, are disabled while the printer decides.
+    ''' control shows; the control, and its twin, are disabled while the printer decides. A list
+    ''' that shows no item, as after the printer's AUTO, shows its first one.
     ''' </summary>
     Private Sub ToggleAuto(ByRef strDefault As String, ByVal strValue As String, ByVal ParamArray ctlSettings() As Control)
-        strDefault = If(strDefault = "AUTO", strValue, "AUTO")
+        Dim blAuto As Boolean = strDefault <> "AUTO"
+        If Not blAuto And strValue = "" Then
+            For Each ddlSetting As ComboBox In ctlSettings.OfType(Of ComboBox)()
+                ddlSetting.SelectedIndex = 0
+            Next
+            strValue = ItemValue(ctlSettings(0))
+        End If
+        strDefault = If(blAuto, "AUTO", strValue)
         For Each ctlSetting As Control In ctlSettings
             ctlSetting.Enabled = strDefault <> "AUTO"
         Next
@@ -97,16 +105,12 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnAdvPageDefaultsMediaSizeSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPageDefaultsMediaSizeSubmit.Click
-        strDefaultPAPERWIDTH = LengthValue(nudAdvPageFormatPrintWidth)
-        strDefaultPAPERLENGTH = LengthValue(nudAdvPageFormatPrintLength)
-        strDefaultHORIZONTALOFFSET = LengthValue(nudAdvPageFormatHorizontalOffset)
-        strDefaultVERTICALOFFSET = LengthValue(nudAdvPageFormatVerticalOffset)
+        StoreShownValues()
         SendSettings("PAPERWIDTH", "PAPERLENGTH", "HORIZONTALOFFSET", "VERTICALOFFSET", "ORIENTATION", "RASTERMODE")
     End Sub
 
     Private Sub btnAdvPageDefaultsFontSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPageDefaultsFontSubmit.Click
-        strDefaultPOINTSIZE = NumberValue(nudAdvPageFormatPointSize)
-        strDefaultPITCH = NumberValue(nudAdvPageFormatPitch)
+        StoreShownValues()
         SendSettings("FONT", "SYMSET", "POINTSIZE", "PITCH", "PRINTONGAP", "TRUNCATION")
     End Sub
 
@@ -185,15 +189,7 @@ Partial Public Class frmConfigUtil
     ''' A setting left to the printer (AUTO) stays so; the others take their control's value.
     ''' </summary>
     Private Sub btnAdvMediaMedia2Submit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvMediaMedia2Submit.Click
-        If strDefaultHEAT <> "AUTO" Then strDefaultHEAT = NumberValue(nudAdvPrintMediaHeat)
-        If strDefaultHEATBALANCE <> "AUTO" Then strDefaultHEATBALANCE = NumberValue(nudAdvPrintMediaHeatBalance)
-        If strDefaultHEADPRESSURE <> "AUTO" Then strDefaultHEADPRESSURE = NumberValue(nudAdvPrintMediaHeadPressure)
-        If strDefaultRIBBONTENSIONFRONT <> "AUTO" Then strDefaultRIBBONTENSIONFRONT = NumberValue(nudAdvPrintMediaRibbonTensionFront)
-        If strDefaultRIBBONTENSIONREAR <> "AUTO" Then strDefaultRIBBONTENSIONREAR = NumberValue(nudAdvPrintMediaRibbonTensionRear)
-        If strDefaultREWINDERTENSION <> "AUTO" Then strDefaultREWINDERTENSION = NumberValue(nudAdvPrintMediaRewinderTension)
-        strDefaultRIBBONLOWDIAMETER = LengthValue(nudAdvPrintMediaRibbonLowDiameter)
-        strDefaultGAPMARKOFFSET = LengthValue(nudAdvPrintMediaGapMarkOffset)
-        strDefaultGAPMARKNOISE = NumberValue(nudAdvPrintMediaGapMarkNoise)
+        StoreShownValues()
         SendSettings("HEAT", "HEATBALANCE", "HEADPRESSURE", "RIBBONTENSIONFRONT", "RIBBONTENSIONREAR", "REWINDERTENSION", "RIBBONLOWDIAMETER", "GAPMARKOFFSET", "GAPMARKNOISE")
     End Sub
 
@@ -206,20 +202,11 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnAdvAdjustmentsPrintSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvAdjustmentsPrintSubmit.Click
-        tbBasicPrintAdjustDarkness.Value = tbAdvAdjustmentsPrintDarkness.Value
-        tbBasicPrintAdjustSharpness.Value = tbAdvAdjustmentsPrintSharpness.Value
-        nudBasicPrintAdjustHorizontalAdj.Value = nudAdvAdjustmentsHorizontalAdj.Value
-        nudBasicPrintAdjustVerticalAdj.Value = nudAdvAdjustmentsVerticalAdj.Value
         btnBasicPrintAdjustSubmit_Click(sender, e)
     End Sub
 
     Private Sub btnAdvAdjustmentsMediaSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvAdjustmentsMediaSubmit.Click
-        strDefaultPRESENTDISTANCEADJ = NumberValue(nudAdvAdjustmentsPresentDistanceAdj)
-        strDefaultRIBBONTENSIONFRONTADJ = NumberValue(nudAdvAdjustmentsRibbonTensionFrontAdj)
-        strDefaultRIBBONTENSIONREARADJ = NumberValue(nudAdvAdjustmentsRibbonTensionRearAdj)
-        strDefaultREWINDERTENSIONADJ = NumberValue(nudAdvAdjustmentsRewinderTensionAdj)
-        strDefaultCUTDISTANCEADJ = NumberValue(nudAdvAdjustmentsCutDistanceAdj)
-        strDefaultHEADPRESSUREADJ = NumberValue(nudAdvAdjustmentsHeadPressureAdj)
+        StoreShownValues()
         SendSettings("PRESENTDISTANCEADJ", "RIBBONTENSIONFRONTADJ", "RIBBONTENSIONREARADJ", "REWINDERTENSIONADJ", "CUTDISTANCEADJ", "HEADPRESSUREADJ")
     End Sub
 
@@ -263,10 +250,7 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnAdvPrinterOptionsSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterOptionsSubmit.Click
-        strDefaultCUTCOUNT = NumberValue(nudAdvPrinterOptionsCutByCount)
-        strDefaultREWINDERTENSIONADJ = NumberValue(nudAdvPrinterOptionsRewinderTensionAdj)
-        strDefaultCUTDISTANCEADJ = NumberValue(nudAdvPrinterOptionsCutDistanceAdj)
-        strDefaultPRESENTDISTANCEADJ = NumberValue(nudAdvPrinterOptionsPresentDistanceAdj)
+        StoreShownValues()
         SendSettings("CUTTER", "CUTCOUNT", "PRESENTSENSOR", "REWINDER", "REWINDERTENSIONADJ", "CUTDISTANCEADJ", "PRESENTDISTANCEADJ")
     End Sub
     ''' <summary>
@@ -350,8 +334,7 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnAdvPrinterOptions2Submit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterOptions2Submit.Click
-        strDefaultPULSEWIDTH = NumberValue(nudAdvPrinterOptions2ApplicatorPulseWidth)
-        strDefaultSLEWSPEED = NumberValue(nudAdvPrinterOptions2ApplicatorSlewSpeed)
+        StoreShownValues()
         SendSettings("GPIO", "SIGTYPE1", "SIGTYPE2", "SIGTYPE3", "SIGTYPE4", "SIGTYPE5", "SIGTYPE6", "SIGTYPE7", "SIGTYPE8", "SIGFUNCTION1", "SIGFUNCTION2", "SIGFUNCTION3", "SIGFUNCTION4", "SIGFUNCTION5", "SIGFUNCTION6", "SIGFUNCTION7", "SIGFUNCTION8", "IOCONFIG12", "IOCONFIG34", "IOCONFIG56", "IOCONFIG78", "PULSEWIDTH", "SLEWSPEED")
     End Sub
     Private Sub ckbAdvPrinterPresentationPromptMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAdvPrinterPresentationPromptMode.CheckedChanged
@@ -366,8 +349,7 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnAdvPrinterPresentationSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvPrinterPresentationSubmit.Click
-        strDefaultPRESENTTIMEOUT = NumberValue(nudAdvPrinterPresentationPresentTimeout)
-        If strDefaultPRESENTDISTANCE <> "AUTO" Then strDefaultPRESENTDISTANCE = LengthValue(nudAdvPrinterPresentationLabelPresentDistance)
+        StoreShownValues()
         SendSettings("KEYPROMPT", "PRESENTTIMEOUT", "PRESENTDISTANCE")
     End Sub
 
@@ -684,7 +666,7 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnAdvCommGeneralSettingsSubmitSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvCommGeneralSettingsSubmitSettings.Click
-        strDefaultHOSTIOTIMEOUT = NumberValue(nudAdvCommGeneralHostIOTimeout)
+        StoreShownValues()
         SendSettings("HOSTNAME", "LPD", "NTP", "SNMP", "SSH", "WWW", "HOSTIOTIMEOUT")
     End Sub
 
@@ -693,8 +675,7 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnAdvCommWirelessSubmitSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvCommWirelessSubmitSettings.Click
-        strDefaultWPAUSERNAME = txtAdvCommWirelessWPAENTUserName.Text
-        strDefaultWPAPASSWORD = txtAdvCommWirelessWPAENTPassword.Text
+        StoreShownValues()
         SendSettings("WIRELESS", "SSID", "SECURITYTYPE", "ENCRYPTION", "WIRELESSKEY", "WPAUSERNAME", "WPAPASSWORD", "WIRELESSDHCP", "WIRELESSIP", "WIRELESSSUBNET", "WIRELESSGATEWAY")
     End Sub
 

@@ -420,6 +420,47 @@ Partial Public Class frmConfigUtil
     End Sub
 
     ''' <summary>
+    ''' Stores the values that the track bars, number boxes and WPA boxes show, as each Submit and
+    ''' Send To Printer send them; the twins of two pages show the same value. A setting left to
+    ''' the printer (AUTO) stays so.
+    ''' </summary>
+    Private Sub StoreShownValues()
+        strDefaultDARKNESS = tbBasicPrintAdjustDarkness.Value
+        strDefaultSHARPNESS = tbBasicPrintAdjustSharpness.Value
+        strDefaultHORIZONTALADJ = nudBasicPrintAdjustHorizontalAdj.Value
+        strDefaultVERTICALADJ = nudBasicPrintAdjustVerticalAdj.Value
+        strDefaultPAPERWIDTH = LengthValue(nudAdvPageFormatPrintWidth)
+        strDefaultPAPERLENGTH = LengthValue(nudAdvPageFormatPrintLength)
+        strDefaultHORIZONTALOFFSET = LengthValue(nudAdvPageFormatHorizontalOffset)
+        strDefaultVERTICALOFFSET = LengthValue(nudAdvPageFormatVerticalOffset)
+        strDefaultPOINTSIZE = NumberValue(nudAdvPageFormatPointSize)
+        strDefaultPITCH = NumberValue(nudAdvPageFormatPitch)
+        If strDefaultHEAT <> "AUTO" Then strDefaultHEAT = NumberValue(nudAdvPrintMediaHeat)
+        If strDefaultHEATBALANCE <> "AUTO" Then strDefaultHEATBALANCE = NumberValue(nudAdvPrintMediaHeatBalance)
+        If strDefaultHEADPRESSURE <> "AUTO" Then strDefaultHEADPRESSURE = NumberValue(nudAdvPrintMediaHeadPressure)
+        If strDefaultRIBBONTENSIONFRONT <> "AUTO" Then strDefaultRIBBONTENSIONFRONT = NumberValue(nudAdvPrintMediaRibbonTensionFront)
+        If strDefaultRIBBONTENSIONREAR <> "AUTO" Then strDefaultRIBBONTENSIONREAR = NumberValue(nudAdvPrintMediaRibbonTensionRear)
+        If strDefaultREWINDERTENSION <> "AUTO" Then strDefaultREWINDERTENSION = NumberValue(nudAdvPrintMediaRewinderTension)
+        strDefaultRIBBONLOWDIAMETER = LengthValue(nudAdvPrintMediaRibbonLowDiameter)
+        strDefaultGAPMARKOFFSET = LengthValue(nudAdvPrintMediaGapMarkOffset)
+        strDefaultGAPMARKNOISE = NumberValue(nudAdvPrintMediaGapMarkNoise)
+        strDefaultPRESENTDISTANCEADJ = NumberValue(nudAdvAdjustmentsPresentDistanceAdj)
+        strDefaultRIBBONTENSIONFRONTADJ = NumberValue(nudAdvAdjustmentsRibbonTensionFrontAdj)
+        strDefaultRIBBONTENSIONREARADJ = NumberValue(nudAdvAdjustmentsRibbonTensionRearAdj)
+        strDefaultREWINDERTENSIONADJ = NumberValue(nudAdvAdjustmentsRewinderTensionAdj)
+        strDefaultCUTDISTANCEADJ = NumberValue(nudAdvAdjustmentsCutDistanceAdj)
+        strDefaultHEADPRESSUREADJ = NumberValue(nudAdvAdjustmentsHeadPressureAdj)
+        strDefaultPULSEWIDTH = NumberValue(nudAdvPrinterOptions2ApplicatorPulseWidth)
+        strDefaultSLEWSPEED = NumberValue(nudAdvPrinterOptions2ApplicatorSlewSpeed)
+        strDefaultPRESENTTIMEOUT = NumberValue(nudAdvPrinterPresentationPresentTimeout)
+        If strDefaultPRESENTDISTANCE <> "AUTO" Then strDefaultPRESENTDISTANCE = LengthValue(nudAdvPrinterPresentationLabelPresentDistance)
+        strDefaultHOSTIOTIMEOUT = NumberValue(nudAdvCommGeneralHostIOTimeout)
+        strDefaultWPAUSERNAME = txtAdvCommWirelessWPAENTUserName.Text
+        strDefaultWPAPASSWORD = txtAdvCommWirelessWPAENTPassword.Text
+        strDefaultCUTCOUNT = NumberValue(nudAdvPrinterOptionsCutByCount)
+    End Sub
+
+    ''' <summary>
     ''' The settings that Send To Printer sends, by their PJL names.
     ''' </summary>
     Private Function PrinterSettings() As Dictionary(Of String, String)
@@ -690,6 +731,7 @@ Partial Public Class frmConfigUtil
     ''' Sends the settings as @PJL SET lines in one job.
     ''' </summary>
     Private Sub tsmiSendToPrinter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiSendToPrinter.Click
+        StoreShownValues()
         SendSettings()
     End Sub
 

@@ -585,10 +585,28 @@ Partial Public Class frmConfigUtil
     End Sub
 
     ''' <summary>
-    ''' The darkness and sharpness counts of both pages show their track bars' values.
+    ''' The values that two pages show, or two tabs: a change on one shows on the other.
     ''' </summary>
-    Private Sub tbPrintAdjust_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbBasicPrintAdjustDarkness.ValueChanged, _
-            tbBasicPrintAdjustSharpness.ValueChanged, tbAdvAdjustmentsPrintDarkness.ValueChanged, tbAdvAdjustmentsPrintSharpness.ValueChanged
+    Private Function TwinControls() As Control()()
+        Return New Control()() {New Control() {tbBasicPrintAdjustDarkness, tbAdvAdjustmentsPrintDarkness}, New Control() {tbBasicPrintAdjustSharpness, tbAdvAdjustmentsPrintSharpness}, _
+                                New Control() {nudBasicPrintAdjustHorizontalAdj, nudAdvAdjustmentsHorizontalAdj}, New Control() {nudBasicPrintAdjustVerticalAdj, nudAdvAdjustmentsVerticalAdj}, _
+                                New Control() {nudBasicPrinterCutByCount, nudAdvPrinterOptionsCutByCount}, New Control() {nudAdvAdjustmentsPresentDistanceAdj, nudAdvPrinterOptionsPresentDistanceAdj}, _
+                                New Control() {nudAdvAdjustmentsRewinderTensionAdj, nudAdvPrinterOptionsRewinderTensionAdj}, New Control() {nudAdvAdjustmentsCutDistanceAdj, nudAdvPrinterOptionsCutDistanceAdj}}
+    End Function
+
+    ''' <summary>
+    ''' A twin takes the value shown, and the darkness and sharpness counts of both pages show their
+    ''' track bars' values.
+    ''' </summary>
+    Private Sub Twin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbBasicPrintAdjustDarkness.ValueChanged, _
+            tbBasicPrintAdjustSharpness.ValueChanged, tbAdvAdjustmentsPrintDarkness.ValueChanged, tbAdvAdjustmentsPrintSharpness.ValueChanged, _
+            nudBasicPrintAdjustHorizontalAdj.ValueChanged, nudAdvAdjustmentsHorizontalAdj.ValueChanged, nudBasicPrintAdjustVerticalAdj.ValueChanged, _
+            nudAdvAdjustmentsVerticalAdj.ValueChanged, nudBasicPrinterCutByCount.ValueChanged, nudAdvPrinterOptionsCutByCount.ValueChanged, _
+            nudAdvAdjustmentsPresentDistanceAdj.ValueChanged, nudAdvPrinterOptionsPresentDistanceAdj.ValueChanged, nudAdvAdjustmentsRewinderTensionAdj.ValueChanged, _
+            nudAdvPrinterOptionsRewinderTensionAdj.ValueChanged, nudAdvAdjustmentsCutDistanceAdj.ValueChanged, nudAdvPrinterOptionsCutDistanceAdj.ValueChanged
+        For Each objTwin As Object In TwinControls().First(Function(ctlTwins) ctlTwins.Contains(sender))
+            objTwin.Value = sender.Value
+        Next
         lblBasicPrintAdjustDarknessCount.Text = tbBasicPrintAdjustDarkness.Value
         lblBasicPrintAdjustSharpnessCount.Text = tbBasicPrintAdjustSharpness.Value
         lblAdvAdjustmentsPrintDarknessCount.Text = tbAdvAdjustmentsPrintDarkness.Value
@@ -596,14 +614,7 @@ Partial Public Class frmConfigUtil
     End Sub
 
     Private Sub btnBasicPrintAdjustSubmit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBasicPrintAdjustSubmit.Click
-        strDefaultDARKNESS = tbBasicPrintAdjustDarkness.Value
-        strDefaultSHARPNESS = tbBasicPrintAdjustSharpness.Value
-        strDefaultHORIZONTALADJ = nudBasicPrintAdjustHorizontalAdj.Value
-        strDefaultVERTICALADJ = nudBasicPrintAdjustVerticalAdj.Value
-        tbAdvAdjustmentsPrintDarkness.Value = tbBasicPrintAdjustDarkness.Value
-        tbAdvAdjustmentsPrintSharpness.Value = tbBasicPrintAdjustSharpness.Value
-        nudAdvAdjustmentsHorizontalAdj.Value = nudBasicPrintAdjustHorizontalAdj.Value
-        nudAdvAdjustmentsVerticalAdj.Value = nudBasicPrintAdjustVerticalAdj.Value
+        StoreShownValues()
         SendSettings("DARKNESS", "SHARPNESS", "HORIZONTALADJ", "VERTICALADJ")
     End Sub
 
@@ -976,6 +987,7 @@ Partial Public Class frmConfigUtil
             sfdConfigUtil.DefaultExt = My.Resources.strFileSaveFilenameExtension
             sfdConfigUtil.Filter = My.Resources.strFileSaveFilenameExtFilter
             If sfdConfigUtil.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                StoreShownValues()
                 IO.File.WriteAllText(sfdConfigUtil.FileName, ConfigurationText())
                 WriteMessage("Informational", "Configuration Saved: " & sfdConfigUtil.FileName, "")
             End If
@@ -1046,6 +1058,12 @@ Partial Public Class frmConfigUtil
         ddlBasicPrintMediaPaperType.SelectedIndex = If(intModel = 5, 1, 5)
         ddlBasicPrintMediaRibbonType.SelectedIndex = If(intModel = 2 Or intModel = 5, 0, 1)
         ddlBasicPrintMediaRibbonMode.SelectedIndex = If(intModel = 5, 0, 1)
+        ' The print media shown, whichever panel is on screen.
+        strDefaultMEDIATYPE = ItemValue(ddlBasicPrintMediaPaperType)
+        strDefaultRIBBONTYPE = ItemValue(ddlBasicPrintMediaRibbonType)
+        strDefaultRIBBONMODE = ItemValue(ddlBasicPrintMediaRibbonMode)
+        ddlAdvPrintMediaRibbonMode.SelectedIndex = ddlBasicPrintMediaRibbonMode.SelectedIndex
+        strDefaultSENSORSIDE = If(rbBasicPrintMediaPaperSensorSideInside.Checked, "INSIDE", "OUTSIDE")
     End Sub
 
     Private Sub tsmiPrinterModel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiPrinterModelPrinter1.Click, tsmiPrinterModelPrinter2.Click, _

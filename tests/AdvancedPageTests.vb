@@ -91,6 +91,20 @@ Public Class AdvancedPageTests
     End Sub
 
     <Fact>
+    Public Sub LeavingThePrintersAutoSendsTheItemShown()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        printer.SetValue("RIBBONMODE", "AUTO")
+        Ui.Run(Sub()
+                   ShowAdvanced(frm, "btnAdvancedPrintMedia", "tcAdvancedPrintMedia", 0)
+                   Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
+                   Ui.Click(Ui.Find(Of Control)(frm, "pbAdvPrintMediaAutoRibbonMode"))
+                   Assert.Equal("Direct Thermal", Ui.Find(Of ComboBox)(frm, "ddlAdvPrintMediaRibbonMode").SelectedItem)
+                   Ui.Find(Of Button)(frm, "btnAdvMediaMedia1Submit").PerformClick()
+               End Sub)
+        Assert.Contains("RIBBONMODE=DIRECTTHERMAL;", printer.Query("VARIABLES"))
+    End Sub
+
+    <Fact>
     Public Sub AdjustmentsStayInRangeAndAreSent()
         Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         Ui.Run(Sub()

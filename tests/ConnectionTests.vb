@@ -102,6 +102,24 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
+    Public Sub SendToPrinterSendsTheTrackBarsAndNumberBoxesShown()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub()
+                   Ui.Find(Of Button)(frm, "btnBasic").PerformClick()
+                   Ui.Find(Of Button)(frm, "btnBasicPrintAdjust").PerformClick()
+                   Ui.Find(Of TrackBar)(frm, "tbBasicPrintAdjustDarkness").Value = -6
+                   Ui.Find(Of TrackBar)(frm, "tbBasicPrintAdjustSharpness").Value = 1
+                   Ui.Find(Of Button)(frm, "btnBasicPrintAdjustSharpnessIncrease").PerformClick()
+                   Ui.Find(Of NumericUpDown)(frm, "nudAdvPageFormatPrintWidth").Value = 2.5D
+                   Ui.MenuItem(frm, "tsmiSendToPrinter").PerformClick()
+                   Assert.Equal(-6, Ui.Find(Of TrackBar)(frm, "tbAdvAdjustmentsPrintDarkness").Value)
+               End Sub)
+        Dim strVariables As String = printer.Query("VARIABLES")
+        Assert.Contains("DARKNESS=-6;SHARPNESS=2;", strVariables)
+        Assert.Contains("PAPERWIDTH=2.5;", strVariables)
+    End Sub
+
+    <Fact>
     Public Sub DashboardUpdatesStatusFeedsAndOpensInfo()
         Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         printer.SetValue("STATUS", "Paper Out")

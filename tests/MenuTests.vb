@@ -113,6 +113,24 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub ModelMediaAndResetDefaultsAreSentAndSaved()
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub()
+                   Ui.MenuItem(frm, "tsmiPrinterModelPrinter6").PerformClick()
+                   Ui.MenuItem(frm, "tsmiSendToPrinter").PerformClick()
+               End Sub)
+        Dim strVariables As String = printer.Query("VARIABLES")
+        Assert.Contains("MEDIATYPE=DIRECTTHERMALPAPER;", strVariables)
+        Assert.Contains("RIBBONTYPE=WAX;RIBBONMODE=DIRECTTHERMAL;", strVariables)
+        Dim strFile As String = TempFile(".stc")
+        ClickAndAnswer(frm, "tsmiFileResetDefaults", Sub() Ui.AnswerMessageBox("Yes"))
+        ClickAndAnswer(frm, "tsmiFileSave", Sub() Ui.AnswerFileDialog(strFile, "Save"))
+        ' The heading and a line for each of the window's 115 settings.
+        Assert.Equal(116, File.ReadAllLines(strFile).Length)
+        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiPrinterModelPrinter3").PerformClick())
+    End Sub
+
+    <Fact>
     Public Sub ExitEndsTheProgram()
         Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         Ui.Run(Sub() Ui.MenuItem(frm, "tsmiFileExit").PerformClick())
