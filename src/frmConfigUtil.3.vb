@@ -493,8 +493,9 @@ Partial Public Class frmConfigUtil
         btnAdvCommGeneralSettingsSubmitSettings.Enabled = TextValid(txtAdvCommGeneralNetworkID, "^[A-Za-z0-9]([A-Za-z0-9-]{0,61}[A-Za-z0-9])?$")
 
         Dim blKeysEqual As Boolean = TextBoxesEqual(txtAdvCommWirelessSecurityKey, txtAdvCommWirelessSecurityKeyConfirm, pbAdvCommWirelessSecurityKeysEqual)
+        Dim strSecurity As String = ItemValue(ddlAdvCommWirelessSecurityType)
         btnAdvCommWirelessSubmitSettings.Enabled = AddressValid(txtAdvCommWirelessIPAddress) And AddressValid(txtAdvCommWirelessSubnetMask) And _
-            AddressValid(txtAdvCommWirelessGateway) And (blKeysEqual Or Not PanelAdvCommWirelessSecurityKey.Visible)
+            AddressValid(txtAdvCommWirelessGateway) And (blKeysEqual Or Not (strSecurity = "WEP" Or strSecurity = "WPA-PSK"))
     End Sub
 
     ''' <summary>

@@ -407,7 +407,7 @@ Partial Public Class frmConfigUtil
             Case "SSID" : strDefaultSSID = strDataValue : txtAdvCommWirelessSSID.Text = strDataValue
             Case "SECURITYTYPE" : strDefaultSECURITYTYPE = strDataValue : SelectItemValue(ddlAdvCommWirelessSecurityType, strDataValue)
             Case "ENCRYPTION" : strDefaultENCRYPTION = strDataValue : SelectItemValue(ddlAdvCommWirelessEncryptionType, strDataValue)
-            Case "WIRELESSKEY" : strDefaultWIRELESSKEY = strDataValue : txtAdvCommWirelessSecurityKey.Text = strDataValue
+            Case "WIRELESSKEY" : strDefaultWIRELESSKEY = strDataValue : txtAdvCommWirelessSecurityKey.Text = strDataValue : txtAdvCommWirelessSecurityKeyConfirm.Text = strDataValue
             Case "WPAUSERNAME" : strDefaultWPAUSERNAME = strDataValue : txtAdvCommWirelessWPAENTUserName.Text = strDataValue
             Case "WPAPASSWORD" : strDefaultWPAPASSWORD = strDataValue : txtAdvCommWirelessWPAENTPassword.Text = strDataValue
             Case "WIRELESSDHCP" : strDefaultWIRELESSDHCP = strDataValue : rbAdvCommWirelessDHCPEnable.Checked = strDataValue = "ON" : rbAdvCommWirelessDHCPDisable.Checked = strDataValue <> "ON"

@@ -95,4 +95,22 @@ Public Class CommunicationsTests
         Assert.Contains("WIRELESSKEY=secret1;", strNetwork)
     End Sub
 
+    <Fact>
+    Public Sub MismatchedKeyIsNotSentFromAnotherTab()
+        printer.SetValue("SECURITYTYPE", "WPA-PSK")
+        printer.SetValue("WIRELESSKEY", "Alpha-111")
+        Dim frm As frmConfigUtil = ShowTab("tpAdvancedCommunicationsWireless")
+        Ui.Run(Sub()
+                   Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
+                   Assert.Equal("Alpha-111", Ui.Find(Of TextBox)(frm, "txtAdvCommWirelessSecurityKeyConfirm").Text)
+                   Assert.Equal("Equal", Ui.Find(Of PictureBox)(frm, "pbAdvCommWirelessSecurityKeysEqual").Tag)
+                   Ui.Find(Of TextBox)(frm, "txtAdvCommWirelessSecurityKey").Text = "Alpha-112"
+               End Sub)
+        ShowTab("tpAdvancedCommunicationsEthernet")
+        Ui.Run(Sub() Ui.Find(Of TextBox)(frm, "txtAdvCommEthernetGateway").Text = "127.0.0.254")
+        ShowTab("tpAdvancedCommunicationsWireless")
+        Ui.Run(Sub() Ui.Find(Of Button)(frm, "btnAdvCommWirelessSubmitSettings").PerformClick())
+        Assert.Contains("WIRELESSKEY=Alpha-111;", printer.Query("NETWORK"))
+    End Sub
+
 End Class
