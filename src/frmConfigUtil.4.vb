@@ -617,6 +617,7 @@ Partial Public Class frmConfigUtil
         lblConnectionStatus.Text = strConnectionStatus
         btnConnectivity.Text = If(blConnected, "Disconnect", "Connect")
         btnConnectivity.BackColor = If(blConnected, Color.Red, Color.LimeGreen)
+        tcAdvancedCommunications_SelectedIndexChanged(sender, e)
         blExitButtonInvoked = False
     End Sub
 

@@ -170,6 +170,7 @@ Partial Public Class frmConfigUtil
     End Sub
     Private Sub btnAdvancedCommunications_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvancedCommunications.Click
         ShowPanel(PanelAdvancedCommunications)
+        tcAdvancedCommunications_SelectedIndexChanged(sender, e)
     End Sub
     Private Sub btnToolsDateTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnToolsDateTime.Click
         ShowPanel(PanelToolsDateTime)
