@@ -880,7 +880,8 @@ Partial Public Class frmConfigUtil
             ShowLength(nudLengths(i), strInches(i))
             nudLengths(i).Enabled = blEnabled
         Next
-        For Each lblUnits As Label In New Label() {lblUnitsOfMeasure1, lblUnitsOfMeasure2, lblUnitsOfMeasure3, lblUnitsOfMeasure4, lblUnitsOfMeasure8, lblUnitsOfMeasure13}
+        For Each lblUnits As Label In New Label() {lblUnitsOfMeasure1, lblUnitsOfMeasure2, lblUnitsOfMeasure3, lblUnitsOfMeasure4, lblUnitsOfMeasure8, lblUnitsOfMeasure13, _
+                                                   lblAdvPrintMediaRibbonLowDiameterUnits, lblAdvPrintMediaGapMarkOffsetUnits}
             lblUnits.Text = strUnitsOfMeasure
         Next
         intUnitsOfMeasureEnabled = 1

@@ -246,6 +246,8 @@ Public Class ToolsPageTests
                        Ui.Find(Of RadioButton)(frm, "rbLanguageMM").Checked = True
                        Assert.Equal(107.95D, nudWidth.Value)
                        Assert.Equal("mm", Ui.Find(Of Label)(frm, "lblUnitsOfMeasure1").Text)
+                       Assert.Equal("mm", Ui.Find(Of Label)(frm, "lblAdvPrintMediaRibbonLowDiameterUnits").Text)
+                       Assert.Equal("mm", Ui.Find(Of Label)(frm, "lblAdvPrintMediaGapMarkOffsetUnits").Text)
                        Ui.Find(Of Button)(frm, "btnAdvanced").PerformClick()
                        Ui.Find(Of Button)(frm, "btnAdvancedPageDefaults").PerformClick()
                        Ui.Find(Of TabControl)(frm, "tcAdvPageDefaults").SelectedIndex = 0
