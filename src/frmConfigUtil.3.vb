@@ -185,9 +185,6 @@ Partial Public Class frmConfigUtil
         SendSettings("PAPERSENSOR", "SENSORSIDE", "RIBBONMODE")
     End Sub
 
-    ''' <summary>
-    ''' A setting left to the printer (AUTO) stays so; the others take their control's value.
-    ''' </summary>
     Private Sub btnAdvMediaMedia2Submit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdvMediaMedia2Submit.Click
         StoreShownValues()
         SendSettings("HEAT", "HEATBALANCE", "HEADPRESSURE", "RIBBONTENSIONFRONT", "RIBBONTENSIONREAR", "REWINDERTENSION", "RIBBONLOWDIAMETER", "GAPMARKOFFSET", "GAPMARKNOISE")
@@ -493,10 +490,16 @@ Partial Public Class frmConfigUtil
         btnAdvCommGeneralSettingsSubmitSettings.Enabled = TextValid(txtAdvCommGeneralNetworkID, "^[A-Za-z0-9]([A-Za-z0-9-]{0,61}[A-Za-z0-9])?$")
 
         Dim blKeysEqual As Boolean = TextBoxesEqual(txtAdvCommWirelessSecurityKey, txtAdvCommWirelessSecurityKeyConfirm, pbAdvCommWirelessSecurityKeysEqual)
-        Dim strSecurity As String = ItemValue(ddlAdvCommWirelessSecurityType)
         btnAdvCommWirelessSubmitSettings.Enabled = AddressValid(txtAdvCommWirelessIPAddress) And AddressValid(txtAdvCommWirelessSubnetMask) And _
-            AddressValid(txtAdvCommWirelessGateway) And (blKeysEqual Or Not (strSecurity = "WEP" Or strSecurity = "WPA-PSK"))
+            AddressValid(txtAdvCommWirelessGateway) And (blKeysEqual Or Not WirelessKeyUsed())
     End Sub
+
+    ''' <summary>
+    ''' WEP and WPA-PSK take a key, whichever tab is on screen.
+    ''' </summary>
+    Private Function WirelessKeyUsed() As Boolean
+        Return ItemValue(ddlAdvCommWirelessSecurityType) = "WEP" Or ItemValue(ddlAdvCommWirelessSecurityType) = "WPA-PSK"
+    End Function
 
     ''' <summary>
     ''' The address boxes only with DHCP off, the DNS boxes only with automatic DNS off, the wireless
@@ -523,9 +526,8 @@ Partial Public Class frmConfigUtil
         txtAdvCommWirelessSubnetMask.Enabled = txtAdvCommWirelessIPAddress.Enabled
         txtAdvCommWirelessGateway.Enabled = txtAdvCommWirelessIPAddress.Enabled
 
-        Dim strSecurity As String = ItemValue(ddlAdvCommWirelessSecurityType)
-        PanelAdvCommWirelessSecurityKey.Visible = strSecurity = "WEP" Or strSecurity = "WPA-PSK"
-        PanelAdvCommWirelessWPAENTUserPass.Visible = strSecurity = "WPAENTERPRISE"
+        PanelAdvCommWirelessSecurityKey.Visible = WirelessKeyUsed()
+        PanelAdvCommWirelessWPAENTUserPass.Visible = ItemValue(ddlAdvCommWirelessSecurityType) = "WPAENTERPRISE"
         CommunicationsSubmitsEnabled()
     End Sub
 

@@ -286,19 +286,15 @@ Partial Public Class frmConfigUtil
             Case "DARKNESS"
                 strDefaultDARKNESS = strDataValue
                 tbBasicPrintAdjustDarkness.Value = CInt(strDataValue)
-                tbAdvAdjustmentsPrintDarkness.Value = CInt(strDataValue)
             Case "SHARPNESS"
                 strDefaultSHARPNESS = strDataValue
                 tbBasicPrintAdjustSharpness.Value = CInt(strDataValue)
-                tbAdvAdjustmentsPrintSharpness.Value = CInt(strDataValue)
             Case "HORIZONTALADJ"
                 strDefaultHORIZONTALADJ = strDataValue
                 nudBasicPrintAdjustHorizontalAdj.Value = CDec(strDataValue)
-                nudAdvAdjustmentsHorizontalAdj.Value = CDec(strDataValue)
             Case "VERTICALADJ"
                 strDefaultVERTICALADJ = strDataValue
                 nudBasicPrintAdjustVerticalAdj.Value = CDec(strDataValue)
-                nudAdvAdjustmentsVerticalAdj.Value = CDec(strDataValue)
             ' Advanced page
             Case "PAPERWIDTH" : strDefaultPAPERWIDTH = strDataValue : ShowLength(nudAdvPageFormatPrintWidth, strDataValue)
             Case "PAPERLENGTH" : strDefaultPAPERLENGTH = strDataValue : ShowLength(nudAdvPageFormatPrintLength, strDataValue)
@@ -324,11 +320,11 @@ Partial Public Class frmConfigUtil
             Case "RIBBONLOWDIAMETER" : strDefaultRIBBONLOWDIAMETER = strDataValue : ShowLength(nudAdvPrintMediaRibbonLowDiameter, strDataValue)
             Case "GAPMARKOFFSET" : strDefaultGAPMARKOFFSET = strDataValue : ShowLength(nudAdvPrintMediaGapMarkOffset, strDataValue)
             Case "GAPMARKNOISE" : strDefaultGAPMARKNOISE = strDataValue : ShowNumber(nudAdvPrintMediaGapMarkNoise, strDataValue)
-            Case "PRESENTDISTANCEADJ" : strDefaultPRESENTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsPresentDistanceAdj, strDataValue) : ShowNumber(nudAdvPrinterOptionsPresentDistanceAdj, strDataValue)
+            Case "PRESENTDISTANCEADJ" : strDefaultPRESENTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsPresentDistanceAdj, strDataValue)
             Case "RIBBONTENSIONFRONTADJ" : strDefaultRIBBONTENSIONFRONTADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRibbonTensionFrontAdj, strDataValue)
             Case "RIBBONTENSIONREARADJ" : strDefaultRIBBONTENSIONREARADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRibbonTensionRearAdj, strDataValue)
-            Case "REWINDERTENSIONADJ" : strDefaultREWINDERTENSIONADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRewinderTensionAdj, strDataValue) : ShowNumber(nudAdvPrinterOptionsRewinderTensionAdj, strDataValue)
-            Case "CUTDISTANCEADJ" : strDefaultCUTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsCutDistanceAdj, strDataValue) : ShowNumber(nudAdvPrinterOptionsCutDistanceAdj, strDataValue)
+            Case "REWINDERTENSIONADJ" : strDefaultREWINDERTENSIONADJ = strDataValue : ShowNumber(nudAdvAdjustmentsRewinderTensionAdj, strDataValue)
+            Case "CUTDISTANCEADJ" : strDefaultCUTDISTANCEADJ = strDataValue : ShowNumber(nudAdvAdjustmentsCutDistanceAdj, strDataValue)
             Case "HEADPRESSUREADJ" : strDefaultHEADPRESSUREADJ = strDataValue : ShowNumber(nudAdvAdjustmentsHeadPressureAdj, strDataValue)
             ' Advanced printer tabs
             Case "PRESENTTIMEOUT" : strDefaultPRESENTTIMEOUT = strDataValue : ShowNumber(nudAdvPrinterPresentationPresentTimeout, strDataValue)
@@ -360,7 +356,7 @@ Partial Public Class frmConfigUtil
             Case "DISABLEPAPERLOW" : strDefaultDISABLEPAPERLOW = strDataValue : ckbAdvPrinterAlarmsDisablePaperLowWarning.Checked = strDataValue = "ON"
             Case "DISABLECOVEROPEN" : strDefaultDISABLECOVEROPEN = strDataValue : ckbAdvPrinterAlarmsDisableCoverOpenWarning.Checked = strDataValue = "ON"
             Case "DISABLEREPRINT" : strDefaultDISABLEREPRINT = strDataValue : ckbAdvPrinterAlarmsDisableReprintOnError.Checked = strDataValue = "ON"
-            Case "CUTCOUNT" : strDefaultCUTCOUNT = strDataValue : ShowNumber(nudAdvPrinterOptionsCutByCount, strDataValue) : ShowNumber(nudBasicPrinterCutByCount, strDataValue)
+            Case "CUTCOUNT" : strDefaultCUTCOUNT = strDataValue : ShowNumber(nudAdvPrinterOptionsCutByCount, strDataValue)
             Case "SIGTYPE1" : strDefaultSIGTYPE1 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType1, strDataValue)
             Case "SIGFUNCTION1" : strDefaultSIGFUNCTION1 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigFunction1, strDataValue)
             Case "SIGTYPE2" : strDefaultSIGTYPE2 = strDataValue : SelectItemValue(ddlAdvPrinterOptions2ApplicatorSigType2, strDataValue)

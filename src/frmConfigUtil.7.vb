@@ -651,9 +651,16 @@ Partial Public Class frmConfigUtil
         ddlToolsDateTimeYear.SelectedItem = dtPrinter.Year.ToString
         ddlToolsDateTimeMonth.SelectedIndex = dtPrinter.Month - 1
         ddlToolsDateTimeDay.SelectedIndex = dtPrinter.Day - 1
-        ddlToolsDateTimeHour.SelectedItem = dtPrinter.ToString("%h", Globalization.CultureInfo.InvariantCulture)
-        ddlToolsDateTimeMinutes.SelectedIndex = dtPrinter.Minute
-        ddlToolsDateTimeAMPM.SelectedItem = dtPrinter.ToString("tt", Globalization.CultureInfo.InvariantCulture)
+        ShowTimeOfDay(ddlToolsDateTimeHour, ddlToolsDateTimeMinutes, ddlToolsDateTimeAMPM, dtPrinter)
+    End Sub
+
+    ''' <summary>
+    ''' Sets an hour, minutes and AM/PM list to a time of day.
+    ''' </summary>
+    Private Sub ShowTimeOfDay(ByVal ddlHour As ComboBox, ByVal ddlMinutes As ComboBox, ByVal ddlAMPM As ComboBox, ByVal dtTime As DateTime)
+        ddlHour.SelectedItem = dtTime.ToString("%h", Globalization.CultureInfo.InvariantCulture)
+        ddlMinutes.SelectedIndex = dtTime.Minute
+        ddlAMPM.SelectedItem = dtTime.ToString("tt", Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     ''' <summary>
@@ -697,9 +704,7 @@ Partial Public Class frmConfigUtil
         ddlRow(0).SelectedIndex = dtChange.Month - 1
         ddlRow(1).SelectedIndex = If(dtChange.Day + 7 > DateTime.DaysInMonth(dtChange.Year, dtChange.Month), 4, (dtChange.Day - 1) \ 7)
         ddlRow(2).SelectedIndex = dtChange.DayOfWeek
-        ddlRow(3).SelectedItem = dtChange.ToString("%h", Globalization.CultureInfo.InvariantCulture)
-        ddlRow(4).SelectedIndex = dtChange.Minute
-        ddlRow(5).SelectedItem = dtChange.ToString("tt", Globalization.CultureInfo.InvariantCulture)
+        ShowTimeOfDay(ddlRow(3), ddlRow(4), ddlRow(5), dtChange)
     End Sub
 
     ''' <summary>
@@ -720,10 +725,7 @@ Partial Public Class frmConfigUtil
         For i As Integer = 0 To 2
             SelectItemValue(ddlRow(i), strParts(i))
         Next
-        Dim dtTime As DateTime = DateTime.ParseExact(strParts(3), "HH:mm", Globalization.CultureInfo.InvariantCulture)
-        ddlRow(3).SelectedItem = dtTime.ToString("%h", Globalization.CultureInfo.InvariantCulture)
-        ddlRow(4).SelectedIndex = dtTime.Minute
-        ddlRow(5).SelectedItem = dtTime.ToString("tt", Globalization.CultureInfo.InvariantCulture)
+        ShowTimeOfDay(ddlRow(3), ddlRow(4), ddlRow(5), DateTime.ParseExact(strParts(3), "HH:mm", Globalization.CultureInfo.InvariantCulture))
     End Sub
 
     ''' <summary>

@@ -225,11 +225,15 @@ Public Class MenuTests
         Assert.Contains("PW-CU-100", strAbout)
     End Sub
 
-    <Fact>
-    Public Sub FontIsDownloadedToThePrinterAndDeleted()
+    Private Shared Function OpenFontDownload() As frmFontDownload
         Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
         Ui.Run(Sub() Ui.MenuItem(frm, "tsmiUtilitiesFontDownload").PerformClick())
-        Dim frmFonts As frmFontDownload = Ui.WaitForForm(Of frmFontDownload)()
+        Return Ui.WaitForForm(Of frmFontDownload)()
+    End Function
+
+    <Fact>
+    Public Sub FontIsDownloadedToThePrinterAndDeleted()
+        Dim frmFonts As frmFontDownload = OpenFontDownload()
         Ui.Run(Sub()
                    Assert.Contains("0 - Courier", Ui.Find(Of ComboBox)(frmFonts, "ddlCurrentPrinterFonts").Items.Cast(Of String))
                    Ui.Find(Of ComboBox)(frmFonts, "ddlFontList").SelectedItem = "DejaVuSans (TrueType)"
@@ -246,9 +250,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub IndividualFontChosenInTheDialogIsDownloaded()
-        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
-        Ui.Run(Sub() Ui.MenuItem(frm, "tsmiUtilitiesFontDownload").PerformClick())
-        Dim frmFonts As frmFontDownload = Ui.WaitForForm(Of frmFontDownload)()
+        Dim frmFonts As frmFontDownload = OpenFontDownload()
         Ui.Run(Sub() Ui.Find(Of TabControl)(frmFonts, "tcSelectFont").SelectedIndex = 1)
         ClickAndAnswer(Sub() Ui.Find(Of Button)(frmFonts, "btnSelectFont").PerformClick(),
                        Sub() Ui.AnswerFileDialog("/var/lib/pwseries/C:/DejaVuSerif-Italic.ttf", "Open"))
