@@ -3,8 +3,7 @@ Imports System.Net.Sockets
 Imports System.Threading.Tasks
 
 ''' <summary>
-''' The registry setup step (stubs/registry) and the update server (stubs/update on
-''' 127.0.0.1:8089), as the README sets them up.
+''' The update server (stubs/update on 127.0.0.1:8089), as the README sets it up.
 ''' </summary>
 Public Class MenuStandIns
     Implements IDisposable
@@ -13,10 +12,6 @@ Public Class MenuStandIns
     Private ReadOnly prcUpdate As Process
 
     Public Sub New()
-        Using prcSetup As Process = Process.Start(New ProcessStartInfo("csharp", "stubs/registry/setup.cs") With {.WorkingDirectory = strRoot, .UseShellExecute = False})
-            prcSetup.WaitForExit()
-            Assert.Equal(0, prcSetup.ExitCode)
-        End Using
         prcUpdate = Process.Start(New ProcessStartInfo("python3", "-m http.server --bind 127.0.0.1 8089 --directory stubs/update") With {.WorkingDirectory = strRoot, .UseShellExecute = False})
         Ui.WaitFor(Function()
                        Try

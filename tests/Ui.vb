@@ -17,6 +17,14 @@ Public Module Ui
     ''' </summary>
     Private Sub StartLoop()
         If thdLoop IsNot Nothing AndAlso thdLoop.IsAlive Then Exit Sub
+        ' The README's registry setup step comes before the program's first start: Mono reads each
+        ' registry key once a process, so a later step would not be seen.
+        If thdLoop Is Nothing Then
+            Using prcSetup As Process = Process.Start(New ProcessStartInfo("csharp", "stubs/registry/setup.cs") With {.WorkingDirectory = MenuStandIns.strRoot, .UseShellExecute = False})
+                prcSetup.WaitForExit()
+                Assert.Equal(0, prcSetup.ExitCode)
+            End Using
+        End If
         Dim ctl As Control = Nothing
         Dim ready As New ManualResetEvent(False)
         thdLoop = New Thread(Sub()
