@@ -68,6 +68,8 @@ Partial Public Class frmConfigUtil
 
             ShowPage(PanelDashBoard)
             SetSTpPrinterModelSettings(strSelectedPrinterModel)
+            ' The counts beside the track bars show their values from the start, 0 included.
+            Twin_ValueChanged(tbBasicPrintAdjustDarkness, EventArgs.Empty)
             ddlToolsDateTimeTimeZone.Items.AddRange(clsTimeZoneInfo.GetTimeZones())
             ' A test label, a time zone or a language is sent once one is chosen; the test tabs work
             ' in test mode only.

@@ -1024,7 +1024,6 @@ Partial Public Class frmConfigUtil
         Try
             If MessageBox.Show("Are you sure you want to return the settings to their defaults?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 ApplyPrinterModel(strSelectedPrinterModel)
-                PlaceConfiguration(ConfigurationText())
                 WriteMessage("Informational", "Reset Defaults was Successful", "")
             End If
         Catch ex As Exception
@@ -1051,7 +1050,7 @@ Partial Public Class frmConfigUtil
 
     ''' <summary>
     ''' Takes on a model with its defaults, as frmConnectNetwork does for the printer it finds: the
-    ''' settings' defaults, the model's settings and its print media.
+    ''' settings' defaults, the model's settings and its print media, shown in the window.
     ''' </summary>
     Private Sub ApplyPrinterModel(ByVal strModel As String)
         Dim intModel As Integer = Array.IndexOf(PrinterModels(), strModel)
@@ -1067,6 +1066,7 @@ Partial Public Class frmConfigUtil
         strDefaultRIBBONMODE = ItemValue(ddlBasicPrintMediaRibbonMode)
         ddlAdvPrintMediaRibbonMode.SelectedIndex = ddlBasicPrintMediaRibbonMode.SelectedIndex
         strDefaultSENSORSIDE = If(rbBasicPrintMediaPaperSensorSideInside.Checked, "INSIDE", "OUTSIDE")
+        PlaceConfiguration(ConfigurationText())
     End Sub
 
     Private Sub tsmiPrinterModel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmiPrinterModelPrinter1.Click, tsmiPrinterModelPrinter2.Click, _

@@ -140,4 +140,18 @@ Public Class BasicPageTests
         Assert.Contains("DARKNESS=20;SHARPNESS=-1;HORIZONTALADJ=0;VERTICALADJ=-5;", Variables())
     End Sub
 
+    <Fact>
+    Public Sub PrintAdjustCountsShowThePrintersZero()
+        printer.SetValue("DARKNESS", "0")
+        printer.SetValue("SHARPNESS", "0")
+        Ui.OpenMainWindow(True)
+        Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        Ui.Run(Sub()
+                   For Each strCount As String In {"lblBasicPrintAdjustDarknessCount", "lblBasicPrintAdjustSharpnessCount", _
+                                                   "lblAdvAdjustmentsPrintDarknessCount", "lblAdvAdjustmentsPrintSharpnessCount"}
+                       Assert.Equal("0", Ui.Find(Of Label)(frm, strCount).Text)
+                   Next
+               End Sub)
+    End Sub
+
 End Class

@@ -110,11 +110,24 @@ Public Class MenuTests
     <Fact>
     Public Sub ModelMediaAndResetDefaultsAreSentAndSaved()
         Dim frm As frmConfigUtil = Ui.ConnectedMainWindow()
+        printer.SetValue("PAPERSENSOR", "AUTO")
         Ui.Run(Sub()
+                   Ui.MenuItem(frm, "tsmiFileGetPrinterValues").PerformClick()
+                   Ui.Find(Of RadioButton)(frm, "rbAdvPageFormatRasterModeTransparent").Checked = True
+                   Ui.Find(Of CheckBox)(frm, "chkBasicPrinterCutter").Checked = True
                    Ui.MenuItem(frm, "tsmiPrinterModelPrinter6").PerformClick()
+                   ' The window shows the model's defaults that are sent.
+                   Assert.True(Ui.Find(Of RadioButton)(frm, "rbAdvPageFormatRasterModeOpaque").Checked)
+                   Assert.False(Ui.Find(Of CheckBox)(frm, "chkBasicPrinterCutter").Checked)
+                   Dim ddlSensor As ComboBox = Ui.Find(Of ComboBox)(frm, "ddlBasicPrintMediaPaperSensorType")
+                   Assert.Equal("Gap", ddlSensor.SelectedItem)
+                   Assert.True(ddlSensor.Enabled)
                    Ui.MenuItem(frm, "tsmiSendToPrinter").PerformClick()
                End Sub)
         Dim strVariables As String = printer.Query("VARIABLES")
+        Assert.Contains("RASTERMODE=OPAQUE;", strVariables)
+        Assert.Contains("CUTTER=OFF;", strVariables)
+        Assert.Contains("PAPERSENSOR=GAP;", strVariables)
         Assert.Contains("MEDIATYPE=DIRECTTHERMALPAPER;", strVariables)
         Assert.Contains("RIBBONTYPE=WAX;RIBBONMODE=DIRECTTHERMAL;", strVariables)
         Dim strFile As String = TempFile(".stc")
