@@ -842,7 +842,7 @@ Public Class frmConnectNetwork
     End Sub
 
     Private Sub btnConnectivityTCPIPHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnectivityTCPIPHelp.Click
-        OpenHelpFile("htmfiles\CUMenuBar\Connectivity.htm")
+        OpenHelpFile("htmfiles/CUMenuBar/Connectivity.htm")
     End Sub
 
     ''' <summary>

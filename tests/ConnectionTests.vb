@@ -56,6 +56,15 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
+    Public Sub ConnectDialogsHelpOpensTheConnectivityPage()
+        Dim strPages As String = Ui.HelpLog()
+        Dim dlg As frmConnectNetwork = Ui.OpenNetworkDialog(Ui.OpenMainWindow())
+        Ui.Run(Sub() Ui.Find(Of Button)(dlg, "btnConnectivityTCPIPHelp").PerformClick())
+        Ui.WaitFor(Function() File.ReadAllText(strPages).Contains("page htmfiles/CUMenuBar/Connectivity.htm"))
+        Ui.Run(Sub() Ui.Find(Of Button)(dlg, "btnCancel").PerformClick())
+    End Sub
+
+    <Fact>
     Public Sub QuickScanListsThePrinterAndGoesOn()
         Dim dlg As frmConnectNetwork = Ui.OpenNetworkDialog(Ui.OpenMainWindow())
         Dim exScan As Exception = Nothing

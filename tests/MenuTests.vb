@@ -208,8 +208,9 @@ Public Class MenuTests
 
     <Fact>
     Public Sub UpdateStartsTheSetupAndEndsTheProgram()
-        Dim strStarted As String = TempFile(".txt")
-        Environment.SetEnvironmentVariable("PW_SETUP_LOG", strStarted)
+        ' The setup stand-in records its start beside the download, in the temp folder.
+        Dim strStarted As String = Path.Combine(Path.GetTempPath(), "started.txt")
+        File.Delete(strStarted)
         Dim frmUpdate As frmAppUpdate = UpdateAvailable()
         ClickAndAnswer(Sub() Ui.Find(Of Button)(frmUpdate, "btnUpdate").PerformClick(), Sub() Ui.AnswerMessageBox("Yes"))
         Ui.WaitFor(Function() File.Exists(strStarted) AndAlso File.ReadAllText(strStarted).Contains("started"))

@@ -7,7 +7,9 @@ Imports System.IO
 Module Setup
 
     Sub Main(ByVal args() As String)
-        Dim strLog As String = If(Environment.GetEnvironmentVariable("PW_SETUP_LOG"), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "started.txt"))
+        ' Beside the file that was started, whichever separator its path was given with.
+        Dim strFolder As String = Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\"c, Path.DirectorySeparatorChar))
+        Dim strLog As String = If(Environment.GetEnvironmentVariable("PW_SETUP_LOG"), Path.Combine(strFolder, "started.txt"))
         File.AppendAllText(strLog, "started " & String.Join(" ", args) & vbLf)
     End Sub
 
