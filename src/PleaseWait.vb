@@ -4,6 +4,7 @@ Friend Class PleaseWait
     Implements IDisposable
 
     Private mProgress As frmPleaseWait
+    Private mReady As New ManualResetEvent(False)
 
     Public Sub New()
         Try
@@ -19,6 +20,7 @@ Friend Class PleaseWait
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
+            mReady.WaitOne()
             ' Close must run on the thread that created the form, so the call is marshalled there.
             mProgress.Invoke(New MethodInvoker(AddressOf stopThread))
         Catch ex As Exception
@@ -39,9 +41,11 @@ Friend Class PleaseWait
             mProgress = New frmPleaseWait
             mProgress.StartPosition = FormStartPosition.CenterScreen
             mProgress.TopMost = True
+            AddHandler mProgress.Shown, Sub(s, e) mReady.Set()
             ' ShowDialog runs this thread's message loop and returns only once the form closes.
             mProgress.ShowDialog()
         Catch ex As Exception
+            mReady.Set()
             MessageBox.Show("PleaseWaitWorkerThread: " & ex.Message)
         End Try
     End Sub
