@@ -138,6 +138,10 @@ Public Class USBConnection
 #End Region
 
 #Region "USB ..."
+    <DllImport("kernel32.dll", SetLastError:=True)>
+    Private Shared Function CloseHandle(hObject As IntPtr) As Boolean
+    End Function
+
     ' setup structure and interface
     <DllImport("setupapi.dll", SetLastError:=True, CharSet:=CharSet.Auto)> Public Shared Function SetupDiGetClassDevs(ByRef ClassGuid As Guid, ByVal Enumerator As IntPtr, ByVal hwndParent As IntPtr, ByVal Flags As Int32) As IntPtr
     End Function
@@ -235,23 +239,28 @@ Public Class USBConnection
                     ' is 4 plus one character (6 with 2-byte characters); on 64-bit alignment pads
                     ' it to 8. Any other value makes the second detail call fail.
                     Marshal.WriteInt32(DeviceInterfaceDetailData, Convert.ToInt32(IIf(IntPtr.Size = 4, 4 + System.Runtime.InteropServices.Marshal.SystemDefaultCharSize, 8)))
-                    ' Success from this call also controls the loop. Enumeration stops when either
-                    ' the interface enumeration or this detail lookup returns False.
+                    ' An interface whose detail lookup fails is skipped. Enumeration stops when
+                    ' the interface enumeration returns False.
                     Success = SetupDiGetDeviceInterfaceDetail(DevInfoSet, DevInterfaceData, DeviceInterfaceDetailData, RequiredSize, RequiredSize, IntPtr.Zero)
 
-                    ' The device path starts right after the 4-byte cbSize field, whatever value
-                    ' was written into that field.
-                    Dim pDevicePathName As IntPtr = New IntPtr(DeviceInterfaceDetailData.ToInt64 + 4)
-                    strDevicePath = Marshal.PtrToStringAuto(pDevicePathName)
+                    If Success Then
+                        ' The device path starts right after the 4-byte cbSize field, whatever value
+                        ' was written into that field.
+                        Dim pDevicePathName As IntPtr = New IntPtr(DeviceInterfaceDetailData.ToInt64 + 4)
+                        strDevicePath = Marshal.PtrToStringAuto(pDevicePathName)
 
-                    arr.Add(strDevicePath)
+                        arr.Add(strDevicePath)
+                    End If
                     Marshal.FreeHGlobal(DeviceInterfaceDetailData)
+                    Success = True
                 End If
 
                 Index += 1
             Loop
 
             SetupDiDestroyDeviceInfoList(DevInfoSet)
+            Marshal.FreeHGlobal(unmanagedData)
+            CloseHandle(gEventHandle)
 
             Return arr
 
@@ -273,6 +282,7 @@ Public Class USBConnection
             If deviceHandle.IsInvalid Then
                 Throw New Win32Exception()
             End If
+            Return True
         Catch ex As Exception
             deviceHandle.Close()
             deviceHandle.Dispose()
@@ -319,6 +329,7 @@ Public Class USBConnection
                 deviceHandle.Dispose()
                 deviceHandle = Nothing
             End If
+            Return True
         Catch ex As Exception
             deviceHandle.Close()
             deviceHandle.Dispose()
@@ -331,6 +342,7 @@ Public Class USBConnection
         Try
             If Not deviceHandle.IsInvalid Then
                 Dim bRet As Boolean = (CancelIo(deviceHandle) <> 0)
+                Return bRet
             End If
         Catch ex As Exception
             deviceHandle.Close()
@@ -392,13 +404,15 @@ Public Class USBConnection
                             fSuccess = True
                             GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, False)
 
-                        ' 258 is WAIT_TIMEOUT (&H102). CancelIo has to stop the pending read
-                        ' before the buffer and OVERLAPPED block are freed below, or the read
-                        ' could complete into freed memory.
+                        ' 258 is WAIT_TIMEOUT (&H102). CancelIo stops the pending read, and
+                        ' GetOverlappedResult waits until it has stopped, before the buffer and
+                        ' OVERLAPPED block are freed below.
                         Case 258 'Timeout
                             CancelIo(deviceHandle)
+                            GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                         Case Else
                             CancelIo(deviceHandle)
+                            GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                     End Select
                 End If
 
@@ -430,7 +444,11 @@ Public Class USBConnection
 
                 file = Nothing
 
+            Else
+                Marshal.FreeHGlobal(objUnmanagedByteArray)
+                Marshal.FreeHGlobal(objUnmanagedOverlapped)
             End If
+            CloseHandle(M_Event)
 
             Return True
         Catch ex As Exception
@@ -477,10 +495,13 @@ Public Class USBConnection
 
                 fSuccess = True
 
+                Dim hPrintData As GCHandle = GCHandle.Alloc(PrintData, GCHandleType.Pinned)
                 WriteFile(deviceWriteHandle, PrintData, PrintDataRead, nNumberofBytesToRead, objUnmanagedOverlapped)
+                GetOverlappedResult(deviceWriteHandle, objUnmanagedOverlapped, nNumberofBytesToRead, True)
+                hPrintData.Free()
 
-                ' The 500 ms pause gives the write and the device's reply time to finish before
-                ' the read is issued on the shared OVERLAPPED block.
+                ' The 500 ms pause gives the device's reply time to arrive before the read is
+                ' issued on the shared OVERLAPPED block.
                 System.Threading.Thread.Sleep(500)
 
                 fSuccess = ReadFile(deviceWriteHandle, objUnmanagedByteArray, _
@@ -498,8 +519,10 @@ Public Class USBConnection
                             GetOverlappedResult(deviceWriteHandle, objUnmanagedOverlapped, lpNumberofBytesRead, False)
                         Case 258 'Timeout
                             CancelIo(deviceWriteHandle)
+                            GetOverlappedResult(deviceWriteHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                         Case Else
                             CancelIo(deviceWriteHandle)
+                            GetOverlappedResult(deviceWriteHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                     End Select
                 End If
 
@@ -520,7 +543,11 @@ Public Class USBConnection
 
                 file = Nothing
 
+            Else
+                Marshal.FreeHGlobal(objUnmanagedByteArray)
+                Marshal.FreeHGlobal(objUnmanagedOverlapped)
             End If
+            CloseHandle(M_Event)
 
             Return True
         Catch ex As Exception
@@ -572,8 +599,10 @@ Public Class USBConnection
                             GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, False)
                         Case 258 ' dwMilliseconds elapsed.
                             CancelIo(deviceHandle)
+                            GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                         Case Else
                             CancelIo(deviceHandle)
+                            GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                     End Select
                 End If
 
@@ -593,7 +622,11 @@ Public Class USBConnection
 
                 file = Nothing
 
+            Else
+                Marshal.FreeHGlobal(objUnmanagedByteArray)
+                Marshal.FreeHGlobal(objUnmanagedOverlapped)
             End If
+            CloseHandle(M_Event)
 
             Return True
         Catch ex As Exception
@@ -757,6 +790,8 @@ Public Class USBConnection
             End If
         Catch ex As Win32Exception
             Throw
+        Finally
+            Marshal.FreeHGlobal(RegTypeBuffer)
         End Try
 
     End Function

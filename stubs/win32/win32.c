@@ -5,7 +5,8 @@
  *     resource strPrt1VIDPID) and its device description (SPDRP_DEVICEDESC) is PW_USB_NAME;
  *   - WriteFile sends the bytes to the stand-in printer (PW_USB_PRINTER_PORT on 127.0.0.1,
  *     default 9100) over loopback, and an overlapped ReadFile returns the printer's reply and
- *     signals the OVERLAPPED event, as USBConnection.OpenUSBdeviceRead waits for it;
+ *     signals the OVERLAPPED event, as USBConnection.OpenUSBdeviceRead waits for it; CloseHandle
+ *     frees an event;
  *   - LockWindowUpdate does nothing and returns TRUE: there is no window lock here.
  * Errors are returned through errno, which Mono reports as Marshal.GetLastWin32Error.
  * Built with: gcc -shared -fPIC -o libpwwin32.so win32.c
@@ -205,6 +206,13 @@ void *CreateEvent(void *security, BOOL manual_reset, BOOL *initial_state, const 
     return event;
 }
 void *CreateEventA(void *s, BOOL m, BOOL *i, const char *n) { return CreateEvent(s, m, i, n); }
+
+BOOL CloseHandle(void *handle)
+{
+    if (handle != &device_file && handle != &device_set)
+        free(handle);
+    return 1;
+}
 
 int WaitForSingleObject(void *handle, int milliseconds)
 {
