@@ -122,6 +122,9 @@ Public Class frmAppUpdate
     Sub webClient_ProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
         Dim dBytesDownloaded As Double = Double.Parse(e.BytesReceived.ToString)
         Dim dTotalBytesToDownload As Double = Double.Parse(e.TotalBytesToReceive.ToString)
+        If dTotalBytesToDownload <= 0 Then
+            Return
+        End If
         Dim dPercentage As Double = dBytesDownloaded / dTotalBytesToDownload * 100
 
         pbDownloadProgress.Value = Integer.Parse(Math.Truncate(dPercentage).ToString)
