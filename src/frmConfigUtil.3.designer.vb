@@ -226,7 +226,7 @@ Partial Class frmConfigUtil
         resources.ApplyResources(Me.txtAdvCommWirelessWPAENTUserName, "txtAdvCommWirelessWPAENTUserName")
         Me.txtAdvCommWirelessWPAENTUserName.Name = "txtAdvCommWirelessWPAENTUserName"
         Me.ToolTip1.SetToolTip(Me.txtAdvCommWirelessWPAENTUserName, resources.GetString("txtAdvCommWirelessWPAENTUserName.ToolTip"))
-        Me.txtAdvCommWirelessWPAENTUserName.UseSystemPasswordChar = True
+        Me.txtAdvCommWirelessWPAENTUserName.UseSystemPasswordChar = False
         resources.ApplyResources(Me.txtAdvCommWirelessWPAENTPassword, "txtAdvCommWirelessWPAENTPassword")
         Me.txtAdvCommWirelessWPAENTPassword.Name = "txtAdvCommWirelessWPAENTPassword"
         Me.ToolTip1.SetToolTip(Me.txtAdvCommWirelessWPAENTPassword, resources.GetString("txtAdvCommWirelessWPAENTPassword.ToolTip"))
