@@ -190,7 +190,7 @@ Partial Public Class frmConfigUtil
             achlClass.WriteToErrorLog(TitleType, Message, StackTrace, strSelectedPrinterModel)
 
         Catch ex As Exception
-            WriteMessage("Error", ex.Message, ex.StackTrace)
+            System.Diagnostics.Debug.WriteLine("WriteMessage: " & ex.Message)
         End Try
     End Sub
 

@@ -148,7 +148,7 @@ Public Class frmConnectNetwork
             clsErrorLoggerObj.WriteToErrorLog(TitleType, Message, StackTrace, "")
 
         Catch ex As Exception
-            WriteMessage("Error", ex.Message, ex.StackTrace)
+            System.Diagnostics.Debug.WriteLine("WriteMessage: " & ex.Message)
         End Try
     End Sub
 

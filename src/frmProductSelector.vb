@@ -101,7 +101,7 @@ Public Class frmProductSelector
             Dim objErrorLogger As New clsErrorLogger
             objErrorLogger.WriteToErrorLog(TitleType, Message, StackTrace, "")
         Catch ex As Exception
-            WriteMessage("Error", ex.Message, ex.StackTrace)
+            System.Diagnostics.Debug.WriteLine("WriteMessage: " & ex.Message)
         End Try
     End Sub
 
