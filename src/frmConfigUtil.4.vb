@@ -62,9 +62,7 @@ Partial Public Class frmConfigUtil
                     If Not blReply Then Return ""
 
                     Thread.Sleep(250)
-                    Dim bytesToReceive(tcpPrinter.ReceiveBufferSize) As Byte
-                    Dim intReceived As Integer = netStream.Read(bytesToReceive, 0, tcpPrinter.ReceiveBufferSize)
-                    Return System.Text.Encoding.ASCII.GetString(bytesToReceive, 0, intReceived)
+                    Return ReadPrinterReply(tcpPrinter)
                 End Using
 
             Case "USB"

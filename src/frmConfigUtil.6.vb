@@ -57,6 +57,8 @@ Partial Public Class frmConfigUtil
                         lblAdvAdjustmentsRibbonTensionRearAdj.Enabled = True
                         nudAdvAdjustmentsRibbonTensionFrontAdj.Enabled = True
                         nudAdvAdjustmentsRibbonTensionRearAdj.Enabled = True
+                        nudAdvPrintMediaRibbonTensionFront.Enabled = True
+                        nudAdvPrintMediaRibbonTensionRear.Enabled = True
                         pbAdvPrintMediaAutoRibbonTensionFront.Show()
                         pbAdvPrintMediaAutoRibbonTensionRear.Show()
                         'Test Root
@@ -165,6 +167,7 @@ Partial Public Class frmConfigUtil
                         lblAdvPrintMediaHeadPressure.Enabled = True
                         nudAdvAdjustmentsHeadPressureAdj.Enabled = True
                         lblAdvAdjustmentsHeadPressureAdj.Enabled = True
+                        nudAdvPrintMediaHeadPressure.Enabled = True
                         pbAdvPrintMediaAutoHeadPressure.Show()
                     End If
                 Case "PAPERWIDTHSENSOR"
@@ -481,6 +484,9 @@ Partial Public Class frmConfigUtil
 
     End Sub
 
+    ' Set while the single resend of a media files request over the network is in progress.
+    Private blMediaFilesNetResent As Boolean = False
+
     ''' <summary>
     ''' Sends the same request over a raw socket to port 9100 at TCPIPAddress. Each attempt opens a
     ''' new connection and closes it before parsing or retrying. If strPrintData is Nothing, the
@@ -520,13 +526,7 @@ Partial Public Class frmConfigUtil
                     Thread.Sleep(250)
 
                     'Get our Data Relay Setting and read this value
-                    Dim bytesToReceive(tcpPrinter.ReceiveBufferSize) As Byte
-                    ' A VB array bound is the last index, so the buffer has ReceiveBufferSize + 1
-                    ' bytes. Only one Read is made, so the reply is whatever arrived for that
-                    ' call. Unused bytes stay zero and decode to null characters. Trim keeps them,
-                    ' and DataParsingMediaFiles removes them later.
-                    netStream.Read(bytesToReceive, 0, CInt(tcpPrinter.ReceiveBufferSize))
-                    Dim returndata As String = Encoding.ASCII.GetString(bytesToReceive)
+                    Dim returndata As String = ReadPrinterReply(tcpPrinter)
                     Thread.Sleep(250)
 
                     'Parse data that has been received
@@ -535,6 +535,8 @@ Partial Public Class frmConfigUtil
 
                     If EndOfComm = True Then
                         'Stop all communications and processing data 
+                        'Call to close the connection to the printer
+                        tcpPrinter.Close()
                     Else
 
                         ' The socket is closed before parsing or retrying, so the recursive call
@@ -551,7 +553,16 @@ Partial Public Class frmConfigUtil
                             'Call to close the connection to the printer
                             tcpPrinter.Close()
 
-                            Call GetMediaFilesViaNetwork()
+                            If blMediaFilesNetResent Then
+                                Call DataParsingMediaFiles()
+                            Else
+                                blMediaFilesNetResent = True
+                                Try
+                                    Call GetMediaFilesViaNetwork()
+                                Finally
+                                    blMediaFilesNetResent = False
+                                End Try
+                            End If
                         End If
 
                     End If
@@ -834,9 +845,7 @@ Partial Public Class frmConfigUtil
                     Thread.Sleep(250)
 
                     'Get our Data Relay Setting and read this value
-                    Dim bytesToReceive(tcpPrinter.ReceiveBufferSize) As Byte
-                    netStream.Read(bytesToReceive, 0, CInt(tcpPrinter.ReceiveBufferSize))
-                    Dim returndata As String = Encoding.ASCII.GetString(bytesToReceive)
+                    Dim returndata As String = ReadPrinterReply(tcpPrinter)
                     Thread.Sleep(250)
 
                     'Parse data that has been received
@@ -845,6 +854,8 @@ Partial Public Class frmConfigUtil
 
                     If EndOfComm = True Then
                         'Stop all communications and processing data 
+                        'Call to close the connection to the printer
+                        tcpPrinter.Close()
                     Else
 
                         If strPrintDataReceived.Contains("@PJL INFO LANGUAGEFILES") Then
@@ -859,7 +870,8 @@ Partial Public Class frmConfigUtil
                             'Call to close the connection to the printer
                             tcpPrinter.Close()
 
-                            Call GetLanguagesViaNetwork()
+                            ' DataParsingLanguage reports the reply that lacks its heading.
+                            Call DataParsingLanguage()
                         End If
 
                     End If

@@ -588,17 +588,11 @@ Public Class frmConnectNetwork
                     'Establishing Comms.
                     network.Write(print_data, 0, print_data.Length)
 
-                    Dim responsedata As Byte()
                     Dim strResponseData As String
 
                     Application.DoEvents()
 
-                    ' VB array bounds are inclusive, so this holds ReceiveBufferSize + 1 bytes,
-                    ' all zero. A single Read returns only what has arrived so far; the unused
-                    ' tail stays zero and becomes NUL characters, which DataParsing strips.
-                    responsedata = New Byte(client.ReceiveBufferSize) {}
-                    network.Read(responsedata, 0, client.ReceiveBufferSize)
-                    strResponseData = System.Text.Encoding.ASCII.GetString(responsedata)
+                    strResponseData = ReadPrinterReply(client)
 
                     DataParsing(strResponseData)
 
@@ -664,7 +658,6 @@ Public Class frmConnectNetwork
                     End Select
 
                     print_data = Nothing
-                    responsedata = Nothing
                     strResponseData = Nothing
 
                     'Setting printer model.

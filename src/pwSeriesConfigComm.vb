@@ -16,4 +16,20 @@ Public Module pwSeriesConfigComm
         Return strUEL & "@PJL JOB " & vbCrLf & "@PJL INFO " & strCategory & vbCrLf & strUEL
     End Function
 
+    ''' <summary>
+    ''' Reads the printer's answer on tcpPrinter's connection. An answer may arrive in several TCP
+    ''' segments, so after the first Read, which waits up to the ReceiveTimeout, each further Read
+    ''' takes what follows within 100 ms.
+    ''' </summary>
+    Public Function ReadPrinterReply(ByVal tcpPrinter As System.Net.Sockets.TcpClient) As String
+        Dim bytesToReceive(tcpPrinter.ReceiveBufferSize - 1) As Byte
+        Dim sbReceived As New System.Text.StringBuilder
+        Dim intBytesRead As Integer
+        Do
+            intBytesRead = tcpPrinter.GetStream().Read(bytesToReceive, 0, bytesToReceive.Length)
+            sbReceived.Append(System.Text.Encoding.ASCII.GetString(bytesToReceive, 0, intBytesRead))
+        Loop While intBytesRead > 0 AndAlso tcpPrinter.Client.Poll(100000, System.Net.Sockets.SelectMode.SelectRead)
+        Return sbReceived.ToString()
+    End Function
+
 End Module
