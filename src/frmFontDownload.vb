@@ -67,16 +67,20 @@ Public Class frmFontDownload
                 ddlFontList.Items.Add(strFontValue)
             End If
         Next
+        keyRegFonts.Close()
         ' Setting the index raises SelectedIndexChanged, which fills the font fields through
         ' SelectedFontInfo. An empty list makes this assignment throw ArgumentOutOfRangeException.
         ddlFontList.SelectedIndex = 0
 
         ' Created before and disposed after both queries, so it spans them.
         Dim pw As New PleaseWait
-        GetPrinterFonts()
-        GetPrinterDownloadedFonts()
-        pw.Dispose()
-        pw = Nothing
+        Try
+            GetPrinterFonts()
+            GetPrinterDownloadedFonts()
+        Finally
+            pw.Dispose()
+            pw = Nothing
+        End Try
     End Sub
 
     Private Sub frmFontDownload_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -90,7 +94,7 @@ Public Class frmFontDownload
             Dim objErrorLogger As New clsErrorLogger
             objErrorLogger.WriteToErrorLog(TitleType, Message, StackTrace, "")
         Catch exp As Exception
-            WriteMessage("Error", exp.Message, exp.StackTrace)
+            System.Diagnostics.Debug.WriteLine("WriteMessage: " & exp.Message)
         End Try
     End Sub
 
@@ -166,6 +170,7 @@ Public Class frmFontDownload
 
                     Dim keyRegFonts As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Fonts\", RegistryKeyPermissionCheck.Default, RegistryRights.QueryValues)
                     Dim strFontFileNameWithPath As String = keyRegFonts.GetValue(ddlFontList.SelectedItem, String.Empty, RegistryValueOptions.DoNotExpandEnvironmentNames)
+                    keyRegFonts.Close()
                     ' Only a value containing "c:\" or "C:\" is split at its last backslash:
                     ' "C:\Fonts\x.ttf" gives file "x.ttf" and path "C:\Fonts". Any other value,
                     ' such as "arial.ttf", is taken as a file name under c:\windows\fonts\.
@@ -334,14 +339,7 @@ Public Class frmFontDownload
                     Dim sThankYou As Byte() = printData
                     printerstream.Write(sThankYou, 0, sThankYou.Length)
 
-                    ' A VB array declared with upper bound N has N + 1 elements. Only what this
-                    ' single Read returns is parsed, at most ReceiveBufferSize bytes.
-                    Dim bytesThankYou As Byte() = New Byte(client.ReceiveBufferSize) {}
-                    printerstream.Read(bytesThankYou, 0, CInt(client.ReceiveBufferSize))
-
-                    ' Unfilled bytes decode to null characters, which String.Trim does not remove;
-                    ' the parsing routine strips them.
-                    Dim sGotThankYou As String = System.Text.ASCIIEncoding.ASCII.GetString(bytesThankYou)
+                    Dim sGotThankYou As String = ReadPrinterReply(client)
                     System.Threading.Thread.Sleep(1000)
 
                     strPrintDataReceived = sGotThankYou.Trim
@@ -351,12 +349,12 @@ Public Class frmFontDownload
                         MessageBox.Show("We are sorry, but we are unable to read data via USB.  Please check the printer and ensure that it is at the Ready screen.", Me.Text)
                     Else
                         ' A reply without the echoed query line closes this connection, and the
-                        ' whole query is sent again on a new one.
+                        ' query is reported as failed.
                         If strPrintDataReceived.Contains("@PJL INFO RESIDENTFONTS") Then
                             DataParsingPrinterFonts()
                         Else
                             client.Close()
-                            GetPrinterFontsViaNetwork()
+                            Throw New Exception("Failed to retrieve Resident Font values.")
                         End If
                     End If
                 Else
@@ -564,10 +562,7 @@ Public Class frmFontDownload
                     Dim sThankYou As Byte() = printData
                     printerstream.Write(sThankYou, 0, sThankYou.Length)
 
-                    Dim bytesThankYou As Byte() = New Byte(client.ReceiveBufferSize) {}
-                    printerstream.Read(bytesThankYou, 0, CInt(client.ReceiveBufferSize))
-
-                    Dim sGotThankYou As String = System.Text.ASCIIEncoding.ASCII.GetString(bytesThankYou)
+                    Dim sGotThankYou As String = ReadPrinterReply(client)
                     System.Threading.Thread.Sleep(1000)
 
                     strPrintDataReceived = sGotThankYou.Trim
@@ -580,7 +575,7 @@ Public Class frmFontDownload
                             DataParsingPrinterDownloadedFonts()
                         Else
                             client.Close()
-                            GetPrinterDownloadedFontsViaNetwork()
+                            Throw New Exception("Failed to retrieve Font File values.")
                         End If
                     End If
                 Else
@@ -627,6 +622,7 @@ Public Class frmFontDownload
                 strPrintDataReceived = strPrintDataReceived.Replace(vbNullChar, "")
 
                 If strPrintDataReceived = Nothing Then
+                    MessageBox.Show("We are sorry, but we are unable to read data via USB.  Please check the printer and ensure that it is at the Ready screen.", Me.Text)
                 Else
                     If strPrintDataReceived.Contains("@PJL INFO FONTFILES") Then
                         DataParsingPrinterDownloadedFonts()
@@ -724,11 +720,9 @@ Public Class frmFontDownload
                 ' parenthesis, giving "ArialBlack".
                 Dim strFontTypeface As String = strRemovedFont.Substring(0, strRemovedFont.IndexOf("(") - 1)
                 strRemovedFont = strRemovedFont.Remove(0, strRemovedFont.IndexOf("(") + 1) 'Remove the first part up to the name of the Font window
-                ' This is declared Integer, so the text between the parentheses is converted to a
-                ' number. "ArialBlack (00123)" yields 123 and deletes "123.ttf", and non-numeric
-                ' text throws InvalidCastException, which the Catch below handles. This local
-                ' shadows the field of the same name.
-                Dim strFontFileName As Integer = strRemovedFont.Substring(0, strRemovedFont.IndexOf(")"))
+                ' The text between the parentheses is kept as written, so "ArialBlack (00123)"
+                ' deletes "00123.ttf". This local shadows the field of the same name.
+                Dim strFontFileName As String = strRemovedFont.Substring(0, strRemovedFont.IndexOf(")"))
 
                 ' The NAME value has the same "0:name=ID.ttf" shape that btnDownloadFont_Click
                 ' sends with FSDOWNLOAD, so the delete addresses the entry rebuilt from the list
@@ -837,17 +831,20 @@ Public Class frmFontDownload
                 ' windows-1250 is a single-byte code page and the send routines encode with it
                 ' too, so each character read here becomes exactly one byte when sent.
                 streamDownload = New StreamReader(strFontPath & "\" & strFontFileName, System.Text.Encoding.GetEncoding("windows-1250"))
-                strPrintData = strCallPrintStatement & streamDownload.ReadToEnd
+                Try
+                    strPrintData = strCallPrintStatement & streamDownload.ReadToEnd
 
-                ' With neither connection type nothing is sent, but the lists are still queried
-                ' again, which reports the missing option.
-                If strConnectivityType = "USB" Then
-                    SendToPrinterViaUSB()
-                ElseIf strConnectivityType = "TCP/IP" Then
-                    SendToPrinterViaNetwork()
-                End If
-                streamDownload.Close()
-                streamDownload.Dispose()
+                    ' With neither connection type nothing is sent, but the lists are still queried
+                    ' again, which reports the missing option.
+                    If strConnectivityType = "USB" Then
+                        SendToPrinterViaUSB()
+                    ElseIf strConnectivityType = "TCP/IP" Then
+                        SendToPrinterViaNetwork()
+                    End If
+                Finally
+                    streamDownload.Close()
+                    streamDownload.Dispose()
+                End Try
                 strCallPrintStatement = Nothing
 
                 GetPrinterFonts()

@@ -246,14 +246,14 @@ Public Class MenuTests
         Ui.Run(Sub()
                    Assert.Contains("0 - Courier", Ui.Find(Of ComboBox)(frmFonts, "ddlCurrentPrinterFonts").Items.Cast(Of String))
                    Ui.Find(Of ComboBox)(frmFonts, "ddlFontList").SelectedItem = "DejaVuSans (TrueType)"
-                   Ui.Find(Of TextBox)(frmFonts, "txtTypefaceID").Text = "123"
+                   Ui.Find(Of TextBox)(frmFonts, "txtTypefaceID").Text = "0123"
                End Sub)
         ClickAndAnswer(Sub() Ui.Find(Of Button)(frmFonts, "btnDownloadFont").PerformClick(), Sub() Ui.AnswerMessageBox("Yes"))
-        Assert.Contains("DejaVuSans=123.ttf;", printer.Query("FONTFILES"))
-        Assert.Equal("DejaVuSans (123)", Ui.Run(Function() Ui.Find(Of ComboBox)(frmFonts, "ddlCurrentDownloadedFonts").SelectedItem))
+        Assert.Contains("DejaVuSans=0123.ttf;", printer.Query("FONTFILES"))
+        Assert.Equal("DejaVuSans (0123)", Ui.Run(Function() Ui.Find(Of ComboBox)(frmFonts, "ddlCurrentDownloadedFonts").SelectedItem))
 
         ClickAndAnswer(Sub() Ui.Find(Of Button)(frmFonts, "btnDeleteCurrentDownloadedFont").PerformClick(), Sub() Ui.AnswerMessageBox("Yes"))
-        Assert.DoesNotContain("DejaVuSans=123.ttf", printer.Query("FONTFILES"))
+        Assert.DoesNotContain("DejaVuSans=0123.ttf", printer.Query("FONTFILES"))
         Ui.Run(Sub() frmFonts.Close())
     End Sub
 
