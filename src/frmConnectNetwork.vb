@@ -490,7 +490,11 @@ Public Class frmConnectNetwork
             hostAddress = IPAddress.Parse(txtIPAddress.Text)
             ' The model query is sent only if this ping, with an empty payload, succeeds within 75
             ' ms.
-            reply = pingSender.Send(hostAddress, pingTimeout, buffer)
+            Try
+                reply = pingSender.Send(hostAddress, pingTimeout, buffer)
+            Finally
+                pingSender.Dispose()
+            End Try
 
             If reply.Status = IPStatus.Success Then
                 strPrintData = strGetStatInfo

@@ -70,7 +70,11 @@ Public Class frmPingTest
         ' dotted IPv4 string.
         objIP = IPAddress.Parse(txtIPAddress.Text)
 
-        PR = objPing.Send(objIP, TimeOut, buffer)
+        Try
+            PR = objPing.Send(objIP, TimeOut, buffer)
+        Finally
+            objPing.Dispose()
+        End Try
         If PR.Status = NetworkInformation.IPStatus.Success Then
             ' A success appends to the box, so repeated pings build up. A failure below replaces
             ' the whole text.
