@@ -11,6 +11,7 @@ Public Class frmPrintFile
     Public strConnectivityStatus As String
     Public strConnectivityType As String
     Public strSTPrinterUpgradeUtilPath As String
+    Private blnSending As Boolean = False
 
     Private Sub frmPrintFile_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Display application information as title of the form.
@@ -32,6 +33,10 @@ Public Class frmPrintFile
     End Sub
 
     Private Sub frmPrintFile_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        If blnSending Then
+            e.Cancel = True
+            Exit Sub
+        End If
         'Dispose of form itself.
         Dispose()
         'Set Form as active form.
@@ -49,7 +54,7 @@ Public Class frmPrintFile
             Dim elogger As New clsErrorLogger
             elogger.WriteToErrorLog(TitleType, Message, StackTrace, "")
         Catch ex As Exception
-            WriteMessage("Error", ex.Message, ex.StackTrace)
+            System.Diagnostics.Debug.WriteLine("WriteMessage: " & ex.Message)
         End Try
     End Sub
 
@@ -95,7 +100,7 @@ Public Class frmPrintFile
                     ' Sizes are scaled by powers of 1024 with two decimals, so 1536 bytes shows as
                     ' 1.50 KB and 5,242,880 bytes as 5.00 MB.
                     If FileSize < 1024 Then
-                        lblFileSizeData.Text = Format(FileSize, "### B")
+                        lblFileSizeData.Text = Format(FileSize, "##0 B")
                     ElseIf FileSize < 1024 ^ 2 Then
                         lblFileSizeData.Text = Format(CDbl(FileSize / 1024), "###,###,##0.00 KB")
                     ElseIf FileSize < 1024 ^ 3 Then
@@ -133,6 +138,7 @@ Public Class frmPrintFile
                     Dim PleaseForm As New PleaseWait
                     Try
                         ' "Serial", and any type not listed, sends nothing and shows no message.
+                        blnSending = True
                         Select Case strConnectivityType
                             Case "Serial"
                             Case "USB"
@@ -140,11 +146,13 @@ Public Class frmPrintFile
                             Case "TCP/IP"
                                 SendFileToNetwork()
                         End Select
+                        blnSending = False
                         With PleaseForm
                             .Dispose()
                         End With
                         PleaseForm = Nothing
                     Catch ex As Exception
+                        blnSending = False
                         With PleaseForm
                             .Dispose()
                         End With
@@ -167,9 +175,9 @@ Public Class frmPrintFile
     Public Sub SendFileToNetwork()
         Dim TCPIPv4Address As IPAddress
         Dim client As New TcpClient()
+        Dim infileStream As IO.FileStream = Nothing
         Try
             Dim thisFile As New System.IO.FileInfo(Me.txtSelectedPrintFile.Text)
-            Dim infileStream As IO.FileStream
             Dim inbufStream As IO.BufferedStream
             Dim fileBytes() As Byte
             Dim numberBytesRead As Long = 0
@@ -251,6 +259,7 @@ Public Class frmPrintFile
         Catch err As Exception
             WriteMessage("Error", "PrintFileTCPIP: " & err.Message, err.StackTrace)
             client.Close()
+            If infileStream IsNot Nothing Then infileStream.Dispose()
             pbSendFileToPrinter.Visible = False
             Me.Cursor = Cursors.Default
             btnSendToPrinter.Text = "Send to Printer"
@@ -261,9 +270,10 @@ Public Class frmPrintFile
     End Sub
 
     Public Sub SendFileToUSB()
+        Dim infileStream As IO.FileStream = Nothing
+        Dim blnUSBOpen As Boolean = False
         Try
             Dim thisFile As New System.IO.FileInfo(Me.txtSelectedPrintFile.Text)
-            Dim infileStream As IO.FileStream
             Dim inbufStream As IO.BufferedStream
             Dim fileBytes() As Byte
             Dim numberBytesRead As Long = 0
@@ -285,6 +295,7 @@ Public Class frmPrintFile
             ' One open and one close bracket all chunk writes. The 250 ms Sleep calls before the
             ' first write and after the last add a fixed half second to every job.
             usbConn.OpenUSBdevicehandle(strUSBHandle)
+            blnUSBOpen = True
             Application.DoEvents()
             Thread.Sleep(250)
             Do While numberBytesRead < fileLength And numberBytesActuallyRead > 0
@@ -313,6 +324,7 @@ Public Class frmPrintFile
             Loop
             Thread.Sleep(250)
             usbConn.CloseUSBdevice()
+            blnUSBOpen = False
             Application.DoEvents()
             pbSendFileToPrinter.Visible = False
             Me.Cursor = Cursors.Default
@@ -326,6 +338,8 @@ Public Class frmPrintFile
             infileStream = Nothing
         Catch ex As Exception
             WriteMessage("Error", "PrintFileUSB: " & ex.Message, ex.StackTrace)
+            If blnUSBOpen Then usbConn.CloseUSBdevice()
+            If infileStream IsNot Nothing Then infileStream.Dispose()
             pbSendFileToPrinter.Visible = False
             Me.Cursor = Cursors.Default
             btnSendToPrinter.Text = "Send to Printer"
