@@ -63,7 +63,7 @@ Public Class frmViewLogFile
             Dim objErrorLogger As New clsErrorLogger
             objErrorLogger.WriteToErrorLog(TitleType, Message, StackTrace, "")
         Catch ex As Exception
-            WriteMessage("Error", ex.Message, ex.StackTrace)
+            System.Diagnostics.Debug.WriteLine("WriteMessage: " & ex.Message)
         End Try
     End Sub
 #End Region
@@ -90,8 +90,11 @@ Public Class frmViewLogFile
                     ' contents are written, so the copy matches what is shown, not later entries
                     ' on disk.
                     swStreamWriter = fiTextFile.CreateText
-                    swStreamWriter.Write(rtbViewLogFile.Text)
-                    swStreamWriter.Close()
+                    Try
+                        swStreamWriter.Write(rtbViewLogFile.Text)
+                    Finally
+                        swStreamWriter.Close()
+                    End Try
                     WriteMessage("Informational", "View Log File - File Successfully Saved", "")
                 End If
                 .FileName = My.Resources.strFileSaveDefFileName
@@ -164,10 +167,10 @@ Public Class frmViewLogFile
                 strLogFile = Nothing
             Else
                 WriteMessage("Error", "Log File cannot be found.", "")
-                MessageBox.Show("We are sorry, but the screen cannont be refreshed due to the file cannot be found.", Me.Text)
                 ' Stop the timer so the message box is not shown again on every 5000 ms tick while
                 ' the file is missing.
                 tmrRefresh.Enabled = False
+                MessageBox.Show("We are sorry, but the screen cannont be refreshed due to the file cannot be found.", Me.Text)
             End If
         Finally
             ' Re-paint the window
