@@ -398,16 +398,15 @@ Public Class USBConnection
                     ' The event is signalled when it completes.
                     intWaitResult = WaitForSingleObject(M_Event, intReadTimeout)
                     Select Case intWaitResult
-                        ' 0 is WAIT_OBJECT_0. The event is already signalled, so
-                        ' GetOverlappedResult does not need to wait.
-                        Case 0
+                        ' The event is already signalled, so GetOverlappedResult does not need
+                        ' to wait.
+                        Case WAIT_OBJECT_0
                             fSuccess = True
                             GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, False)
 
-                        ' 258 is WAIT_TIMEOUT (&H102). CancelIo stops the pending read, and
-                        ' GetOverlappedResult waits until it has stopped, before the buffer and
-                        ' OVERLAPPED block are freed below.
-                        Case 258 'Timeout
+                        ' CancelIo stops the pending read, and GetOverlappedResult waits until it
+                        ' has stopped, before the buffer and OVERLAPPED block are freed below.
+                        Case WAIT_TIMEOUT
                             CancelIo(deviceHandle)
                             GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                         Case Else
@@ -514,10 +513,10 @@ Public Class USBConnection
                     Select Case intWaitResult
 
 
-                        Case 0
+                        Case WAIT_OBJECT_0
                             fSuccess = True
                             GetOverlappedResult(deviceWriteHandle, objUnmanagedOverlapped, lpNumberofBytesRead, False)
-                        Case 258 'Timeout
+                        Case WAIT_TIMEOUT
                             CancelIo(deviceWriteHandle)
                             GetOverlappedResult(deviceWriteHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                         Case Else
@@ -594,10 +593,10 @@ Public Class USBConnection
                 If Not fSuccess Then
                     intWaitResult = WaitForSingleObject(M_Event, intReadTimeout)
                     Select Case intWaitResult
-                        Case 0
+                        Case WAIT_OBJECT_0
                             fSuccess = True
                             GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, False)
-                        Case 258 ' dwMilliseconds elapsed.
+                        Case WAIT_TIMEOUT ' dwMilliseconds elapsed.
                             CancelIo(deviceHandle)
                             GetOverlappedResult(deviceHandle, objUnmanagedOverlapped, lpNumberofBytesRead, True)
                         Case Else
