@@ -4,10 +4,10 @@ Imports System.Text
 Imports System.Data
 Imports System.Data.OleDb
 Imports System.Threading
-Imports System.Threading.Thread 'Added 20100111 RUID-QESK39
+Imports System.Threading.Thread
 Imports System.Management
 Imports System.Diagnostics 'Added 20091106 for when the config utility executes the Downloader
-Imports System.Text.RegularExpressions 'Added 20100309 RUID-S5WMDT
+Imports System.Text.RegularExpressions
 Imports System.Drawing.Imaging
 Imports System.Net.NetworkInformation
 Imports pwSeriesConfigurationUtility.pwSeriesConfigComm
@@ -181,8 +181,8 @@ Partial Public Class frmConfigUtil
     ''' Private to frmConfigUtil but shared by all of its Partial parts. Until assigned, Strings
     ''' hold Nothing, Booleans hold False and numeric fields hold 0.
     ''' </summary>
-    Public strProductFamily As String 'Added 20100309 RUID-S5WMDT
-    'String for the location of the .pwc file Added 20090825 RUID-LV7NSL
+    Public strProductFamily As String
+    'String for the location of the .pwc file
     Dim dirMyDocAppPath As System.IO.DirectoryInfo
     ''' <summary>
     ''' w is declared without WithEvents, so its events can only be attached with AddHandler and
@@ -191,30 +191,30 @@ Partial Public Class frmConfigUtil
     ''' handler that touches a control above must therefore go through Invoke or BeginInvoke, since
     ''' Windows Forms controls may only be used from the thread that created them.
     ''' </summary>
-    Dim w As ManagementEventWatcher 'Added 20090827 for RUID-LDSM8S
-    Dim strUSBHandle As String 'Added 20090828 for RUID-MFVNQN
+    Dim w As ManagementEventWatcher
+    Dim strUSBHandle As String
 
-    Dim strUnitsOfMeasure As String 'Added 20090910 RUID-LTJP7K
-    Dim intUnitsOfMeasureEnabled As Integer 'Added 20090910 RUID-LTJP7K
+    Dim strUnitsOfMeasure As String
+    Dim intUnitsOfMeasureEnabled As Integer
 
-    Dim strControlModeON As String 'Added 20091029 RUID-LSJRPZ
-    Dim strControlModeOFF As String 'Added 20091029 RUID-LSJRPZ
-    Dim strPrintDataBegin As String 'Added 20091106 RUID-LWRM9F
-    Dim strPrintDataBeginPJL As String 'Added 20100409 RUID-S4WQ4X
+    Dim strControlModeON As String
+    Dim strControlModeOFF As String
+    Dim strPrintDataBegin As String
+    Dim strPrintDataBeginPJL As String
     ''' <summary>
     ''' strPrintData is Public and starts as Nothing. Concatenating it with &amp; treats Nothing as
     ''' an empty string, but calling a member such as Length or Trim on it before assignment throws
     ''' NullReferenceException.
     ''' </summary>
-    Public strPrintData As String 'Added 20091106 RUID-LXYN24
-    Dim strPrintDataEndPJL As String 'Added 20100409 RUID-S4WQ4X
-    Dim strPrintDataEnd As String 'Added 20091106 RUID-LXYN24
-    Dim strPrintDataReceived As String 'Added 20091113 RUID-M3AQ3E
+    Public strPrintData As String
+    Dim strPrintDataEndPJL As String
+    Dim strPrintDataEnd As String
+    Dim strPrintDataReceived As String
     ''' <summary>
     ''' TCPIPAddress is Public and stays Nothing until something assigns it. The same rule applies:
     ''' &amp; treats it as empty, but member calls on it throw until it is set.
     ''' </summary>
-    Public TCPIPAddress As String 'Added 20091111 for RUID-LXVMQZ
+    Public TCPIPAddress As String
     Dim strSerialPortDataReceived As String
 
 
@@ -224,99 +224,97 @@ Partial Public Class frmConfigUtil
     ''' instance that is no longer held in this field no longer reaches those handlers.
     ''' </summary>
     Dim WithEvents usbConn As USBConnection
-    Public USBDataRead As String 'Added 20090919 for RUID-MLL7YG
-    Dim USBReadCall As String 'Added 20090822 RUID-MAJUFX
-    Public strUSBSelectedPrinterName As String 'Added 20090817 for RUID-LV7NSL
+    Public USBDataRead As String
+    Dim USBReadCall As String
+    Public strUSBSelectedPrinterName As String
     Public strSelectedPrinterModel As String
-    Dim strGetDateTime As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetStatInfo As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetModelInfo As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetStatSystem As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetStatSensors As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetLanguages As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetMediaFiles As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetNetCommInfo As String 'Added 20100105 RUID-QD3PSG
-    Dim strGetSerCommInfo As String 'Added 20100105 RUID-QD3PSG
-    Dim strGetStatCInfo As String 'Added 20100412 RUID-5GCUZJ
-    Dim strGetFontInfo As String 'Added 20100412 RUID-5GCUZJ
-    Dim strGetSymSetInfo As String 'Added 20100412 RUID-5GCUZJ
-    Dim strGetServiceInfo As String 'Added 20100412 RUID-5GCUZJ
-    Dim strGetPrinterValues As String 'Added 20091222 RUID-Q27ANY
+    Dim strGetDateTime As String
+    Dim strGetStatInfo As String
+    Dim strGetModelInfo As String
+    Dim strGetStatSystem As String
+    Dim strGetStatSensors As String
+    Dim strGetLanguages As String
+    Dim strGetMediaFiles As String
+    Dim strGetNetCommInfo As String
+    Dim strGetSerCommInfo As String
+    Dim strGetStatCInfo As String
+    Dim strGetFontInfo As String
+    Dim strGetSymSetInfo As String
+    Dim strGetServiceInfo As String
+    Dim strGetPrinterValues As String
     ''' <summary>
     ''' Int16 holds -32768 to 32767. Adding an Integer such as 1 produces an Integer, and storing a
     ''' result above 32767 back into this field throws OverflowException under default integer
     ''' checking instead of wrapping.
     ''' </summary>
-    Dim intGetPrinterValuesRetry As Int16 'Added 20091222 RUID-Q27ANY
+    Dim intGetPrinterValuesRetry As Int16
     ''' <summary>
     ''' This counter is Integer while the retry counter above is Int16. Comparing or combining the
     ''' two widens the Int16 to Integer, so no narrowing check happens there.
     ''' </summary>
-    Dim intGetPrinterValuesPass As Integer 'Added 20091222 RUID-Q27ANY
-    Dim strGetPrinterValuesDataReceived As String 'Added 20091222 RUID-Q27ANY
-    Dim strGetGPIOValues As String 'Added 20100405 RUID-5GCUZJ
-    Dim strGetValueType As String 'Added 20091222 RUID-Q27ANY
+    Dim intGetPrinterValuesPass As Integer
+    Dim strGetPrinterValuesDataReceived As String
+    Dim strGetGPIOValues As String
+    Dim strGetValueType As String
     ''' <summary>
     ''' The same Int16 limit applies here: storing a count above 32767 throws OverflowException
     ''' under default integer checking.
     ''' </summary>
-    Dim intRetryUSB As Int16 'Added 20091222 RUID-HDWM7N
+    Dim intRetryUSB As Int16
     ''' <summary>
     ''' Declared Int16, so assigning an Integer outside -32768 to 32767 throws OverflowException
     ''' under default integer checking.
     ''' </summary>
     Dim intPrintOrientation As Int16
-    'Added 20100222 for RUID-QW6VGX
     Dim temp As DataTable
     Public ds As dsSTPrinter
-    Public strOSPlatform As String 'Added 20100505 RUID-5X9SKD
-    Public strOSArchitecture As String 'Added 20100216 for RUID-R65Q32
-    Dim CanCancel As Boolean 'Added for cancelling async processes RUID-QG7N8G
+    Public strOSPlatform As String
+    Public strOSArchitecture As String
+    Dim CanCancel As Boolean 'For cancelling async processes
     Dim EndOfComm As Boolean
     ''' <summary>
     ''' Despite the str prefix, this field is declared Boolean, so it holds True or False and starts
     ''' False. Assigning text to it either fails to compile or is converted, and any text other than
     ''' True or False throws InvalidCastException.
     ''' </summary>
-    Dim strGetPrintValuesRedo As Boolean 'Added 20100106 RUID-QJBKW7
-    Dim _tzi As clsTimeZoneInfo 'Added 20100112 RUID-QQ8THM
-    Dim strTargetInstance As String 'Added 20090830 for RUID-MDDPP2
-    Dim strPaperLength As String 'Added 20091215 for RUID-Q6WM5W
-    Dim strMediaTypeID As String 'Added 20091215 for RUID-Q6WM5W
-    Dim strPaperSensingTypeID As String 'Added 20091215 for RUID-Q6WM5W
-    Dim strRibbonTypeID As String 'Added 20091215 for RUID-Q6WM5W
-    Dim strRibbonModeID As String 'Added 20091215 for RUID-Q6WM5W
+    Dim strGetPrintValuesRedo As Boolean
+    Dim _tzi As clsTimeZoneInfo
+    Dim strTargetInstance As String
+    Dim strPaperLength As String
+    Dim strMediaTypeID As String
+    Dim strPaperSensingTypeID As String
+    Dim strRibbonTypeID As String
+    Dim strRibbonModeID As String
 
     ''' <summary>
     ''' This field and the two password fields below start as Nothing. In Visual Basic, comparing
     ''' Nothing with "" using = gives True, but String.Equals and Is treat the two differently.
     ''' </summary>
-    Dim strPrinterMenuPassword As String 'Added 20100205 RUID-QW6VGX
-    Dim strPrinterMenuSecurityMode As String 'Added 20100205 RUID-QW6VGX
-    Dim strPJLPassword As String 'Added 20100628 RUID-7EWS85
+    Dim strPrinterMenuPassword As String
+    Dim strPrinterMenuSecurityMode As String
+    Dim strPJLPassword As String
 
     ''' <summary>
     ''' Both flags start False until assigned.
     ''' </summary>
-    Dim blWirelessEnabled As Boolean 'Added 20100319 RUID-S52LE6
-    Dim blWiredEnabled As Boolean 'Added 20100329 RUID-SA9GRL
-    Dim strHostNameInit As String 'Added 20100403 RUID-5ECMEP
-    Dim strSTPrinterUpgradeUtilPath As String 'Added 20100628 RUID-7FW9W6
-    Dim intGPIOPass As Integer 'Added 20100405 RUID-5GCUZJ
-    Dim strGPIODataReceived As String 'Added 20100405 RUID-5GCUZJ
+    Dim blWirelessEnabled As Boolean
+    Dim blWiredEnabled As Boolean
+    Dim strHostNameInit As String
+    Dim strSTPrinterUpgradeUtilPath As String
+    Dim intGPIOPass As Integer
+    Dim strGPIODataReceived As String
     ''' <summary>
     ''' blConnected, blOKtoDisconnect and the other flags in this group all start False until set.
     ''' </summary>
-    Dim blConnected As Boolean 'Added 20100507 RUID-5ZTR45
-    Dim strConnectionStatus As String = "Disconnected" 'Added 20100508 RUID-65HP9A
-    Dim blOKtoDisconnect As Boolean 'Added 20100507 RUID-5ZTR45
-    Dim blExitButtonInvoked As Boolean 'Added 20100518 RUID-658QR5
-    Dim blOnPrinterError As Boolean 'Added 20100527 RUID-6752E2
-    Dim blOnPrinterResumeEvent As Boolean 'Added 20100527 RUID-6752E2
-    Dim blFailMSGReceived As Boolean 'Added 20100709 RUID-83ZQGH
-    Dim blFailMSGReceivedGPIO As Boolean 'Added 20100720 RUID-BFDF8V
+    Dim blConnected As Boolean
+    Dim strConnectionStatus As String = "Disconnected"
+    Dim blOKtoDisconnect As Boolean
+    Dim blExitButtonInvoked As Boolean
+    Dim blOnPrinterError As Boolean
+    Dim blOnPrinterResumeEvent As Boolean
+    Dim blFailMSGReceived As Boolean
+    Dim blFailMSGReceivedGPIO As Boolean
 
-    'Added 20100723 RUID-S6JFR9
     'Option Flags for Configuration Tab Visibility
     Dim blResetAppDefaults As Boolean
     ''' <summary>
@@ -330,7 +328,6 @@ Partial Public Class frmConfigUtil
     Dim blUSBHost As Boolean
     Dim blWireless As Boolean
     Dim blGPIO As Boolean
-    'Added 20100723 RUID-S6JFR9
     'Model Flags for Hardware Capabilities
     Dim blModelCutter As Boolean
     ''' <summary>
