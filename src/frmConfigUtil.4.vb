@@ -93,11 +93,11 @@ Partial Public Class frmConfigUtil
             intGetPrinterValuesRetry = 0
             Do
                 strGetPrinterValuesDataReceived = PrinterExchange(strQueries(intGetPrinterValuesPass))
-                strGetPrintValuesRedo = Not strGetPrinterValuesDataReceived.Contains("@PJL INFO " & strGetValueType)
+                blGetPrintValuesRedo = Not strGetPrinterValuesDataReceived.Contains("@PJL INFO " & strGetValueType)
                 intGetPrinterValuesRetry += 1
-            Loop While strGetPrintValuesRedo And intGetPrinterValuesRetry < 3
+            Loop While blGetPrintValuesRedo And intGetPrinterValuesRetry < 3
 
-            If strGetPrintValuesRedo Then
+            If blGetPrintValuesRedo Then
                 WriteMessage("Error", "PrinterValuesFail: " & "(" & strGetPrinterValuesDataReceived & ")", "")
                 Throw New System.Exception("Failed to retrieve " & strGetValueType & " values.")
             End If
@@ -658,14 +658,14 @@ Partial Public Class frmConfigUtil
                     MessageBox.Show("We are sorry, but no " & My.Resources.strProductModelSeries & " printer is connected by USB.", Me.Text)
                     Exit Sub
                 Case 1
-                    strUSBSelectedPrinterName = ds.USBPrinters.Rows(0)("PrtUSBHandle")
+                    strUSBSelectedPrinterHandle = ds.USBPrinters.Rows(0)("PrtUSBHandle")
                 Case Else
                     Dim frmSelect As New frmUSBSelectPrt
                     frmSelect.ShowDialog(Me)
-                    If strUSBSelectedPrinterName = "" Then Exit Sub
+                    If strUSBSelectedPrinterHandle = "" Then Exit Sub
             End Select
 
-            strUSBHandle = strUSBSelectedPrinterName
+            strUSBHandle = strUSBSelectedPrinterHandle
             lblConnectivityResult.Text = "USB"
             tsmiConnectivityUSB.Checked = True
             tsmiConnectivityTCPIP.Checked = False

@@ -226,7 +226,7 @@ Partial Public Class frmConfigUtil
     Dim WithEvents usbConn As USBConnection
     Public USBDataRead As String
     Dim USBReadCall As String
-    Public strUSBSelectedPrinterName As String
+    Public strUSBSelectedPrinterHandle As String
     Public strSelectedPrinterModel As String
     Dim strGetDateTime As String
     Dim strGetStatInfo As String
@@ -277,7 +277,7 @@ Partial Public Class frmConfigUtil
     ''' False. Assigning text to it either fails to compile or is converted, and any text other than
     ''' True or False throws InvalidCastException.
     ''' </summary>
-    Dim strGetPrintValuesRedo As Boolean
+    Dim blGetPrintValuesRedo As Boolean
     Dim _tzi As clsTimeZoneInfo
     Dim strTargetInstance As String
     Dim strPaperLength As String

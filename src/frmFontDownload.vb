@@ -36,13 +36,13 @@ Public Class frmFontDownload
                                 Chr(27) & "%-12345X"
 
     ''' <summary>
-    ''' Set by SelectedFontInfo and used by btnDownloadFont_Click; strFontFileSize is the file
+    ''' Set by SelectedFontInfo and used by btnDownloadFont_Click; intFontFileSize is the file
     ''' length in bytes, sent as SIZE.
     ''' </summary>
     Dim strFontName As String
     Dim strFontFileName As String
     Dim strFontPath As String
-    Dim strFontFileSize As Integer
+    Dim intFontFileSize As Integer
 
     Private Sub frmFontDownload_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Application.ProductName & " - Font Download"
@@ -160,7 +160,7 @@ Public Class frmFontDownload
                     strFontName = ""
                     strFontFileName = ""
                     strFontPath = ""
-                    strFontFileSize = 0
+                    intFontFileSize = 0
                     txtTypefaceID.Text = ""
                     Exit Sub
                 Else
@@ -187,7 +187,7 @@ Public Class frmFontDownload
                     strFontName = ""
                     strFontFileName = ""
                     strFontPath = ""
-                    strFontFileSize = 0
+                    intFontFileSize = 0
                     txtTypefaceID.Text = ""
                     Exit Sub
                 End If
@@ -249,7 +249,7 @@ Public Class frmFontDownload
         ' FileInfo.Length is a Long assigned to an Integer field, so a file over Integer.MaxValue
         ' bytes throws OverflowException here. A missing file throws FileNotFoundException.
         Dim fileInfo As New FileInfo(strFontPath & "\" & strFontFileName)
-        strFontFileSize = fileInfo.Length
+        intFontFileSize = fileInfo.Length
 
         txtTypefaceID.Focus()
     End Sub
@@ -818,12 +818,12 @@ Public Class frmFontDownload
                 End If
 
                 ' SIZE must equal the number of font bytes appended after the CRLF. It comes from
-                ' strFontFileSize, set in SelectedFontInfo, so the file must not change between
+                ' intFontFileSize, set in SelectedFontInfo, so the file must not change between
                 ' selecting it and downloading it.
                 strCallPrintStatement = Chr(27) & "%-12345X" & _
                                         "@PJL FSDOWNLOAD " & _
                                         "FORMAT:BINARY " & _
-                                        "SIZE = " & strFontFileSize & " " & _
+                                        "SIZE = " & intFontFileSize & " " & _
                                         "TYPE = 5 " & _
                                         "NAME=" & Chr(34) & "0:" & strFontName & "=" & _
                                         txtTypefaceID.Text & ".ttf" & Chr(34) & vbCrLf

@@ -34,7 +34,7 @@ Public Class frmUSBSelectPrt
 
     Private Sub btnUSBSelectPrtOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUSBSelectPrtOK.Click
         'get selection to send to ST Config Form
-        frmConfigUtil.strUSBSelectedPrinterName = CStr(dgvUSBPrinters.Rows(dgvUSBPrinters.CurrentCell.RowIndex).Cells(1).Value)
+        frmConfigUtil.strUSBSelectedPrinterHandle = CStr(dgvUSBPrinters.Rows(dgvUSBPrinters.CurrentCell.RowIndex).Cells(1).Value)
 
         ' Set after the value is stored so the Close below is not cancelled.
         CanCancel = True
@@ -45,7 +45,7 @@ Public Class frmUSBSelectPrt
 
     Private Sub btnUSBSelectPrtCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUSBSelectPrtCancel.Click
         ' Cancel leaves an empty string rather than any earlier selection.
-        frmConfigUtil.strUSBSelectedPrinterName = ""
+        frmConfigUtil.strUSBSelectedPrinterHandle = ""
         CanCancel = True
         Me.Close()
     End Sub
