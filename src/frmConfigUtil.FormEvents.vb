@@ -186,8 +186,8 @@ Partial Public Class frmConfigUtil
     Private Sub WriteMessage(ByVal TitleType As String, ByVal Message As String, ByVal StackTrace As String)
         Try
 
-            Dim achlClass As New clsErrorLogger
-            achlClass.WriteToErrorLog(TitleType, Message, StackTrace, strSelectedPrinterModel)
+            Dim objErrorLogger As New clsErrorLogger
+            objErrorLogger.WriteToErrorLog(TitleType, Message, StackTrace, strSelectedPrinterModel)
 
         Catch ex As Exception
             System.Diagnostics.Debug.WriteLine("WriteMessage: " & ex.Message)

@@ -521,8 +521,7 @@ Partial Public Class frmConfigUtil
                 If netStream.CanWrite And netStream.CanRead Then
 
                     'Write to the stream
-                    Dim sendBytes As [Byte]() = bData
-                    netStream.Write(sendBytes, 0, sendBytes.Length)
+                    netStream.Write(bData, 0, bData.Length)
                     Thread.Sleep(250)
 
                     'Get our Data Relay Setting and read this value
@@ -840,8 +839,7 @@ Partial Public Class frmConfigUtil
                 If netStream.CanWrite And netStream.CanRead Then
 
                     'Write to the stream
-                    Dim sendBytes As [Byte]() = bData
-                    netStream.Write(sendBytes, 0, sendBytes.Length)
+                    netStream.Write(bData, 0, bData.Length)
                     Thread.Sleep(250)
 
                     'Get our Data Relay Setting and read this value

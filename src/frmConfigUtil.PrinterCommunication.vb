@@ -691,13 +691,13 @@ Partial Public Class frmConfigUtil
     ''' </summary>
     Private Sub WatchUSBPrinterRemoval()
         Try
-            If w Is Nothing Then
-                w = New ManagementEventWatcher(New WqlEventQuery("SELECT * FROM __InstanceDeletionEvent WITHIN 2 WHERE TargetInstance ISA 'Win32_USBHub'"))
-                AddHandler w.EventArrived, AddressOf USBPrinterRemoved
-                w.Start()
+            If objUSBRemovalWatcher Is Nothing Then
+                objUSBRemovalWatcher = New ManagementEventWatcher(New WqlEventQuery("SELECT * FROM __InstanceDeletionEvent WITHIN 2 WHERE TargetInstance ISA 'Win32_USBHub'"))
+                AddHandler objUSBRemovalWatcher.EventArrived, AddressOf USBPrinterRemoved
+                objUSBRemovalWatcher.Start()
             End If
         Catch ex As Exception
-            w = Nothing
+            objUSBRemovalWatcher = Nothing
             WriteMessage("Warning", "USBRemovalWatch: " & ex.Message, ex.StackTrace)
         End Try
     End Sub

@@ -185,13 +185,13 @@ Partial Public Class frmConfigUtil
     'String for the location of the .pwc file
     Dim dirMyDocAppPath As System.IO.DirectoryInfo
     ''' <summary>
-    ''' w is declared without WithEvents, so its events can only be attached with AddHandler and
-    ''' detached with RemoveHandler; a Handles clause naming it would not compile.
+    ''' objUSBRemovalWatcher is declared without WithEvents, so its events can only be attached with
+    ''' AddHandler and detached with RemoveHandler; a Handles clause naming it would not compile.
     ''' ManagementEventWatcher raises EventArrived on a worker thread rather than the UI thread. Any
     ''' handler that touches a control above must therefore go through Invoke or BeginInvoke, since
     ''' Windows Forms controls may only be used from the thread that created them.
     ''' </summary>
-    Dim w As ManagementEventWatcher
+    Dim objUSBRemovalWatcher As ManagementEventWatcher
     Dim strUSBHandle As String
 
     Dim strUnitsOfMeasure As String

@@ -336,13 +336,12 @@ Public Class frmFontDownload
                 client.ReceiveTimeout = "5000"
                 Dim printerstream As System.Net.Sockets.NetworkStream = client.GetStream
                 If printerstream.CanWrite And printerstream.CanRead Then
-                    Dim sThankYou As Byte() = printData
-                    printerstream.Write(sThankYou, 0, sThankYou.Length)
+                    printerstream.Write(printData, 0, printData.Length)
 
-                    Dim sGotThankYou As String = ReadPrinterReply(client)
+                    Dim strReply As String = ReadPrinterReply(client)
                     System.Threading.Thread.Sleep(1000)
 
-                    strPrintDataReceived = sGotThankYou.Trim
+                    strPrintDataReceived = strReply.Trim
                     strPrintDataReceived = strPrintDataReceived.TrimStart()
 
                     If strPrintDataReceived = Nothing Then
@@ -559,13 +558,12 @@ Public Class frmFontDownload
                 client.ReceiveTimeout = "5000"
                 Dim printerstream As System.Net.Sockets.NetworkStream = client.GetStream
                 If printerstream.CanWrite And printerstream.CanRead Then
-                    Dim sThankYou As Byte() = printData
-                    printerstream.Write(sThankYou, 0, sThankYou.Length)
+                    printerstream.Write(printData, 0, printData.Length)
 
-                    Dim sGotThankYou As String = ReadPrinterReply(client)
+                    Dim strReply As String = ReadPrinterReply(client)
                     System.Threading.Thread.Sleep(1000)
 
-                    strPrintDataReceived = sGotThankYou.Trim
+                    strPrintDataReceived = strReply.Trim
                     strPrintDataReceived = strPrintDataReceived.TrimStart()
 
                     If strPrintDataReceived = Nothing Then
