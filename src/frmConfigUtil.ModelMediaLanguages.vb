@@ -855,23 +855,11 @@ Partial Public Class frmConfigUtil
                         'Call to close the connection to the printer
                         tcpPrinter.Close()
                     Else
+                        'Call to close the connection to the printer
+                        tcpPrinter.Close()
 
-                        If strPrintDataReceived.Contains("@PJL INFO LANGUAGEFILES") Then
-                            'Stop reading, parse data, translate data, pass data to grid
-
-                            'Call to close the connection to the printer
-                            tcpPrinter.Close()
-
-                            Call DataParsingLanguage()
-
-                        Else
-                            'Call to close the connection to the printer
-                            tcpPrinter.Close()
-
-                            ' DataParsingLanguage reports the reply that lacks its heading.
-                            Call DataParsingLanguage()
-                        End If
-
+                        ' DataParsingLanguage parses the reply, or reports one that lacks its heading.
+                        Call DataParsingLanguage()
                     End If
 
                 ElseIf Not netStream.CanRead Then
