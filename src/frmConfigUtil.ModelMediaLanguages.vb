@@ -397,8 +397,8 @@ Partial Public Class frmConfigUtil
     ''' <summary>
     ''' Writes strPrintData to the USB handle, then reopens the device and reads the reply from
     ''' USBDataRead. If the reply lacks the media files header, it is drained and the whole request
-    ''' is sent again by calling this method. This repeats until a reply carries the header or an
-    ''' exception is raised.
+    ''' is sent again, once, by calling this method; a second reply without it is reported as a
+    ''' failure.
     ''' </summary>
     Public Sub GetMediaFilesViaUSB()
 
@@ -461,7 +461,16 @@ Partial Public Class frmConfigUtil
                         ' strPrintData still holds the request here because it is cleared only
                         ' after a successful pass. The resend depends on that, so it must not be
                         ' cleared before this call.
-                        Call GetMediaFilesViaUSB()
+                        If blMediaFilesResent Then
+                            Call DataParsingMediaFiles()
+                        Else
+                            blMediaFilesResent = True
+                            Try
+                                Call GetMediaFilesViaUSB()
+                            Finally
+                                blMediaFilesResent = False
+                            End Try
+                        End If
                         Exit Sub
                     End If
                 End If
@@ -484,8 +493,8 @@ Partial Public Class frmConfigUtil
 
     End Sub
 
-    ' Set while the single resend of a media files request over the network is in progress.
-    Private blMediaFilesNetResent As Boolean = False
+    ' Set while the single resend of a media files request is in progress.
+    Private blMediaFilesResent As Boolean = False
 
     ''' <summary>
     ''' Sends the same request over a raw socket to port 9100 at TCPIPAddress. Each attempt opens a
@@ -552,14 +561,14 @@ Partial Public Class frmConfigUtil
                             'Call to close the connection to the printer
                             tcpPrinter.Close()
 
-                            If blMediaFilesNetResent Then
+                            If blMediaFilesResent Then
                                 Call DataParsingMediaFiles()
                             Else
-                                blMediaFilesNetResent = True
+                                blMediaFilesResent = True
                                 Try
                                     Call GetMediaFilesViaNetwork()
                                 Finally
-                                    blMediaFilesNetResent = False
+                                    blMediaFilesResent = False
                                 End Try
                             End If
                         End If

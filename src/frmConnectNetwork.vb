@@ -422,7 +422,7 @@ Public Class frmConnectNetwork
         ipRangeStart = txtStartScanIP.Text.Substring(0, (txtStartScanIP.Text.LastIndexOf(".") + 1))
         MessageBox.Show(ipRangeStart)
 
-        For i = NumOfStartIPPieces To 254
+        For i = NumOfStartIPPieces To NumOfEndIPPieces
             scanAddress = System.Net.IPAddress.Parse(ipRangeStart & i.ToString)
             ' A client for each address: a closed one can't connect again, and an address that
             ' refuses the connection is not a printer.
@@ -598,11 +598,12 @@ Public Class frmConnectNetwork
 
                     strResponseData = ReadPrinterReply(client)
 
+                    ' strPrinterModelcheck is set only when the reply holds a PRINTERMODEL field.
+                    ' Without one it stays Nothing, which makes StartsWith throw into the Catch
+                    ' below.
+                    strPrinterModelcheck = Nothing
                     DataParsing(strResponseData)
 
-                    ' strPrinterModelcheck is set only when the reply held a PRINTERMODEL field.
-                    ' Without one it keeps the value from an earlier query, or is Nothing on the
-                    ' first query, which makes StartsWith throw into the Catch below.
                     If strPrinterModelcheck.StartsWith("ST") = True Then strPrinterModelcheck = strPrinterModelcheck.Remove(0, 2)
 
                     ' After these two steps the model has no "ST" prefix and no dots. The second
@@ -657,7 +658,7 @@ Public Class frmConnectNetwork
                             lblTCPIPReturnedData.Text = "We are sorry but the Printer Model (" & strPrinterModelcheck & ") does not match that of a supported printer model."
                             btnCancel.Enabled = True
                             btnSendData.Enabled = True
-                            btnUpdate.Enabled = True
+                            btnUpdate.Enabled = False
                             Me.AcceptButton = btnUpdate
                     End Select
 

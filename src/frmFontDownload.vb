@@ -411,7 +411,7 @@ Public Class frmFontDownload
                     Else
                         ' For an unexpected reply, further reads with a 1000 timeout drain the
                         ' device until the handler leaves USBDataRead empty. Then the query is
-                        ' sent again.
+                        ' reported as failed.
                         usbConn.OpenUSBdeviceRead(strUSBHandle, 1000)
 
                         Do Until USBDataRead = Nothing
@@ -419,8 +419,7 @@ Public Class frmFontDownload
                             Application.DoEvents()
                         Loop
 
-                        GetPrinterFontsViaUSB()
-                        Exit Sub
+                        Throw New Exception("Failed to retrieve Resident Font values.")
                     End If
                 End If
                 ' Cleared so that a later query cannot parse this reply as its own.
@@ -632,8 +631,7 @@ Public Class frmFontDownload
                             Application.DoEvents()
                         Loop
 
-                        GetPrinterDownloadedFontsViaUSB()
-                        Exit Sub
+                        Throw New Exception("Failed to retrieve Font File values.")
                     End If
                 End If
                 strPrintDataReceived = Nothing

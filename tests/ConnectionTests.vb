@@ -49,10 +49,19 @@ Public Class ConnectionTests
         ' Connect waits for a successful test.
         Assert.False(Ui.Run(Function() Ui.Find(Of Button)(dlg, "btnUpdate").Enabled))
         Assert.Contains("refused", Ui.TestAddress(dlg, "127.0.0.2"))
-        Ui.Run(Sub()
-                   Assert.False(Ui.Find(Of Button)(dlg, "btnUpdate").Enabled)
-                   Ui.Find(Of Button)(dlg, "btnCancel").PerformClick()
-               End Sub)
+        Assert.False(Ui.Run(Function() Ui.Find(Of Button)(dlg, "btnUpdate").Enabled))
+        ' Nor does a reply without a model, which must not take the model tested before, or a
+        ' model that is not supported.
+        Assert.Contains("Printer Model = p1115", Ui.TestAddress(dlg, "127.0.0.1"))
+        Using other As New OtherPrinter("127.0.0.3", "PRINTERSERIALNUM=PW0000003;", "PRINTERMODEL=x9;")
+            Assert.DoesNotContain("p1115", Ui.TestAddress(dlg, "127.0.0.3"))
+            Assert.False(Ui.Run(Function() Ui.Find(Of Button)(dlg, "btnUpdate").Enabled))
+            Assert.Contains("Printer Model (x9) does not match", Ui.TestAddress(dlg, "127.0.0.3"))
+            Assert.False(Ui.Run(Function() Ui.Find(Of Button)(dlg, "btnUpdate").Enabled))
+        End Using
+        ' The main window takes the stand-in printer's model again.
+        Ui.TestAddress(dlg, "127.0.0.1")
+        Ui.Run(Sub() Ui.Find(Of Button)(dlg, "btnCancel").PerformClick())
     End Sub
 
     <Fact>
@@ -69,6 +78,8 @@ Public Class ConnectionTests
         Dim dlg As frmConnectNetwork = Ui.OpenNetworkDialog(Ui.OpenMainWindow())
         Dim exScan As Exception = Nothing
         Dim blScanned As Boolean
+        ' A printer past the end address is not scanned.
+        Dim other As New OtherPrinter("127.0.0.5")
         Ui.Post(Sub()
                     Ui.Find(Of TextBox)(dlg, "txtStartScanIP").Text = "127.0.0.1"
                     Ui.Find(Of TextBox)(dlg, "txtEndScanIP").Text = "127.0.0.4"
@@ -78,6 +89,7 @@ Public Class ConnectionTests
         Ui.AnswerMessageBox("OK")
         Ui.AnswerMessageBox("OK")
         Ui.WaitFor(Function() blScanned)
+        other.Dispose()
         Assert.Null(exScan)
         Ui.Run(Sub()
                    Assert.Equal(New Object() {"127.0.0.1"}, Ui.Find(Of ListBox)(dlg, "lbScannedIPs").Items.Cast(Of Object).ToArray())

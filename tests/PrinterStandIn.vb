@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
 Imports System.Threading
@@ -52,6 +53,40 @@ Public Class PrinterStandIn
     Public Sub Dispose() Implements IDisposable.Dispose
         prcPrinter.Kill()
         prcPrinter.WaitForExit()
+    End Sub
+
+End Class
+
+''' <summary>
+''' A printer at another loopback address on port 9100: it answers each connection's query with
+''' the next of its SYSTEMINFO replies, then only takes connections, as a scan sees it.
+''' </summary>
+Public Class OtherPrinter
+    Implements IDisposable
+
+    Private ReadOnly listener As TcpListener
+
+    Public Sub New(ByVal strAddress As String, ByVal ParamArray strReplies() As String)
+        listener = New TcpListener(IPAddress.Parse(strAddress), 9100)
+        listener.Start()
+        Dim thrAnswer As New Thread(Sub()
+                                        Try
+                                            For Each strReply As String In strReplies
+                                                Using client As TcpClient = listener.AcceptTcpClient()
+                                                    Dim buffer(4095) As Byte
+                                                    client.GetStream().Read(buffer, 0, buffer.Length)
+                                                    Dim bReply As Byte() = Encoding.ASCII.GetBytes("@PJL INFO SYSTEMINFO" & vbCrLf & strReply)
+                                                    client.GetStream().Write(bReply, 0, bReply.Length)
+                                                End Using
+                                            Next
+                                        Catch ex As Exception
+                                        End Try
+                                    End Sub) With {.IsBackground = True}
+        thrAnswer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        listener.Stop()
     End Sub
 
 End Class
