@@ -80,6 +80,7 @@ Public Class OtherPrinter
                                                 End Using
                                             Next
                                         Catch ex As Exception
+                                            ' Dispose stops the listener while it waits for a connection.
                                         End Try
                                     End Sub) With {.IsBackground = True}
         thrAnswer.Start()
